@@ -1,0 +1,4 @@
+Partial Class CalculationForm
+    Inherits System.Windows.Forms.Form
+
+End Class

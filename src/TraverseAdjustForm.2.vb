@@ -1,0 +1,143 @@
+Imports System.IO
+Imports System.Text
+
+Partial Public Class TraverseAdjustForm
+    Inherits System.Windows.Forms.Form
+
+    '观测文件存取路径
+
+#Region "控件事件"
+
+    Private Sub ComboBox2CS_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' The text is converted to a number before comparing, so "5" and "5.0" both pick the
+        ' same grade. Each angle error in seconds maps to a grade and a required relative
+        ' precision of 1/_precisionDenominator (for example 5 gives 1/14000). Any other value
+        ' falls to 等外导线 at 1/1000.
+        If ComboBox2CS.Text = 1.5 Then
+            _gradeName = "三等导线"
+            _precisionDenominator = 60000
+        ElseIf ComboBox2CS.Text = 2.5 Then
+            _gradeName = "四等导线"
+            _precisionDenominator = 40000
+        ElseIf ComboBox2CS.Text = 5 Then
+            _gradeName = "一级导线"
+            _precisionDenominator = 14000
+        ElseIf ComboBox2CS.Text = 8 Then
+            _gradeName = "二级导线"
+            _precisionDenominator = 10000
+        ElseIf ComboBox2CS.Text = 12 Then
+            _gradeName = "三级导线"
+            _precisionDenominator = 6000
+        ElseIf ComboBox2CS.Text = 20 Then
+            _gradeName = "一级图根导线"
+            _precisionDenominator = 4000
+        ElseIf ComboBox2CS.Text = 30 Then
+            _gradeName = "二级图根导线"
+            _precisionDenominator = 2000
+        Else
+            _gradeName = "等外导线"
+            _precisionDenominator = 1000
+        End If
+        Label2DJ.Text = _gradeName
+    End Sub
+    ''' <summary>
+    ''' Uses the same table as ComboBox2CS, but writes the same _gradeName and
+    ''' _precisionDenominator fields, so whichever box changed last decides them.
+    ''' </summary>
+    Private Sub ComboBox3CS_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If ComboBox3CS.Text = 1.5 Then
+            _gradeName = "三等导线"
+            _precisionDenominator = 60000
+        ElseIf ComboBox3CS.Text = 2.5 Then
+            _gradeName = "四等导线"
+            _precisionDenominator = 40000
+        ElseIf ComboBox3CS.Text = 5 Then
+            _gradeName = "一级导线"
+            _precisionDenominator = 14000
+        ElseIf ComboBox3CS.Text = 8 Then
+            _gradeName = "二级导线"
+            _precisionDenominator = 10000
+        ElseIf ComboBox3CS.Text = 12 Then
+            _gradeName = "三级导线"
+            _precisionDenominator = 6000
+        ElseIf ComboBox3CS.Text = 20 Then
+            _gradeName = "一级图根导线"
+            _precisionDenominator = 4000
+        ElseIf ComboBox3CS.Text = 30 Then
+            _gradeName = "二级图根导线"
+            _precisionDenominator = 2000
+        Else
+            _gradeName = "等外导线"
+            _precisionDenominator = 1000
+        End If
+        Label3DJ.Text = _gradeName
+    End Sub
+
+    Private Sub Button2Open_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        '打开无定向导线观测文件
+        Dim str As String
+        With OpenFileDialog1
+            .Title = " 请选择无定向导线观测文件"
+            .Filter = "文本文件(*.txt)|*.txt|数据文件(*.dat)|*.dat|所有文件(*.*)|*.*"
+            .FilterIndex = 1       '缺省使用第一种过滤器 
+            .ReadOnlyChecked = False        '只读选项默认不选中 
+            .RestoreDirectory = True       '再次打开OpenFileDialog时原来目录不变
+            .FileName = ""
+            If .ShowDialog = DialogResult.OK Then
+                FilePath = Path.GetDirectoryName(.FileName)   '获得文件的路径
+                FileName = .FileName       '获得文件的名字 
+                Try
+                    ' The file is read as gb2312. Its layout is: traverse name, calculator,
+                    ' "count,P,angle error", then two known points as "name,X,Y,H", then the
+                    ' observation rows.
+                    Dim sR As New StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
+                    TextBox2DXName.Text = sR.ReadLine '读取导线名称
+                    TextBox2JSZ.Text = sR.ReadLine  '读取计算者
+                    ' A line with too few comma fields throws here and is reported by the
+                    ' Catch below. Fields already filled in stay as they are.
+                    sLine = Split(sR.ReadLine, ",") '读取导线
+                    TextBox2N.Text = sLine(0)
+                    TextBox2P.Text = sLine(1)
+                    ComboBox2CS.Text = sLine(2)
+                    sLine = Split(sR.ReadLine, ",") '读取起算点
+                    TextBox2A.Text = sLine(0)
+                    ' Val keeps only the leading numeric part, so a non-numeric coordinate
+                    ' shows as 0.
+                    TextBox2AX.Text = Val(sLine(1))
+                    TextBox2AY.Text = Val(sLine(2))
+                    TextBox2AH.Text = Val(sLine(3))
+                    sLine = Split(sR.ReadLine, ",") '读取起算点
+                    TextBox2B.Text = sLine(0)
+                    TextBox2BX.Text = Val(sLine(1))
+                    TextBox2BY.Text = Val(sLine(2))
+                    TextBox2BH.Text = Val(sLine(3))
+                    TextBox2PN.Text = ""
+                    ' With a count of 0 or a non-numeric count the loop is skipped, but one
+                    ' more row is still read below.
+                    _pointCount = Val(TextBox2N.Text)
+                    ' The file holds count+1 observation rows. For example, a count of 3 reads
+                    ' 4 lines, and every line but the last gets a line break.
+                    For _pointIndex = 1 To _pointCount
+                        ' Past the end of the file ReadLine returns Nothing, so a short file
+                        ' adds empty lines instead of raising an error.
+                        str = sR.ReadLine
+                        TextBox2PN.Text += str + vbCrLf
+                    Next
+                    str = sR.ReadLine
+                    TextBox2PN.Text += str
+                    sR.Close()
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message, "错误提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End Try
+            Else
+                Exit Sub
+            End If
+        End With
+    End Sub
+    Private Sub Button2Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.Close()
+    End Sub
+    Private Sub Button1Clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    End Sub
+#End Region
+End Class
