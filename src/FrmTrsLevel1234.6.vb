@@ -34,9 +34,9 @@ Partial Public Class FrmTrsLevel1234
         ' The first pass only sizes the arrays. PointCount here is the total over the whole file,
         ' so the second dimension fits the largest single section.
         For RowIndex = 1 To LineCount
-            If Left(shujuhang(RowIndex), 3) = "B02" Then
+            If Microsoft.VisualBasic.Left(shujuhang(RowIndex), 3) = "B02" Then
                 SectionCount = SectionCount + 1
-            ElseIf Left(shujuhang(RowIndex), 3) = "B03" Then
+            ElseIf Microsoft.VisualBasic.Left(shujuhang(RowIndex), 3) = "B03" Then
                 PointCount = PointCount + 1
             End If
         Next
@@ -96,7 +96,7 @@ Partial Public Class FrmTrsLevel1234
         For RowIndex = 1 To LineCount
             ' Events such as clicks are processed while the import runs.
             Application.DoEvents()
-            dataSTR = Left(shujuhang(RowIndex), 3)
+            dataSTR = Microsoft.VisualBasic.Left(shujuhang(RowIndex), 3)
             CXX = Split(shujuhang(RowIndex), ",")
             Select Case dataSTR
                 Case "B01"
@@ -299,9 +299,9 @@ rrrr:
         PointCount = 0
         Dim CXX() As String
         For RowIndex = 1 To LineCount
-            If Left(shujuhang(RowIndex), 3) = "B02" Then
+            If Microsoft.VisualBasic.Left(shujuhang(RowIndex), 3) = "B02" Then
                 SectionCount = SectionCount + 1
-            ElseIf Left(shujuhang(RowIndex), 3) = "B21" Then
+            ElseIf Microsoft.VisualBasic.Left(shujuhang(RowIndex), 3) = "B21" Then
                 PointCount = PointCount + 1
             End If
         Next
@@ -357,7 +357,7 @@ rrrr:
         ToolStripStatusProgressBarBFB.Maximum = LineCount
         For RowIndex = 1 To LineCount
             Application.DoEvents()
-            dataSTR = Left(shujuhang(RowIndex), 3)
+            dataSTR = Microsoft.VisualBasic.Left(shujuhang(RowIndex), 3)
             CXX = Split(shujuhang(RowIndex), ",")
             Select Case dataSTR
                 Case "B01"

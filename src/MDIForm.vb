@@ -12,8 +12,8 @@ Public Class MDIForm
         ' This uses the VB default instance, so repeated clicks bring back the same window instead
         ' of opening copies. If that window was closed, a new instance is created on the next
         ' access.
-        Frmjdhs.MdiParent = Me
-        Frmjdhs.Show()
+        AngleConverterForm.MdiParent = Me
+        AngleConverterForm.Show()
 
     End Sub
 
@@ -105,25 +105,18 @@ Public Class MDIForm
     End Sub
 
     Private Sub 单三角形ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 三角形交会计算ToolStripMenuItem.Click
-        FrmSJXJHJS.MdiParent = Me
-        FrmSJXJHJS.Show()
+        CalculationForm.MdiParent = Me
+        CalculationForm.Show()
     End Sub
 
     Private Sub 图廓元素计算ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 图廓元素计算ToolStripMenuItem.Click
-        ' Any exception from Start, not only a missing file, leads to the message at L0.
-        On Error GoTo L0 ' 表示要跳的行
-        Dim ppp1 As System.Diagnostics.Process
-        ppp1 = New System.Diagnostics.Process()
-        ppp1.StartInfo.FileName = "TKYS.exe"
-        ppp1.Start()
-        Exit Sub
-L0:     ' 表示不存在这个程序的时候报出提示！
-        MsgBox("程序【tkys.exe】不存在！  ", MsgBoxStyle.Exclamation, "警告信息")
+        MapFrameCalculator.MdiParent = Me
+        MapFrameCalculator.Show()
     End Sub
 
     Private Sub 切线支距法元素计算ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 切线支距法元素计算ToolStripMenuItem.Click
-        FrmQXZJFJS.MdiParent = Me
-        FrmQXZJFJS.Show()
+        FrmDLZZJS.MdiParent = Me
+        FrmDLZZJS.Show()
     End Sub
 
     Private Sub 圆曲线测设元素计算ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 圆曲线测设元素计算ToolStripMenuItem.Click
@@ -137,8 +130,8 @@ L0:     ' 表示不存在这个程序的时候报出提示！
     End Sub
 
     Private Sub 解析面积计算MToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 解析面积计算MToolStripMenuItem.Click
-        FrmJXMJJS.MdiParent = Me
-        FrmJXMJJS.Show()
+        AreaCalculatorForm.MdiParent = Me
+        AreaCalculatorForm.Show()
     End Sub
 
     Private Sub 界址点坐标计算ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 界址点坐标计算ToolStripMenuItem.Click
@@ -147,13 +140,13 @@ L0:     ' 表示不存在这个程序的时候报出提示！
     End Sub
 
     Private Sub 导线平差ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 导线平差ToolStripMenuItem.Click
-        FrmDXPCJS.MdiParent = Me
-        FrmDXPCJS.Show()
+        TraverseAdjustForm.MdiParent = Me
+        TraverseAdjustForm.Show()
     End Sub
 
     Private Sub 三角高差平差ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 三角高差平差ToolStripMenuItem.Click
-        FrmSJGCJS.MdiParent = Me
-        FrmSJGCJS.Show()
+        TrigHeightForm.MdiParent = Me
+        TrigHeightForm.Show()
     End Sub
 
     Private Sub 拓普康SSS导线观测数据整理FToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 拓普康SSS导线观测数据整理FToolStripMenuItem.Click
@@ -162,8 +155,8 @@ L0:     ' 表示不存在这个程序的时候报出提示！
     End Sub
 
     Private Sub I角检验程序IToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles I角检验程序IToolStripMenuItem.Click
-        FrmIjiao.MdiParent = Me
-        FrmIjiao.Show()
+        CollimationForm.MdiParent = Me
+        CollimationForm.Show()
     End Sub
 
     Private Sub 水准平差计算ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 水准平差计算ToolStripMenuItem.Click
@@ -199,8 +192,8 @@ L0:     ' 表示不存在这个程序的时候报出提示！
     End Sub
 
     Private Sub 平面坐标边长精度检查ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 平面坐标边长精度检查ToolStripMenuItem.Click
-        FrmPMZBBCJDJC.MdiParent = Me
-        FrmPMZBBCJDJC.Show()
+        PrecisionCheckForm.MdiParent = Me
+        PrecisionCheckForm.Show()
     End Sub
 
     Private Sub 电子水准仪观测数据ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 电子水准仪观测数据ToolStripMenuItem.Click
@@ -209,8 +202,8 @@ L0:     ' 表示不存在这个程序的时候报出提示！
     End Sub
 
     Private Sub 平面坐标转换PToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 平面坐标转换PToolStripMenuItem.Click
-        FrmPMZBZH.MdiParent = Me
-        FrmPMZBZH.Show()
+        PlaneCoordinateForm.MdiParent = Me
+        PlaneCoordinateForm.Show()
     End Sub
 
     Private Sub 高斯投影换带TToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 高斯投影换带TToolStripMenuItem.Click
@@ -224,8 +217,8 @@ L0:     ' 表示不存在这个程序的时候报出提示！
     End Sub
 
     Private Sub 大地坐标与空间直角坐标相互换算BToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 大地坐标与空间直角坐标相互换算BToolStripMenuItem.Click
-        FrmBLHXYZ.MdiParent = Me
-        FrmBLHXYZ.Show()
+        CoordinateConverterForm.MdiParent = Me
+        CoordinateConverterForm.Show()
     End Sub
 
     Private Sub 平均高程面独立坐标改化计算ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 平均高程面独立坐标改化计算ToolStripMenuItem.Click
@@ -233,8 +226,8 @@ L0:     ' 表示不存在这个程序的时候报出提示！
     End Sub
 
     Private Sub 坐标兼容性检验ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 坐标兼容性检验ToolStripMenuItem.Click
-        FrmZBJRXJY.MdiParent = Me
-        FrmZBJRXJY.Show()
+        CoordinateCompatibilityForm.MdiParent = Me
+        CoordinateCompatibilityForm.Show()
     End Sub
 
     Private Sub RTK手簿观测数据坐标转换RToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RTK手簿观测数据坐标转换RToolStripMenuItem.Click
@@ -248,8 +241,8 @@ L0:     ' 表示不存在这个程序的时候报出提示！
     End Sub
 
     Private Sub DXF文件三维坐标转换YToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DXF文件三维坐标转换YToolStripMenuItem.Click
-        Frm3DXFZBZH.MdiParent = Me
-        Frm3DXFZBZH.Show()
+        DxfCoordinateForm.MdiParent = Me
+        DxfCoordinateForm.Show()
     End Sub
 
     Private Sub DXF文件高斯投影换带ZToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DXF文件高斯投影换带ZToolStripMenuItem.Click
