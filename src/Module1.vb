@@ -39,7 +39,7 @@ Module Module1
     '//////////////////////////////////////////////////////////////////////////
     Function PackedDmsToDegrees(ByVal p As Double) As Double
         '度分秒格式转换'[ddd.mmss4559]    to     [ddd.mmmmmm]
-        PackedDmsToDegrees = Fix(p) + Fix((p - Fix(p)) * 100) / 60 + (p * 100 - Fix(p * 100)) * 100 / 3600
+        PackedDmsToDegrees = Fix(p) + (Fix(p * 100 + 0.001) - Fix(p) * 100) / 60 + (p * 100 - Fix(p * 100 + 0.001)) / 36
     End Function
     ''' <summary>
     ''' Decimal degrees go in and packed ddd.mmss comes out, e.g. 30.5 gives 30 + 30/100 = 30.30.
