@@ -38,6 +38,7 @@ Public Class MapFrameCalculator
         Dim p1, dl1, p2, dl2 As Double
         Dim ir, ic, kr, kc, hr, hc As Object
         Dim a12, b12 As Object
+        Dim sheetCount As Integer
         Dim bx As Double
         Dim x1, y1 As Object
         Dim fx1, fp1 As Single
@@ -92,7 +93,7 @@ Public Class MapFrameCalculator
                 scaleNo = 6
                 p = 1
                 dL = 1.5
-                js = "B"
+                js = "C"
             ElseIf j = 100000 Then
                 g = 12
                 scaleNo = 1
@@ -192,7 +193,7 @@ Public Class MapFrameCalculator
             p2 = bdms
             dl2 = dmsbl
             a12 = 0
-            b12 = 0
+            sheetCount = 0
             bx = 0
             '先行号表
             For ir = 0 To 2
@@ -258,11 +259,10 @@ firstcol:
                                 ElseIf y1 >= dl2 Then
                                     Exit For '退出循环
                                 Else
-                                    b12 = b12 + 1
+                                    sheetCount = sheetCount + 1
                                     ' The first sheet's west edge is moved to the entered west
-                                    ' longitude. b12 is reused further down for the longitude
-                                    ' difference in radians.
-                                    If (b12 = 1) And (y1 <> dl1) Then y1 = dl1
+                                    ' longitude.
+                                    If (sheetCount = 1) And (y1 <> dl1) Then y1 = dl1
 
                                     If j >= 25000 Then
                                         ' This is the central meridian of the 6° zone for
@@ -453,10 +453,10 @@ firstcol:
                                         ' Str of a negated number yields "-n" with no space,
                                         ' and this supplies the hyphens. Row I, column 50, hr
                                         ' = 1, hc = 2 gives "I-50-15".
-                                        Case 6
+                                        Case 1
                                             '图幅序号
                                             sheetNo = as51 + Str(-1 * bb(kc)) + Str(-1 * (hr * 12 + hc + 1))
-                                        Case 1
+                                        Case 2
                                             sheetNo = Str(-1 * ((hr \ 2) * 12 + hc \ 2 + 1))
                                             ' Each Case is its own block, so br1 and bd1 can be
                                             ' declared again in the other Cases.
@@ -465,7 +465,7 @@ firstcol:
                                             Dim bd1 As Object
                                             bd1 = hc Mod 2
                                             sheetNo = as51 + Str(-1 * bb(kc)) + sheetNo + Str(-1 * (br1 * 2 + bd1 + 1))
-                                        Case 2
+                                        Case 3
                                             sheetNo = Str(-1 * ((hr \ 4) * 12 + hc \ 4 + 1))
                                             sheetNo = sheetNo + Str(-1 * (((hr Mod 4) \ 2) * 2 + (hc Mod 4) \ 2 + 1))
                                             Dim br1 As Object
@@ -473,18 +473,18 @@ firstcol:
                                             Dim bd1 As Object
                                             bd1 = hc Mod 2
                                             sheetNo = as51 + Str(-1 * bb(kc)) + sheetNo + Str(-1 * (br1 * 2 + bd1 + 1))
-                                        Case 3
+                                        Case 4
                                             sheetNo = Str(-1 * ((hr \ 8) * 12 + hc \ 8 + 1))
                                             sheetNo = as51 + Str(-1 * bb(kc)) + sheetNo + Str(-1 * ((hr Mod 8) * 8 + hc Mod 8 + 1))
-                                        Case 4
+                                        Case 5
                                             sheetNo = Str(-1 * ((hr \ 16) * 12 + hc \ 16 + 1))
-                                            sheetNo = sheetNo + Str(-1 * (((hr Mod 16) \ 2) * 2 + (hc Mod 16) \ 2 + 1))
+                                            sheetNo = sheetNo + Str(-1 * (((hr Mod 16) \ 2) * 8 + (hc Mod 16) \ 2 + 1))
                                             Dim br1 As Object
                                             br1 = hr Mod 2
                                             Dim bd1 As Object
                                             bd1 = hc Mod 2
                                             sheetNo = as51 + Str(-1 * bb(kc)) + sheetNo + Str(-1 * (br1 * 2 + bd1 + 1))
-                                        Case 5
+                                        Case 6
                                             sheetNo = as51 + Str(-1 * bb(kc)) + Str(-1 * (hr * 4 + hc + 1))
                                             '编号完成
                                     End Select
