@@ -36,7 +36,7 @@ Public Class MDIForm
     End Sub
 
     Private Sub 记事本PToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 记事本PToolStripMenuItem.Click
-        Dim retval As Short
+        Dim retval As Integer
         ' Window style 1 opens Notepad normally with focus. The return value is a process id.
         retval = Shell("notepad.exe", 1)
     End Sub
