@@ -15,6 +15,9 @@ Public Class FrmYQXCSYSJSTests
         Assert.Equal("584.614", f.TxtBox43.Text)
         Assert.Equal("453.714", f.TxtBox44.Text)
         Assert.Equal("456.789", f.TxtBox45.Text)
+        f.TxtBoxA.Text = "25.3600"
+        f.Button1.PerformClick()
+        Assert.Equal({"113.597", "223.402", "12.742", "3.792"}, {f.TxtBoxT.Text, f.TxtBoxL.Text, f.TxtBoxE.Text, f.TxtBoxD.Text})
         f.Close()
     End Sub
 End Class
