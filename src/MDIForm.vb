@@ -42,7 +42,7 @@ Public Class MDIForm
     End Sub
 
     Private Sub 计算器ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 计算器ToolStripMenuItem.Click
-        Dim retval As Short
+        Dim retval As Integer
         retval = Shell("calc.exe", 1)
     End Sub
 

@@ -18,6 +18,7 @@ Public Class MDIFormTests
                 Assert.Contains(m.MdiChildren, Function(c) c.GetType() Is item.Value)
             Next
             m.记事本PToolStripMenuItem.PerformClick()
+            m.计算器ToolStripMenuItem.PerformClick()
             Assert.Empty(d.Messages)
             d.MessageButton = "No"
             m.退出EToolStripMenuItem.PerformClick()
