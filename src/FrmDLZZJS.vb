@@ -82,7 +82,7 @@ Err_0:
                     ' Arc length from ZY to each stake. ZY's remainder past its last 20 m multiple
                     ' is subtracted, so with ZY 1043.2 the first stake, 1060, is 20 - 3.2 = 16.8 m
                     ' along.
-                    LiI(j1 + 1) = (j1 + 1) * 20 - (ZY - ZY \ 20 * 20)
+                    LiI(j1 + 1) = (j1 + 1) * 20 - (ZY - (ZY \ 20) * 20)
                     CornerDeg(j1 + 1) = LiI(j1 + 1) / R
                     ' Local coordinates with the tangent point as origin and X along the tangent:
                     ' X = R sin(l/R), Y = R(1 - cos(l/R)).
@@ -94,7 +94,7 @@ Err_0:
                     ' The second half is measured back from YZ, longest length first, so the rows
                     ' stay in rising chainage. With YZ 1153.8, the last stake, 1140, is 13.8 m
                     ' from YZ.
-                    LiII(j2 + 1) = (Num2 - j2 - 1) * 20 + (YZ - YZ \ 20 * 20)
+                    LiII(j2 + 1) = (Num2 - j2 - 1) * 20 + (YZ - (YZ \ 20) * 20)
                     CornerDegII(j2 + 1) = LiII(j2 + 1) / R
                     XII(j2 + 1) = R * Math.Sin(CornerDegII(j2 + 1))
                     YII(j2 + 1) = R * (1 - Math.Cos(CornerDegII(j2 + 1)))
@@ -130,7 +130,7 @@ Err_0:
                         .Col = 0
                         ' Only the metre part within the kilometre is shown; ZY 1043.2 and its
                         ' first stake give "+60".
-                        .Text = "+" & ((ZY - ZY \ 1000 * 1000) \ 20 + (CountIdx1)) * 20
+                        .Text = "+" & ((ZY - (ZY \ 1000) * 1000) \ 20 + (CountIdx1)) * 20
                         .Col = 1
                         .Text = Format(LiI(CountIdx1), "0.00")
                         .Col = 2
@@ -146,7 +146,7 @@ Err_0:
                     For CountIdx2 = 0 To Num2 - 1
                         .Row = CountIdx2 + Num1 + 3
                         .Col = 0
-                        .Text = "+" & ((QZ - QZ \ 1000 * 1000) \ 20 + (CountIdx2 + 1)) * 20
+                        .Text = "+" & ((QZ - (QZ \ 1000) * 1000) \ 20 + (CountIdx2 + 1)) * 20
                         .Col = 1
                         .Text = Format(LiII(CountIdx2 + 1), "0.00")
                         .Col = 2
@@ -198,7 +198,7 @@ Err_0:
                 ReDim LiI(Num1), CornerDeg(Num1), XI(Num1), YI(Num1), LiII(Num2), CornerDegII(Num2), XII(Num2), YII(Num2), LiIII(Num3), CornerDegIII(Num3), XIII(Num3), YIII(Num3), LiIV(Num4), CornerDegIV(Num4), XIV(Num4), YIV(Num4)
                 LiI(0) = 0 : XI(0) = 0 : YI(0) = 0 : CornerDeg(0) = 0
                 For j1 = 0 To Num1 - 1
-                    LiI(j1 + 1) = (j1 + 1) * 20 - (Zh_Y - Zh_Y \ 20 * 20)
+                    LiI(j1 + 1) = (j1 + 1) * 20 - (Zh_Y - (Zh_Y \ 20) * 20)
                     CornerDeg(j1 + 1) = LiI(j1 + 1) / R
                     ' Spiral coordinates come from the series x = l - l^5/(40R²Ls²) and y =
                     ' l³/(6RLs), with l measured from ZH.
@@ -207,21 +207,21 @@ Err_0:
                 Next
                 LiII(0) = 0 : XII(0) = 0 : YII(0) = 0 : CornerDegII(0) = 0
                 For j2 = 0 To Num2 - 1
-                    LiII(j2 + 1) = (j2 + Num1 + 1) * 20 + (Zh_Y - Zh_Y \ 20 * 20)
+                    LiII(j2 + 1) = (j2 + Num1 + 1) * 20 - (Zh_Y - (Zh_Y \ 20) * 20)
                     CornerDegII(j2 + 1) = LiII(j2 + 1) / R
                     XII(j2 + 1) = R * Math.Sin(CornerDegII(j2 + 1))
                     YII(j2 + 1) = R * (1 - Math.Cos(CornerDegII(j2 + 1)))
                 Next
                 LiIII(0) = 0 : XIII(0) = 0 : YIII(0) = 0 : CornerDegIII(0) = 0
                 For j3 = 0 To Num3 - 1
-                    LiIII(j3 + 1) = (Num3 - j3) * 20 + (Yh_Z - Yh_Z \ 20 * 20)
+                    LiIII(j3 + 1) = (Num3 + Num4 - j3 - 1) * 20 + (Hz_H - (Hz_H \ 20) * 20)
                     CornerDegIII(j3 + 1) = LiIII(j3 + 1) / R
                     XIII(j3 + 1) = R * Math.Sin(CornerDegIII(j3 + 1))
                     YIII(j3 + 1) = R * (1 - Math.Cos(CornerDegIII(j3 + 1)))
                 Next
                 LiIV(0) = 0 : CornerDegIV(0) = 0 : XIV(0) = 0 : YIV(0) = 0
                 For j4 = 0 To Num4 - 1
-                    LiIV(j4 + 1) = (Num4 - j4) * 20 - ((Hz_H Mod 20))
+                    LiIV(j4 + 1) = (Num4 - j4 - 1) * 20 + ((Hz_H Mod 20))
                     CornerDegIV(j4 + 1) = LiIV(j4 + 1) / R
                     XIV(j4 + 1) = LiIV(j4 + 1) - (LiIV(j4 + 1) ^ 5) / (40 * R * R * Ls * Ls)
                     YIV(j4 + 1) = (LiIV(j4 + 1) ^ 3) / (6 * R * Ls)
@@ -255,7 +255,7 @@ Err_0:
                     For CountIdx1 = 1 To Num1
                         .Row = CountIdx1 + 1
                         .Col = 0
-                        .Text = "+" & ((Zh_Y - Zh_Y \ 1000 * 1000) \ 20 + (CountIdx1)) * 20
+                        .Text = "+" & ((Zh_Y - (Zh_Y \ 1000) * 1000) \ 20 + (CountIdx1)) * 20
                         .Col = 1
                         .Text = Format(LiI(CountIdx1), "0.00")
                         .Col = 2
@@ -271,7 +271,7 @@ Err_0:
                     For CountIdx2 = 1 To Num2
                         .Row = CountIdx2 + Num1 + 2
                         .Col = 0
-                        .Text = "+" & ((Hy_Z - Hy_Z \ 1000 * 1000) \ 20 + (CountIdx2)) * 20
+                        .Text = "+" & ((Hy_Z - (Hy_Z \ 1000) * 1000) \ 20 + (CountIdx2)) * 20
                         .Col = 1
                         .Text = Format(LiII(CountIdx2), "0.00")
                         .Col = 2
@@ -287,7 +287,7 @@ Err_0:
                     For CountIdx3 = 1 To Num3
                         .Row = CountIdx3 + Num1 + Num2 + 3
                         .Col = 0
-                        .Text = "+" & ((Yh_Z - Yh_Z \ 1000 * 1000) \ 20 + (CountIdx3)) * 20
+                        .Text = "+" & ((Yh_Z - (Yh_Z \ 1000) * 1000) \ 20 + (CountIdx3)) * 20
                         .Col = 1
                         .Text = Format(LiIII(CountIdx3), "0.00")
                         .Col = 2
@@ -303,7 +303,7 @@ Err_0:
                     For CountIdx4 = 1 To Num4
                         .Row = CountIdx4 + Num1 + Num2 + Num3 + 4
                         .Col = 0
-                        .Text = "+" & ((Yh_H - Yh_H \ 1000 * 1000) \ 20 + (CountIdx4)) * 20
+                        .Text = "+" & ((Yh_H - (Yh_H \ 1000) * 1000) \ 20 + (CountIdx4)) * 20
                         .Col = 1
                         .Text = Format(LiIV(CountIdx4), "0.00")
                         .Col = 2
