@@ -232,6 +232,7 @@ Public Class FrmSBDZBJS
         '控制坐标文件程序
         ToolStrip1.Enabled = False
         GroupBox1.Enabled = False
+        RichTextBoxZBSJ.Text = ""     '清空上次的计算结果
 
         '读取坐标文件，坐标数组赋值 KZD(),Xkzd(),Ykzd(),Hkzd()
         YZWj = TextBoxYZWJ.Text
