@@ -68,7 +68,20 @@ L0:
     End Sub
 
     Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click
+        ' 将编辑后的SSS文本写回打开的文件
+        My.Computer.FileSystem.WriteAllText(FileName, RichTextBoxSSS.Text, False, System.Text.Encoding.GetEncoding("gb2312"))
+    End Sub
 
+    Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles ToolStripButton2.Click
+        SaveToolStripMenuItem_Click(sender, e)
+    End Sub
+
+    Private Sub SaveAsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveAsToolStripMenuItem.Click
+        SaveFileDialog1.Title = " 另存SSS观测文件"
+        SaveFileDialog1.Filter = "SSS文件(*.sss)|*.sss|文本文件(*.txt)|*.txt|数据文件(*.dat)|*.dat|所有文件(*.*)|*.*"
+        If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, RichTextBoxSSS.Text, False, System.Text.Encoding.GetEncoding("gb2312"))
+        End If
     End Sub
 
     Private Sub SJZHToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SJZHToolStripMenuItem.Click
@@ -382,6 +395,7 @@ L7:
                 FilePath = System.IO.Path.GetDirectoryName(OpenFileDialog1.FileName)             '获取文件所在的绝对路径 
                 FileName = OpenFileDialog1.FileName
                 RichTextBoxSSS.Text = strmr.ReadToEnd()
+                strmr.Close()
                 strmr = Nothing
                 ToolStripButton3.Enabled = True
             Catch ex As Exception

@@ -1,0 +1,24 @@
+Public Class FrmGTS6_ORGTests
+    <Fact>
+    Public Sub 拓普康SSS坐标数据转换()
+        Dim sss = TestFiles.Write("job.sss", "STN    A1,1.500", "BS     K1,1.600", "HV       0.0000,90.0000", "SS    101,1.500,JD",
+                                  "SD     45.3000,88.0000,100.000", "SS    102,1.500,", "SD    120.1530,91.3000,85.432")
+        Dim other = Path.Combine(TestFiles.NewFolder(), "copy.sss")
+        Dim f As New FrmGTS6_ORG
+        f.Show()
+        Using d As New Dialogs(sss, other)
+            f.ToolStripButton1.PerformClick()
+            f.ToolStripButton3.PerformClick()
+            Assert.Equal({"2,  A1, 1.500", "5,  K1, 0.0000", "3,  101, 45.3000, 88.0000, 100.000, 1.500, JD", "3,  102, 120.1530, 91.3000, 85.432, 1.500,"},
+                         File.ReadAllLines(Path.ChangeExtension(sss, "ORG")))
+            ' 保 存 writes the edited text back to the opened file, 另存为 to the chosen one.
+            f.RichTextBoxSSS.Text = "STN    测1,1.500"
+            f.ToolStripButton2.PerformClick()
+            Assert.Equal("STN    测1,1.500", File.ReadAllText(sss, TestFiles.Gb2312))
+            f.RichTextBoxSSS.Text = "STN    A2,1.450"
+            f.SaveAsToolStripMenuItem.PerformClick()
+            Assert.Equal("STN    A2,1.450", File.ReadAllText(other, TestFiles.Gb2312))
+        End Using
+        f.Close()
+    End Sub
+End Class
