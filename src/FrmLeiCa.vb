@@ -34,7 +34,7 @@ Public Class FrmLeiCa
                     TxtLine = Trim(STream.ReadLine)
                     ttstr = Split(TxtLine, ",")
                     TextBoxYiQiName.Text = Mid(ttstr(0), 4, Len(ttstr(0)) - 4)
-                    TextBoxYiQiType.Text = Mid(ttstr(3), 2, Len(ttstr(0)) - 3)
+                    TextBoxYiQiType.Text = Mid(ttstr(3), 2, Len(ttstr(3)) - 3)
                 End If
                 If Mid(TxtLine, 3, 6) = "STN_ID" Then
                     TextBoxSTN.Text = Mid(TxtLine, 10, Len(TxtLine) - 9)
