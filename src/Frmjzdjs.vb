@@ -61,7 +61,7 @@ Public Class FrmJZDJS
                     t(i) = sLine(2)
                     s(i) = sLine(3)
                     j(i) = sLine(4)
-                    TextBoxPN.Text = TextBoxPN.Text & qm(i) & "," & Format(b(i), "0.0000") & "," & Format(t(i), "0.000") & "," & Format(s(i), "0.000") & "," & Format(j(i), "0.000") & vbCrLf
+                    TextBoxPN.Text = TextBoxPN.Text & qm(i) & "," & Format(b(i), "0.0000") & "," & Format(t(i), "0.0000") & "," & Format(s(i), "0.000") & "," & Format(j(i), "0.000") & vbCrLf
                 Next
                 ss.Close()
                 FileClose()
@@ -206,13 +206,6 @@ Public Class FrmJZDJS
                 ' height minus prism height.
                 lt(i) = s(i) * Math.Cos(DegreesToRadiansObject(ZhaoDistance(i)))
                 lb(i) = s(i) * (Math.Sin(DegreesToRadiansObject(ZhaoDistance(i)))) + yh - j(i)
-                ' When the vertical angle is exactly 0, the instrument and prism heights are
-                ' dropped as well, and the point takes the station elevation.
-                If ZhaoDistance(i) = 0 Then
-                    lb(i) = 0
-                Else
-                    lb(i) = lb(i)
-                End If
 80:         Next i   ' 计算高差
 
 
