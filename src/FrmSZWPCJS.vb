@@ -6,7 +6,6 @@ Public Class FrmSZWPCJS
     ''' own local counters.
     ''' </summary>
     Private kn, vn, nn, un, tn, hn, i, j, n As Integer                '定义变量类型
-    Private Err As Boolean
     ''' <summary>
     ''' Pname runs from 1: indices 1..kn are known points in file order, and kn+1..tn are unknown
     ''' points in order of first appearance. dmID holds the same unknown names sorted for the
@@ -449,12 +448,12 @@ Public Class FrmSZWPCJS
         Dim aErr2, bErr2, nErr1, aErr0, bErr0, aErr1, bErr1 As Boolean
         Dim aRows, bCols As Integer
         Dim aCols As Integer = UBound(Qa, 2) - LBound(Qa, 2)
-        If Err Then
+        If Err.Number Then
             aErr2 = True
         End If
         On Error Resume Next
         bCols = UBound(Qb, 2) - LBound(Qb, 2)
-        If Err Then
+        If Err.Number Then
             bErr2 = True
         End If
         Dim nRows As Integer
@@ -471,7 +470,7 @@ Public Class FrmSZWPCJS
         ElseIf aErr2 And Not bErr2 Then
             On Error Resume Next
             aRows = UBound(Qa, 1) - LBound(Qa, 1)
-            If Err Then
+            If Err.Number Then
                 aErr1 = True
             End If
             If aErr1 Then
@@ -490,7 +489,7 @@ Public Class FrmSZWPCJS
         ElseIf Not aErr2 And bErr2 Then
             On Error Resume Next
             aCols = UBound(Qb, 1) - LBound(Qb, 1)
-            If Err Then
+            If Err.Number Then
                 bErr1 = True
             End If
             If bErr1 Then
@@ -509,7 +508,7 @@ Public Class FrmSZWPCJS
         Else
             On Error Resume Next
             nRows = UBound(Qn, 1)
-            If Err Then
+            If Err.Number Then
                 nErr1 = True
             End If
             If nErr1 Then
@@ -522,7 +521,7 @@ Public Class FrmSZWPCJS
             End If
             On Error Resume Next
             aRows = UBound(Qa, 1) - LBound(Qa, 1)
-            If Err Then
+            If Err.Number Then
                 aErr0 = True
             End If
             If aErr0 Then
@@ -533,7 +532,7 @@ Public Class FrmSZWPCJS
             End If
             On Error Resume Next
             bCols = UBound(Qb, 1) - LBound(Qb, 1)
-            If Err Then
+            If Err.Number Then
                 bErr0 = True
             End If
             If bErr0 Then
@@ -559,21 +558,21 @@ Public Class FrmSZWPCJS
     '矩阵相乘: c = A * b
     Public Sub MatrixMulti(ByVal A As Object, ByVal b As Object, ByVal c As Object)
         On Error Resume Next
-        Dim aCol As Integer = UBound(A, 2) - LBound(A, 2) + 1
-        If Err Then
+        Dim aCol As Integer = UBound(A, 2)
+        If Err.Number Then
             MsgBox("第一个矩阵维数不对！")
             Exit Sub
         End If
         On Error Resume Next
-        Dim bCol As Integer = UBound(b, 2) - LBound(b, 2) + 1
-        If Err Then
+        Dim bCol As Integer = UBound(b, 2)
+        If Err.Number Then
             MsgBox("第二个矩阵维数不对！")
             Exit Sub
         End If
         Dim ii, jj, kk As Integer
         Dim rowN, midN, colN As Object
-        Dim aRow As Integer = UBound(A, 1) - LBound(A, 1) + 1
-        Dim bRow As Integer = UBound(b, 1) - LBound(b, 1) + 1
+        Dim aRow As Integer = UBound(A, 1)
+        Dim bRow As Integer = UBound(b, 1)
         If aCol <> bRow Then
             MsgBox("输入的两个矩阵大小不对，不能相乘！")
             Exit Sub
@@ -581,8 +580,8 @@ Public Class FrmSZWPCJS
         rowN = aRow
         midN = aCol
         colN = bCol
-        ' ReDim gives a new zero-filled array, so the sums in the loop below start from zero.
-        ReDim c(rowN, colN)
+        ' c is the caller's array, sized and zero-filled by its ReDim, so the sums in the loop
+        ' below start from zero and stay in it.
         For ii = 1 To rowN
             For jj = 1 To colN
                 For kk = 1 To midN
@@ -595,14 +594,13 @@ Public Class FrmSZWPCJS
     '矩阵转置: c = A的转置
     Public Sub MatrixTrans(ByVal A As Object, ByVal c As Object)
         On Error Resume Next
-        Dim aCol As Integer = UBound(A, 2) - LBound(A, 2) + 1
-        If Err Then
+        Dim aCol As Integer = UBound(A, 2)
+        If Err.Number Then
             MsgBox("输入的矩阵维数不对！")
             Exit Sub
         End If
         Dim ii, jj As Integer
-        Dim aRow As Integer = UBound(A, 1) - LBound(A, 1) + 1
-        ReDim c(aCol, aRow)
+        Dim aRow As Integer = UBound(A, 1)
         For ii = 1 To aRow
             For jj = 1 To aCol
                 c(jj, ii) = A(ii, jj)
@@ -623,43 +621,42 @@ Public Class FrmSZWPCJS
         Dim AtPL() As Double
         Dim xRow As Integer
         On Error Resume Next
-        aRow = UBound(A, 1) - LBound(A, 1) + 1
-        If Err Then
+        aRow = UBound(A, 1)
+        If Err.Number Then
             MsgBox("系数矩阵A大小错误！")
             Exit Sub
         End If
         On Error Resume Next
-        aCol = UBound(A, 2) - LBound(A, 2) + 1
-        If Err Then
+        aCol = UBound(A, 2)
+        If Err.Number Then
             MsgBox("系数矩阵A大小错误！")
             Exit Sub
         End If
         On Error Resume Next
-        lRow = UBound(L, 1) - LBound(L, 1) + 1
-        If Err Then
+        lRow = UBound(L, 1)
+        If Err.Number Then
             MsgBox("常数向量L大小错误！")
             Exit Sub
         End If
         On Error Resume Next
-        xRow = UBound(X, 1) - LBound(X, 1) + 1
-        If Err Then
+        xRow = UBound(X, 1)
+        If Err.Number Then
             MsgBox("解向量X大小错误！")
             Exit Sub
         End If
         On Error Resume Next
-        pRow = UBound(P, 1) - LBound(P, 1) + 1
-        If Err Then
+        pRow = UBound(P, 1)
+        If Err.Number Then
             MsgBox("权矩阵P大小错误！")
             Exit Sub
         End If
         On Error Resume Next
-        pCol = UBound(P, 2) - LBound(P, 2) + 1
-        If Err Then
+        pCol = UBound(P, 2)
+        If Err.Number Then
             MsgBox("权矩阵P大小错误！")
             Exit Sub
         End If
-        ' Every size check counts elements from LBound to UBound, so index 0 is counted the same
-        ' way for all the arrays.
+        ' The arrays are used from index 1, so every size check counts 1 to UBound.
         If pRow <> pCol Then
             MsgBox("权矩阵P不是方阵！")
             Exit Sub
@@ -699,13 +696,13 @@ Public Class FrmSZWPCJS
         Dim nCol, jc, iMax, ii, kk As Integer
         Dim mk() As Double
         Dim nb As Integer
-        Dim nRow As Integer = UBound(A, 1) - LBound(A, 1) + 1
-        nCol = UBound(A, 2) - LBound(A, 2) + 1
+        Dim nRow As Integer = UBound(A, 1)
+        nCol = UBound(A, 2)
         Dim sum, temp As Double
         If nRow <> nCol Then
             MsgBox("方程组的系数矩阵有误！")
         Else
-            nb = UBound(b, 1) - LBound(b, 1) + 1
+            nb = UBound(b, 1)
             If nb <> nRow Then
                 MsgBox("方程组的系数矩阵与常数项大小不符！")
             Else
