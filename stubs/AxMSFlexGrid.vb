@@ -106,7 +106,9 @@ Namespace AxMSFlexGridLib
             Controls.Add(View)
             AddHandler View.CellMouseEnter, AddressOf View_CellMouseEnter
             AddHandler View.CellMouseDown, AddressOf View_CellMouseDown
-            AddHandler View.CellDoubleClick, Sub(s, e) RaiseEvent DblClick(Me, EventArgs.Empty)
+            ' DblClick comes for a double-click anywhere in the grid (the code reads MouseRow/MouseCol);
+            ' Mono's DataGridView raises DoubleClick but never CellDoubleClick.
+            AddHandler View.DoubleClick, Sub(s, e) RaiseEvent DblClick(Me, EventArgs.Empty)
             Cols = 2
             Rows = 2
         End Sub
@@ -149,6 +151,7 @@ Namespace AxMSFlexGridLib
             End Get
             Set(ByVal value As Integer)
                 View.RowCount = value
+                If _row >= value Then _row = value - 1 ' the current row stays in the grid, as in the control
                 StyleFixed()
             End Set
         End Property
