@@ -338,6 +338,7 @@ Partial Class PrecisionCheckForm
         Me.AxMSFlexGrid1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.AxMSFlexGrid1.Name = "AxMSFlexGrid1"
         Me.AxMSFlexGrid1.OcxState = CType(resources.GetObject("AxMSFlexGrid1.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxMSFlexGrid1.Cols = 10 ' the designed column count, which the ActiveX control kept in OcxState
         Me.AxMSFlexGrid1.Size = New System.Drawing.Size(770, 365)
         Me.AxMSFlexGrid1.TabIndex = 0
         '
@@ -347,6 +348,7 @@ Partial Class PrecisionCheckForm
         Me.AxMSFlexGrid2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.AxMSFlexGrid2.Name = "AxMSFlexGrid2"
         Me.AxMSFlexGrid2.OcxState = CType(resources.GetObject("AxMSFlexGrid2.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxMSFlexGrid2.Cols = 8 ' the designed column count, which the ActiveX control kept in OcxState
         Me.AxMSFlexGrid2.Size = New System.Drawing.Size(770, 365)
         Me.AxMSFlexGrid2.TabIndex = 0
         '
@@ -355,6 +357,7 @@ Partial Class PrecisionCheckForm
         Me.AxMSFlexGrid3.Location = New System.Drawing.Point(10, 10)
         Me.AxMSFlexGrid3.Name = "AxMSFlexGrid3"
         Me.AxMSFlexGrid3.OcxState = CType(resources.GetObject("AxMSFlexGrid3.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxMSFlexGrid3.Cols = 6 ' the designed column count, which the ActiveX control kept in OcxState
         Me.AxMSFlexGrid3.Size = New System.Drawing.Size(770, 365)
         Me.AxMSFlexGrid3.TabIndex = 0
         '
