@@ -56,7 +56,6 @@ Public Class PrecisionCheckForm
     ''' </summary>
     Private Sub FrmPMZBBCJDJC_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         With Me.AxMSFlexGrid1
-            .Cols = 10
             .TextMatrix(0, 1) = " 原点名"
             .TextMatrix(0, 2) = "  原坐标 x"
             .TextMatrix(0, 3) = "  原坐标 y"
@@ -79,7 +78,6 @@ Public Class PrecisionCheckForm
         End With
 
         With Me.AxMSFlexGrid2
-            .Cols = 8
             .TextMatrix(0, 1) = "   起点"
             .TextMatrix(0, 2) = "   终点"
             .TextMatrix(0, 3) = "   反算边长"
@@ -98,7 +96,6 @@ Public Class PrecisionCheckForm
         End With
 
         With Me.AxMSFlexGrid3
-            .Cols = 6
             .TextMatrix(0, 1) = "   点名"
             .TextMatrix(0, 2) = "   已知高程"
             .TextMatrix(0, 3) = "   检查高程"

@@ -234,10 +234,11 @@ Namespace AxMSFlexGridLib
             Set(ByVal value As Integer)
                 If value < 0 OrElse value >= View.RowCount Then Throw New ArgumentOutOfRangeException("Row")
                 _row = value
+                _colSel = _col
             End Set
         End Property
 
-        ''' <summary>Setting Col also collapses the selection to that column, as the control does.</summary>
+        ''' <summary>Setting Row or Col also collapses the selection to the current cell, as the control does.</summary>
         Public Property Col As Integer
             Get
                 Return _col
@@ -398,6 +399,8 @@ Namespace AxMSFlexGridLib
         End Sub
 
         Public Sub RemoveItem(ByVal index As Integer)
+            ' The control refuses to remove the last non-fixed row.
+            If View.RowCount - 1 <= _fixedRows Then Throw New InvalidOperationException("Cannot remove last non-fixed row")
             View.Rows.RemoveAt(index)
             If _row >= View.RowCount Then _row = View.RowCount - 1
         End Sub
