@@ -1,0 +1,25 @@
+Public Class FrmBLXYTests
+    <Fact>
+    Public Sub 大地坐标与平面坐标相互换算()
+        Dim zs = TestFiles.Write("z.txt", "Z,54,117", "P1,34.30151234,117.45305", "P2,34.3,117.0")
+        Dim fs = TestFiles.Write("f.txt", "F,54,117", "P1,3819919.8375,569656.4842")
+        Dim report = Path.Combine(Path.GetDirectoryName(zs), "cg.txt")
+        Dim f As New FrmBLXY
+        f.Show()
+        Using d As New Dialogs(zs, report)
+            f.ButtonOpen.PerformClick()
+            f.ButtonZBHS.PerformClick()
+            f.ButtonSaveCG.PerformClick()
+        End Using
+        Dim result = Function(r As Integer) f.DataGridView1.Item(4, r).Value & " " & f.DataGridView1.Item(5, r).Value
+        Assert.Equal("3819919.8375 569656.4842", result(0))
+        Assert.Equal("3819192.6335", f.DataGridView1.Item(4, 1).Value) ' x = 3819192.633452…; the issue's 3819192.6334 is that value cut, not rounded
+        Assert.Contains(" P1         34°30′15.12340″   117°45′30.50000″    3819919.8375    569656.4842", File.ReadAllText(report))
+        Using d As New Dialogs(fs)
+            f.ButtonOpen.PerformClick()
+            f.ButtonZBHS.PerformClick()
+        End Using
+        Assert.Equal("34.301512344 117.453050004", result(0))
+        f.Close()
+    End Sub
+End Class
