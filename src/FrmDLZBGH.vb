@@ -668,8 +668,8 @@ Public Class FrmDLZBGH
         str2 = str2 & Space(1) & "ID" & Space(10) & " D(m)" & Space(10) & "T(dms)" & Space(12) & "B(dms)" & Space(10) & "Ra(m)" & Space(9) & " R(m)" & Chr(13) & Chr(10)
         str2 = str2 & StrDup(42, "─") & Chr(13) & Chr(10)
         For i = 1 To n
-            str2 = str2 & Space(1) & LSet(Pn(i), 10) & RSet(Format(Ds(i), "#####0.000"), 8)
-            str2 = str2 & Space(4) & RSet(Format(ΔDF(i), "#00°"), 5) & Format(ΔDM(i), "00′") & Format(ΔDMiao(i), "00.00″")
+            str2 = str2 & Space(1) & LSet(Pn(i), 10) & RSet(Format(Ds(i), "#####0.000"), 9)
+            str2 = str2 & Space(3) & RSet(Format(ΔDF(i), "#00°"), 5) & Format(ΔDM(i), "00′") & Format(ΔDMiao(i), "00.00″")
             str2 = str2 & Space(3) & Format(BF(i), "#0°") & Format(BM(i), "00′") & Format(BMiao(i), "00.00″")
             str2 = str2 & Space(3) & Format(Rvs(i), "#######") & Space(8) & Format(RBs(i), "#######") & Chr(13) & Chr(10)
         Next i
@@ -695,7 +695,7 @@ Public Class FrmDLZBGH
         For i = 1 To n
             If ICS = 1 Or ICS = 2 Then
                 str2 = str2 & Space(1) & LSet(Pn(i), 10) & LSet(Format(PK_ΔS(i), "0.##########"), 12)
-                str2 = str2 & Space(9) & RSet(Format(PHJ_ΔS(i), "#0.000"), 8) & Chr(13) & Chr(10)
+                str2 = str2 & Space(8) & RSet(Format(PHJ_ΔS(i), "#0.000"), 9) & Chr(13) & Chr(10)
             ElseIf ICS = 3 Or ICS = 4 Then
                 str2 = str2 & Space(1) & LSet(Pn(i), 10) & LSet(Format(LongWs(i), "0.##########"), 12)
                 str2 = str2 & Space(10) & RSet(Format(H(i), "#0.000"), 8)
