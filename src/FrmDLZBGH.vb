@@ -465,9 +465,9 @@ Public Class FrmDLZBGH
             Sum_Ma = Sum_Ma + Mas(ii)
 130:
         Next ii
-        ' The sum runs over all n points, the origin included, and is divided by n - 1. With n = 1
-        ' this is a Double division by 0 and gives Infinity, not an error.
-        PHJ_K = Sum_Ma / (n - 1)
+        ' Mean factor of the n - 1 lines: the origin's own term is no line, so it is taken out of
+        ' the sum. With n = 1 this is a Double division 0 / 0 and gives NaN, not an error.
+        PHJ_K = (Sum_Ma - Mas(cgWz)) / (n - 1)
         ' Sum_Ma is reused from here on for the mean of PK_ΔS. That mean is what the report prints
         ' as k.
         Sum_Ma = 0

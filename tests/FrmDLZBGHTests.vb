@@ -23,4 +23,11 @@ Public Class FrmDLZBGHTests
         Assert.Contains(" G02       3829071.667     507906.676", text)
         Assert.Contains("k = 1.0000783341", text)
     End Sub
+
+    <Fact>
+    Public Sub 模式2取各边尺度系数中数()
+        Dim text = Report("2")
+        Assert.Contains(" G02       1.0000783341        11807.677", text)
+        Assert.Contains(" G03       1.0000783341        13160.990", text)
+    End Sub
 End Class
