@@ -73,7 +73,7 @@ Public Class CoordinateConverterForm
                 Dim fields As String()
                 fields = Split(sr.ReadLine, ",")
                 fx = fields(0)
-                xitong = fields(1)
+                xitong = Trim(fields(1))
                 ' Setting Checked does not raise Click, so the handler is called directly to
                 ' switch the column headers. The direction letter is matched case-insensitively,
                 ' and any other letter leaves the current mode.
@@ -86,8 +86,8 @@ Public Class CoordinateConverterForm
                     Call RadioButton6_Click(sender, e)
                 End If
 
-                ' Datum codes 54, 80 and 84 must match exactly, while 2000 or 2K selects the last
-                ' datum. An unknown code keeps the current choice.
+                ' Datum codes 54, 80 and 84 must match exactly once trimmed, while 2000 or 2K
+                ' selects the last datum. An unknown code keeps the current choice.
                 If xitong = "54" Then
                     Me.RadioButton1.Checked = True
                 End If

@@ -106,7 +106,7 @@ Public Class FrmBLXY
                 ' missing field raises an error, which is reported as a bad file.
                 tmp = Split(sr0.ReadLine, ",")
                 fx = tmp(0)
-                xitong = tmp(1)
+                xitong = Trim(tmp(1))
                 jingdu = tmp(2)
                 ' An unrecognised direction or system code leaves the current selection unchanged,
                 ' and the rows are then read in that mode.

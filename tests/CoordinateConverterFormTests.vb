@@ -21,4 +21,24 @@ Public Class CoordinateConverterFormTests
         Assert.Equal("34.301512340 117.453050000 85.1230", result())
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub 保存的文件重新打开恢复坐标系统()
+        Dim input = TestFiles.Write("f.txt", "F,54", "G1,-2450723.1986,4656387.5607,3592787.9542")
+        Dim saved = Path.Combine(Path.GetDirectoryName(input), "saved.txt")
+        Dim f As New CoordinateConverterForm
+        f.Show()
+        Using d As New Dialogs(input, saved)
+            f.ButtonOpen.PerformClick()
+            f.RadioButton2.Checked = True
+            f.ButtonSave.PerformClick()
+            f.RadioButton1.Checked = True
+        End Using
+        Assert.StartsWith("F, 80" & vbCrLf, File.ReadAllText(saved))
+        Using d As New Dialogs(saved)
+            f.ButtonOpen.PerformClick()
+        End Using
+        Assert.True(f.RadioButton2.Checked)
+        f.Close()
+    End Sub
 End Class

@@ -22,4 +22,24 @@ Public Class FrmBLXYTests
         Assert.Equal("34.301512344 117.453050004", result(0))
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub 保存的文件重新打开恢复坐标系统()
+        Dim input = TestFiles.Write("f.txt", "F,54,117", "P1,3819919.8375,569656.4842")
+        Dim saved = Path.Combine(Path.GetDirectoryName(input), "saved.txt")
+        Dim f As New FrmBLXY
+        f.Show()
+        Using d As New Dialogs(input, saved)
+            f.ButtonOpen.PerformClick()
+            f.RadioButton2.Checked = True
+            f.ButtonSave1.PerformClick()
+            f.RadioButton1.Checked = True
+        End Using
+        Assert.StartsWith("F, 80, 117" & vbCrLf, File.ReadAllText(saved))
+        Using d As New Dialogs(saved)
+            f.ButtonOpen.PerformClick()
+        End Using
+        Assert.True(f.RadioButton2.Checked)
+        f.Close()
+    End Sub
 End Class
