@@ -466,7 +466,7 @@ Public Class FrmDLZBGH
 130:
         Next ii
         ' Mean factor of the n - 1 lines: the origin's own term is no line, so it is taken out of
-        ' the sum. With n = 1 this is a Double division 0 / 0 and gives NaN, not an error.
+        ' the sum. With n = 1 this is a Double division by 0 and gives no error.
         PHJ_K = (Sum_Ma - Mas(cgWz)) / (n - 1)
         ' Sum_Ma is reused from here on for the mean of PK_ΔS. That mean is what the report prints
         ' as k.
