@@ -1113,8 +1113,6 @@ l0:
                     ComboBox3.Focus()
                     Exit Sub
                 End If
-                jingdulo = Val(ComboBox3.Text)
-                ZBXitong1()
                 For i = 1 To n
                     BB1(i) = Val(.TextMatrix(i, 1))
                     LL1(i) = Val(.TextMatrix(i, 2))
@@ -1122,6 +1120,8 @@ l0:
                     Codes(i) = .TextMatrix(i, 4)
                     KB = BB1(i)
                     KL = LL1(i)
+                    jingdulo = Val(ComboBox3.Text)
+                    ZBXitong1()
                     GeodeticToGauss()
                     xx = Px
                     yy = Py

@@ -29,4 +29,22 @@ Public Class FrmRTKZBZHTests
         Assert.Contains("T02" & vbTab & vbTab & "3521056.246" & vbTab & "536625.647" & vbTab & "28.660" & vbTab & "wall", File.ReadAllText(dir & "/cg.txt"))
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub 大地坐标到大地坐标每点先用源设置再用目标设置()
+        Dim obs = TestFiles.Write("obs.txt", "T01,31.512345678,117.153456789,47.321,tree", "T01,31.512345678,117.153456789,47.321,tree")
+        Dim f As New FrmRTKZBZH
+        f.Show()
+        f.RadioButton4.PerformClick()
+        f.ComboBox3.Text = "117"
+        f.ComboBox4.Text = "117"
+        Using d As New Dialogs(obs)
+            f.ButtonOpen2.PerformClick()
+        End Using
+        f.TextBoxP.Text = "0" : f.TextBoxQ.Text = "0" : f.TextBoxK.Text = "1" : f.TextBoxA.Text = "0" : f.TextBoxDh.Text = "0"
+        f.ButtonRTKZBZH.PerformClick()
+        Dim g = f.AxMSFlexGrid2
+        Assert.Equal({"31.512142403", "117.153454653", "31.512142403", "117.153454653"}, {g.TextMatrix(1, 5), g.TextMatrix(1, 6), g.TextMatrix(2, 5), g.TextMatrix(2, 6)})
+        f.Close()
+    End Sub
 End Class
