@@ -314,7 +314,7 @@ l0:
                 ' PtName, x1, y1, x2 and y2 here are locals that hide the class fields. Only the
                 ' grid carries the values on to ButtonJiSuanCS.
                 ReDim PtName(n), x1(n), y1(n), H1(n), x2(n), y2(n), h2(n), b1(n), L1(n), Dh1(n), b2(n), L2(n), DH2(n)
-                objReader = New StreamReader(FileName)
+                objReader = New StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
                 ' At most three rows are read and shown, whatever the file holds; the message
                 ' after the If states the same limit.
                 If n > 3 Then
@@ -969,7 +969,7 @@ l0:
                 '-----------定义数组--------------------
                 Dim PtName(n) As String
                 ReDim xx1(n), yy1(n), hh1(n), BB1(n), LL1(n), DDH1(n), Codes(n)
-                objReader = New StreamReader(FileName)
+                objReader = New StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
                 If n > 3 Then
                     n = 3
                 End If

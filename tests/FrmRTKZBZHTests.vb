@@ -47,4 +47,16 @@ Public Class FrmRTKZBZHTests
         Assert.Equal({"31.512142403", "117.153454653", "31.512142403", "117.153454653"}, {g.TextMatrix(1, 5), g.TextMatrix(1, 6), g.TextMatrix(2, 5), g.TextMatrix(2, 6)})
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub 按GB2312读取公共点和观测文件()
+        Dim f As New FrmRTKZBZH
+        f.Show()
+        Using d As New Dialogs(TestFiles.Write("common.txt", "甲01,31.5,117.1,45.678,3523696.596,517100.031,33.337"), TestFiles.Write("obs.txt", "乙01,31.5,117.1,47.321,树木"))
+            f.ButtonOpen1.PerformClick()
+            f.ButtonOpen2.PerformClick()
+        End Using
+        Assert.Equal({"甲01", "乙01", "树木"}, {f.AxMSFlexGrid1.TextMatrix(1, 0), f.AxMSFlexGrid2.TextMatrix(1, 0), f.AxMSFlexGrid2.TextMatrix(1, 4)})
+        f.Close()
+    End Sub
 End Class
