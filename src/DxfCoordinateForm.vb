@@ -268,7 +268,7 @@ Public Class DxfCoordinateForm
 
             Dvx = Dvx + Vxb(i) * Vxb(i)
             Dvy = Dvy + Vyb(i) * Vyb(i)
-            mdi = mdi + Math.Abs(dhs(i))
+            mdi = mdi + dhs(i)
 90:
         Next i
         Dim Mdx As Double, Mdy As Double, MDh1 As Double
@@ -278,7 +278,7 @@ Public Class DxfCoordinateForm
         Mdy = Math.Sqrt(Dvy / n)
         ''输出显示
         ''转换四参数
-        Dim Dh0 As Double = -mdi / n ''dh加常值
+        Dim Dh0 As Double = mdi / n ''dh加常值
         TextBoxDx.Text = Format(p, "#0.0000000000000")
         TextBoxDy.Text = Format(Q, "#0.0000000000000")
         TextBoxK.Text = Format(k, "#0.000000000000000")
