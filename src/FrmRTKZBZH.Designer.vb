@@ -680,6 +680,7 @@ Partial Class FrmRTKZBZH
         Me.AxMSFlexGrid1.Location = New System.Drawing.Point(8, 14)
         Me.AxMSFlexGrid1.Name = "AxMSFlexGrid1"
         Me.AxMSFlexGrid1.OcxState = CType(resources.GetObject("AxMSFlexGrid1.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxMSFlexGrid1.Cols = 10 ' the designed column count, which the ActiveX control kept in OcxState
         Me.AxMSFlexGrid1.Size = New System.Drawing.Size(723, 100)
         Me.AxMSFlexGrid1.TabIndex = 0
         '
@@ -697,6 +698,7 @@ Partial Class FrmRTKZBZH
         Me.AxMSFlexGrid2.Location = New System.Drawing.Point(8, 12)
         Me.AxMSFlexGrid2.Name = "AxMSFlexGrid2"
         Me.AxMSFlexGrid2.OcxState = CType(resources.GetObject("AxMSFlexGrid2.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxMSFlexGrid2.Cols = 9 ' the designed column count, which the ActiveX control kept in OcxState
         Me.AxMSFlexGrid2.Size = New System.Drawing.Size(723, 115)
         Me.AxMSFlexGrid2.TabIndex = 0
         '

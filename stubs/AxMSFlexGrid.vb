@@ -35,15 +35,9 @@ Namespace AxMSFlexGridLib
                 Return CStr(If(View.Rows(r).Cells(c).Value, ""))
             End Get
             Set(ByVal value As String)
-                If c >= View.ColumnCount Then AddCols(c + 1)
                 View.Rows(r).Cells(c).Value = value
             End Set
         End Property
-
-        ''' <summary>The control takes its column count from the design-time OcxState, which the stand-in
-        ''' does not read, so writing past the last column adds columns.</summary>
-        Protected Overridable Sub AddCols(ByVal count As Integer)
-        End Sub
 
         Public Property ColWidth(ByVal c As Integer) As Integer
             Get
@@ -129,10 +123,6 @@ Namespace AxMSFlexGridLib
             _MouseCol = Math.Max(e.ColumnIndex, 0)
             If e.RowIndex >= _fixedRows Then Row = e.RowIndex
             If e.ColumnIndex >= _fixedCols Then Col = e.ColumnIndex
-        End Sub
-
-        Protected Overrides Sub AddCols(ByVal count As Integer)
-            Cols = count
         End Sub
 
         Public Function get_TextMatrix(ByVal r As Integer, ByVal c As Integer) As String
