@@ -8,7 +8,7 @@ Partial Public Class TraverseAdjustForm
 
 #Region "控件事件"
 
-    Private Sub ComboBox2CS_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox2CS_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2CS.TextChanged
         ' The text is converted to a number before comparing, so "5" and "5.0" both pick the
         ' same grade. Each angle error in seconds maps to a grade and a required relative
         ' precision of 1/_precisionDenominator (for example 5 gives 1/14000). Any other value
@@ -44,7 +44,7 @@ Partial Public Class TraverseAdjustForm
     ''' Uses the same table as ComboBox2CS, but writes the same _gradeName and
     ''' _precisionDenominator fields, so whichever box changed last decides them.
     ''' </summary>
-    Private Sub ComboBox3CS_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox3CS_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox3CS.TextChanged
         If ComboBox3CS.Text = 1.5 Then
             _gradeName = "三等导线"
             _precisionDenominator = 60000
@@ -73,7 +73,7 @@ Partial Public Class TraverseAdjustForm
         Label3DJ.Text = _gradeName
     End Sub
 
-    Private Sub Button2Open_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2Open_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2Open.Click
         '打开无定向导线观测文件
         Dim str As String
         With OpenFileDialog1
@@ -134,10 +134,58 @@ Partial Public Class TraverseAdjustForm
             End If
         End With
     End Sub
-    Private Sub Button2Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2Close.Click
         Me.Close()
     End Sub
-    Private Sub Button1Clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1Clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1Clear.Click
+        TextBox1DXName.Text = ""
+        TextBox1JSZ.Text = ""
+        TextBox1N.Text = ""
+        TextBox1P.Text = ""
+        TextBox1A.Text = ""
+        TextBox1AX.Text = ""
+        TextBox1AY.Text = ""
+        TextBox1AH.Text = ""
+        TextBox1B.Text = ""
+        TextBox1BX.Text = ""
+        TextBox1BY.Text = ""
+        TextBox1PN.Text = ""
+    End Sub
+    Private Sub Button2Clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2Clear.Click
+        TextBox2DXName.Text = ""
+        TextBox2JSZ.Text = ""
+        TextBox2N.Text = ""
+        TextBox2P.Text = ""
+        TextBox2A.Text = ""
+        TextBox2AX.Text = ""
+        TextBox2AY.Text = ""
+        TextBox2AH.Text = ""
+        TextBox2B.Text = ""
+        TextBox2BX.Text = ""
+        TextBox2BY.Text = ""
+        TextBox2BH.Text = ""
+        TextBox2PN.Text = ""
+    End Sub
+    Private Sub Button3Clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3Clear.Click
+        TextBox3DXName.Text = ""
+        TextBox3JSZ.Text = ""
+        TextBox3N.Text = ""
+        TextBox3P.Text = ""
+        TextBox3A.Text = ""
+        TextBox3AX.Text = ""
+        TextBox3AY.Text = ""
+        TextBox3AH.Text = ""
+        TextBox3B.Text = ""
+        TextBox3BX.Text = ""
+        TextBox3BY.Text = ""
+        TextBox3BH.Text = ""
+        TextBox3C.Text = ""
+        TextBox3CX.Text = ""
+        TextBox3CY.Text = ""
+        TextBox3D.Text = ""
+        TextBox3DX.Text = ""
+        TextBox3DY.Text = ""
+        TextBox3PN.Text = ""
     End Sub
 #End Region
 End Class

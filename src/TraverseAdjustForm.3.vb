@@ -14,8 +14,8 @@ Partial Public Class TraverseAdjustForm
     ''' opens it. Any exception, including a malformed line, ends in the message box at the
     ''' bottom.
     ''' </summary>
-    Private Sub Button2JiSuan_Click(sender As Object, e As EventArgs)
-        Dim sea, dW, dblFW0 As Double
+    Private Sub Button2JiSuan_Click(sender As Object, e As EventArgs) Handles Button2JiSuan.Click
+        Dim sea, dW As Double
         Dim JBH, JD, JD2 As Double
 
         Try
@@ -69,6 +69,7 @@ Partial Public Class TraverseAdjustForm
             fDH = Val(ComboBox22.Text)
             Dim beta As Double
             beta = Val(ComboBox23.Text)
+            sea = Val(ComboBox24.Text)
 
             Dim dpxhu As Double = PackedDegMinToDegrees(kk)
 
@@ -558,7 +559,7 @@ Partial Public Class TraverseAdjustForm
 3060:
                 hh22 = KSDY - DXDY
 
-                sJSJ2 = dblFW0
+                sJSJ2 = dblFW3
                 For _pointIndex = 0 To _pointCount - 1
                     sJSJ2 = sJSJ2 - (-1) * (a1(_pointIndex) - 180)
                     If sJSJ2 < 0 Then
@@ -639,9 +640,11 @@ Partial Public Class TraverseAdjustForm
             halo_ax = -1 * sDC20 / LL
             halo_ay = -1 * sBC / LL
 
+            Dim sumD As Double = 0
             For _pointIndex = 1 To _pointCount - 1
-                XA1(_pointIndex) = XA1(_pointIndex) + halo_ax * D(_pointIndex - 1)
-                YA1(_pointIndex) = YA1(_pointIndex) + halo_ay * D(_pointIndex - 1)
+                sumD = sumD + D(_pointIndex - 1)
+                XA1(_pointIndex) = XA1(_pointIndex) + halo_ax * sumD
+                YA1(_pointIndex) = YA1(_pointIndex) + halo_ay * sumD
             Next _pointIndex
 
 900:

@@ -2,7 +2,7 @@ Partial Public Class TraverseAdjustForm
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub Button2Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2Save.Click
 
         SaveFileDialog1.Title = "保存无定向导线观测文件"
         SaveFileDialog1.Filter = "文本文件(*.txt)|*.txt|数据文件(*.dat)|*.dat|所有文件(*.*)|*.*"
@@ -39,7 +39,7 @@ Partial Public Class TraverseAdjustForm
 
     End Sub
 
-    Private Sub Button3Open_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3Open_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3Open.Click
 
         OpenFileDialog1.Title = " 请选择附合导线观测文件"            '设置参数
         OpenFileDialog1.Filter = "文本文件(*.txt)|*.txt|数据文件(*.dat)|*.dat|所有文件(*.*)|*.*"
@@ -121,11 +121,11 @@ Partial Public Class TraverseAdjustForm
 
     End Sub
 
-    Private Sub Button3Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3Close.Click
         Me.Close()                    '关闭表单窗口
     End Sub
 
-    Private Sub Button3Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3Save.Click
 
         SaveFileDialog1.Title = "保存附合导线观测文件"
         SaveFileDialog1.Filter = "文本文件(*.txt)|*.txt|数据文件(*.dat)|*.dat|所有文件(*.*)|*.*"

@@ -7,7 +7,7 @@ Partial Public Class TraverseAdjustForm
 
 #Region "1、附合导线计算(窗体)(Button3JiSuan)"
 
-    Private Sub Button3JiSuan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3JiSuan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3JiSuan.Click
 
         ''//******************************************************************************
         ''<para>过程名：附合导线计算   Button3JiSuan_Click</para>
