@@ -41,36 +41,36 @@ Partial Public Class TraverseAdjustForm
         Label2DJ.Text = _gradeName
     End Sub
     ''' <summary>
-    ''' Uses the same table as ComboBox2CS, but writes the same _gradeName and
-    ''' _precisionDenominator fields, so whichever box changed last decides them.
+    ''' Uses the same table as ComboBox2CS for ComboBox3CS and ComboBox1CS (the sender), but writes
+    ''' the same _gradeName and _precisionDenominator fields, so whichever box changed last decides them.
     ''' </summary>
-    Private Sub ComboBox3CS_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox3CS.TextChanged
-        If ComboBox3CS.Text = 1.5 Then
+    Private Sub ComboBox3CS_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox3CS.TextChanged, ComboBox1CS.TextChanged
+        If sender.Text = 1.5 Then
             _gradeName = "三等导线"
             _precisionDenominator = 60000
-        ElseIf ComboBox3CS.Text = 2.5 Then
+        ElseIf sender.Text = 2.5 Then
             _gradeName = "四等导线"
             _precisionDenominator = 40000
-        ElseIf ComboBox3CS.Text = 5 Then
+        ElseIf sender.Text = 5 Then
             _gradeName = "一级导线"
             _precisionDenominator = 14000
-        ElseIf ComboBox3CS.Text = 8 Then
+        ElseIf sender.Text = 8 Then
             _gradeName = "二级导线"
             _precisionDenominator = 10000
-        ElseIf ComboBox3CS.Text = 12 Then
+        ElseIf sender.Text = 12 Then
             _gradeName = "三级导线"
             _precisionDenominator = 6000
-        ElseIf ComboBox3CS.Text = 20 Then
+        ElseIf sender.Text = 20 Then
             _gradeName = "一级图根导线"
             _precisionDenominator = 4000
-        ElseIf ComboBox3CS.Text = 30 Then
+        ElseIf sender.Text = 30 Then
             _gradeName = "二级图根导线"
             _precisionDenominator = 2000
         Else
             _gradeName = "等外导线"
             _precisionDenominator = 1000
         End If
-        Label3DJ.Text = _gradeName
+        If sender Is ComboBox1CS Then Label1DJ.Text = _gradeName Else Label3DJ.Text = _gradeName
     End Sub
 
     Private Sub Button2Open_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2Open.Click

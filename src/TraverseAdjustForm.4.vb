@@ -121,7 +121,7 @@ Partial Public Class TraverseAdjustForm
 
     End Sub
 
-    Private Sub Button3Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3Close.Click
+    Private Sub Button3Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3Close.Click, Button1Close.Click
         Me.Close()                    '关闭表单窗口
     End Sub
 

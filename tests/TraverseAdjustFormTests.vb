@@ -2,21 +2,33 @@ Public Class TraverseAdjustFormTests
     Private Shared ReadOnly Rows() As String = {"A,203.0748,250.086,88.3000,1.500,1.600,91.2734,1.520,1.600",
         "P1,220.0004,300.012,90.3000,1.480,1.600,89.2750,1.510,1.600", "P2,159.5958,280.049,89.0000,1.530,1.600,90.5800,1.500,1.600", "B,220.0006,0,0"}
 
-    ' Opens the file on the tab and computes; returns the report written beside the file ("" if none).
-    Private Shared Function Run(tab As Integer, known() As String, Optional grade As String = "5", Optional msgs As List(Of String) = Nothing) As String
+    ' Opens the file on the tab, computes (and saves to saveAs); returns the report written beside the file ("" if none).
+    Private Shared Function Run(tab As Integer, known() As String, Optional grade As String = "5", Optional msgs As List(Of String) = Nothing, Optional saveAs As String = Nothing) As String
         Dim file = TestFiles.Write("obs.txt", {"FH01", "LiSi", "3,5," & grade, "A,3512000.000,456000.000,45.000"}.Concat(known).Concat(Rows).ToArray())
         Dim f As New TraverseAdjustForm
         f.Show()
         f.TabControl1.SelectedIndex = tab - 1
-        Using d As New Dialogs(file)
+        Using d As New Dialogs(file, saveAs)
             CType(f.Controls.Find("Button" & tab & "Open", True)(0), Button).PerformClick()
             CType(f.Controls.Find("Button" & tab & "JiSuan", True)(0), Button).PerformClick()
+            If saveAs IsNot Nothing Then CType(f.Controls.Find("Button" & tab & "Save", True)(0), Button).PerformClick()
             If msgs IsNot Nothing Then msgs.AddRange(d.Messages)
         End Using
         f.Close()
         Dim report = Path.Combine(Path.GetDirectoryName(file), "FH01.TXT")
         Return If(IO.File.Exists(report), IO.File.ReadAllText(report), "")
     End Function
+
+    <Fact>
+    Public Sub 支导线平差计算()
+        Dim saved = Path.Combine(TestFiles.NewFolder(), "save.txt")
+        Dim r = Run(1, {"C,3511800.000,455850.000"}, saveAs:=saved)
+        Assert.Contains("导线等级: 一级导线", r)
+        Assert.Contains("P1           3512125.002     456216.508     51.448", r)
+        Assert.Contains("P2           3512072.902     456511.950     48.720", r)
+        Assert.Contains("B            3512121.523     456787.704     53.541", r)
+        Assert.Equal({"FH01", "LiSi", "3,5,5", "A,3512000,456000,45", "C,3511800,455850"}.Concat(Rows).Concat({"（支导线）"}), IO.File.ReadAllLines(saved))
+    End Sub
 
     <Fact>
     Public Sub 附合导线平差计算()
