@@ -176,6 +176,11 @@ Namespace AxMSFlexGridLib
                 Return _fixedRows
             End Get
             Set(ByVal value As Integer)
+                ' Rows that stop being fixed lose the fixed colours and scroll again.
+                For r As Integer = value To Math.Min(_fixedRows, View.RowCount) - 1
+                    View.Rows(r).Frozen = False
+                    View.Rows(r).DefaultCellStyle = Nothing
+                Next
                 _fixedRows = value
                 StyleFixed()
             End Set
@@ -213,11 +218,10 @@ Namespace AxMSFlexGridLib
 
         ''' <summary>Fixed rows and columns take the fixed colours and stay in view when the grid scrolls.</summary>
         Private Sub StyleFixed()
-            For r As Integer = 0 To Math.Min(View.RowCount, Math.Max(_fixedRows, 8)) - 1
-                Dim isFixed As Boolean = r < _fixedRows
-                View.Rows(r).Frozen = isFixed
-                View.Rows(r).DefaultCellStyle.BackColor = If(isFixed, _backColorFixed, Color.Empty)
-                View.Rows(r).DefaultCellStyle.ForeColor = If(isFixed, _foreColorFixed, Color.Empty)
+            For r As Integer = 0 To Math.Min(View.RowCount, _fixedRows) - 1
+                View.Rows(r).Frozen = True
+                View.Rows(r).DefaultCellStyle.BackColor = _backColorFixed
+                View.Rows(r).DefaultCellStyle.ForeColor = _foreColorFixed
             Next
             For c As Integer = 0 To View.ColumnCount - 1
                 Dim isFixed As Boolean = c < _fixedCols
