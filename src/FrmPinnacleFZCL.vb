@@ -148,10 +148,10 @@ Public Class FrmPinnacleFZCL
                 sxa = PointB(i)
                 sx = (sxb + sxa) / 2
 
-                sx1 = Dist(i)
-                sy = sxo(i)
-                ' For A=100, B=110 and xj=100, the mean height sx is 105. With Dist=1000 and
-                ' sy=500000, the result is 1000*(1-5/500000)=999.99. A zero in the sixth field
+                sx1 = sxo(i)
+                sy = Dist(i)
+                ' For A=100, B=110 and xj=100, the mean height sx is 105. With sxo=1000 and
+                ' sy=500000, the result is 1000*(1-5/500000)=999.99. A zero in the fifth field
                 ' raises no error and gives a non-finite result.
                 velocity(i) = sx1 * (1 - (sx - xj) / sy)
             Next

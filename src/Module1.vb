@@ -237,7 +237,7 @@ check1:
         If A >= 360 Then A = A - 360 : GoTo check1
         aa1 = Str(A)
         bb = Str(B)
-        C1 = Str(dd)
+        C1 = Str(CDec(dd))
         ' Str reserves a leading space for the sign, which Mid drops. Str also writes 0.5 as ".5",
         ' so the next two lines pad to "00.5".
         C1 = Mid(C1, 2, Len(C1) - 1)

@@ -42,4 +42,19 @@ Public Class FrmBLXYTests
         Assert.True(f.RadioButton2.Checked)
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub 不足万分之一秒的秒值()
+        Dim input = TestFiles.Write("f.txt", "F,80,120", "P2,3985660.1521,454917.9564")
+        Dim report = Path.Combine(Path.GetDirectoryName(input), "cg.txt")
+        Dim f As New FrmBLXY
+        f.Show()
+        Using d As New Dialogs(input, report)
+            f.ButtonOpen.PerformClick()
+            f.ButtonZBHS.PerformClick()
+            f.ButtonSaveCG.PerformClick()
+        End Using
+        Assert.Contains("P2          3985660.1521    454917.9564    36°00′00.00004″   119°30′00.00004″", File.ReadAllText(report))
+        f.Close()
+    End Sub
 End Class
