@@ -70,10 +70,10 @@ Err_0:
                 If Math.Abs((Bst - ((QZ) + JD / 2))) > 0.000001 Then MsgBox("主点里程检核不合格！")
                 Dim Num1, Num2 As Integer
                 ' Stakes fall on multiples of 20 m. Num1 and Num2 count the stakes between ZY and
-                ' QZ and between QZ and YZ. The \ operator rounds a Double to a whole number
-                ' before dividing. With ZY 1043.2 and QZ 1098.7, 1043\20 = 52 and 1099\20 = 54, so
+                ' QZ and between QZ and YZ. Int(X / 20) takes the whole 20 m multiple below the
+                ' chainage. With ZY 1043.2 and QZ 1098.7, Int(52.16) = 52 and Int(54.935) = 54, so
                 ' there are two stakes, 1060 and 1080.
-                Num1 = QZ \ 20 - ZY \ 20 : Num2 = YZ \ 20 - QZ \ 20
+                Num1 = Int(QZ / 20) - Int(ZY / 20) : Num2 = Int(YZ / 20) - Int(QZ / 20)
                 Dim CountIdx1, CountIdx2 As Integer
                 Dim j1, j2 As Integer
                 ReDim LiI(Num1), CornerDeg(Num1), XI(Num1), YI(Num1), LiII(Num2), CornerDegII(Num2), XII(Num2), YII(Num2)
@@ -82,7 +82,7 @@ Err_0:
                     ' Arc length from ZY to each stake. ZY's remainder past its last 20 m multiple
                     ' is subtracted, so with ZY 1043.2 the first stake, 1060, is 20 - 3.2 = 16.8 m
                     ' along.
-                    LiI(j1 + 1) = (j1 + 1) * 20 - (ZY - (ZY \ 20) * 20)
+                    LiI(j1 + 1) = (j1 + 1) * 20 - (ZY - Int(ZY / 20) * 20)
                     CornerDeg(j1 + 1) = LiI(j1 + 1) / R
                     ' Local coordinates with the tangent point as origin and X along the tangent:
                     ' X = R sin(l/R), Y = R(1 - cos(l/R)).
@@ -94,12 +94,13 @@ Err_0:
                     ' The second half is measured back from YZ, longest length first, so the rows
                     ' stay in rising chainage. With YZ 1153.8, the last stake, 1140, is 13.8 m
                     ' from YZ.
-                    LiII(j2 + 1) = (Num2 - j2 - 1) * 20 + (YZ - (YZ \ 20) * 20)
+                    LiII(j2 + 1) = (Num2 - j2 - 1) * 20 + (YZ - Int(YZ / 20) * 20)
                     CornerDegII(j2 + 1) = LiII(j2 + 1) / R
                     XII(j2 + 1) = R * Math.Sin(CornerDegII(j2 + 1))
                     YII(j2 + 1) = R * (1 - Math.Cos(CornerDegII(j2 + 1)))
                 Next
                 With Me.AxMSFlexGrid1
+                    .Clear()
                     .Cols = 5
                     ' One header row, the ZY, QZ and YZ rows, and one row per stake.
                     .Rows = Num1 + Num2 + 4
@@ -130,7 +131,7 @@ Err_0:
                         .Col = 0
                         ' Only the metre part within the kilometre is shown; ZY 1043.2 and its
                         ' first stake give "+60".
-                        .Text = "+" & ((ZY - (ZY \ 1000) * 1000) \ 20 + (CountIdx1)) * 20
+                        .Text = "+" & (Int((ZY - Int(ZY / 1000) * 1000) / 20) + (CountIdx1)) * 20
                         .Col = 1
                         .Text = Format(LiI(CountIdx1), "0.00")
                         .Col = 2
@@ -146,7 +147,7 @@ Err_0:
                     For CountIdx2 = 0 To Num2 - 1
                         .Row = CountIdx2 + Num1 + 3
                         .Col = 0
-                        .Text = "+" & ((QZ - (QZ \ 1000) * 1000) \ 20 + (CountIdx2 + 1)) * 20
+                        .Text = "+" & (Int((QZ - Int(QZ / 1000) * 1000) / 20) + (CountIdx2 + 1)) * 20
                         .Col = 1
                         .Text = Format(LiII(CountIdx2 + 1), "0.00")
                         .Col = 2
@@ -192,13 +193,13 @@ Err_0:
                 If Math.Abs((Bst - ((Yh_Z) + D_Q / 2))) > 0.000001 Then MsgBox("主点里程检核不合格！")
                 Dim Num1, Num2, Num3, Num4 As Integer
                 ' Stake counts for the four stretches ZH–HY, HY–QZ, QZ–YH and YH–HZ.
-                Num1 = Hy_Z \ 20 - Zh_Y \ 20 : Num2 = Yh_Z \ 20 - Hy_Z \ 20 : Num3 = Yh_H \ 20 - Yh_Z \ 20 : Num4 = Hz_H \ 20 - Yh_H \ 20
+                Num1 = Int(Hy_Z / 20) - Int(Zh_Y / 20) : Num2 = Int(Yh_Z / 20) - Int(Hy_Z / 20) : Num3 = Int(Yh_H / 20) - Int(Yh_Z / 20) : Num4 = Int(Hz_H / 20) - Int(Yh_H / 20)
                 Dim CountIdx1, CountIdx2, CountIdx3, CountIdx4 As Integer
                 Dim j1, j2, j3, j4 As Integer
                 ReDim LiI(Num1), CornerDeg(Num1), XI(Num1), YI(Num1), LiII(Num2), CornerDegII(Num2), XII(Num2), YII(Num2), LiIII(Num3), CornerDegIII(Num3), XIII(Num3), YIII(Num3), LiIV(Num4), CornerDegIV(Num4), XIV(Num4), YIV(Num4)
                 LiI(0) = 0 : XI(0) = 0 : YI(0) = 0 : CornerDeg(0) = 0
                 For j1 = 0 To Num1 - 1
-                    LiI(j1 + 1) = (j1 + 1) * 20 - (Zh_Y - (Zh_Y \ 20) * 20)
+                    LiI(j1 + 1) = (j1 + 1) * 20 - (Zh_Y - Int(Zh_Y / 20) * 20)
                     CornerDeg(j1 + 1) = LiI(j1 + 1) / R
                     ' Spiral coordinates come from the series x = l - l^5/(40R²Ls²) and y =
                     ' l³/(6RLs), with l measured from ZH.
@@ -207,17 +208,19 @@ Err_0:
                 Next
                 LiII(0) = 0 : XII(0) = 0 : YII(0) = 0 : CornerDegII(0) = 0
                 For j2 = 0 To Num2 - 1
-                    LiII(j2 + 1) = (j2 + Num1 + 1) * 20 - (Zh_Y - (Zh_Y \ 20) * 20)
-                    CornerDegII(j2 + 1) = LiII(j2 + 1) / R
-                    XII(j2 + 1) = R * Math.Sin(CornerDegII(j2 + 1))
-                    YII(j2 + 1) = R * (1 - Math.Cos(CornerDegII(j2 + 1)))
+                    LiII(j2 + 1) = (j2 + Num1 + 1) * 20 - (Zh_Y - Int(Zh_Y / 20) * 20)
+                    ' Circle stakes: the arc past HY turns (l - Ls)/R beyond the spiral angle, and the
+                    ' circle is shifted by t along the tangent and Beta0 across it.
+                    CornerDegII(j2 + 1) = (LiII(j2 + 1) - Ls) / R + Ls_2
+                    XII(j2 + 1) = R * Math.Sin(CornerDegII(j2 + 1)) + t
+                    YII(j2 + 1) = R * (1 - Math.Cos(CornerDegII(j2 + 1))) + Beta0
                 Next
                 LiIII(0) = 0 : XIII(0) = 0 : YIII(0) = 0 : CornerDegIII(0) = 0
                 For j3 = 0 To Num3 - 1
-                    LiIII(j3 + 1) = (Num3 + Num4 - j3 - 1) * 20 + (Hz_H - (Hz_H \ 20) * 20)
-                    CornerDegIII(j3 + 1) = LiIII(j3 + 1) / R
-                    XIII(j3 + 1) = R * Math.Sin(CornerDegIII(j3 + 1))
-                    YIII(j3 + 1) = R * (1 - Math.Cos(CornerDegIII(j3 + 1)))
+                    LiIII(j3 + 1) = (Num3 + Num4 - j3 - 1) * 20 + (Hz_H - Int(Hz_H / 20) * 20)
+                    CornerDegIII(j3 + 1) = (LiIII(j3 + 1) - Ls) / R + Ls_2
+                    XIII(j3 + 1) = R * Math.Sin(CornerDegIII(j3 + 1)) + t
+                    YIII(j3 + 1) = R * (1 - Math.Cos(CornerDegIII(j3 + 1))) + Beta0
                 Next
                 LiIV(0) = 0 : CornerDegIV(0) = 0 : XIV(0) = 0 : YIV(0) = 0
                 For j4 = 0 To Num4 - 1
@@ -227,6 +230,7 @@ Err_0:
                     YIV(j4 + 1) = (LiIV(j4 + 1) ^ 3) / (6 * R * Ls)
                 Next
                 With Me.AxMSFlexGrid1
+                    .Clear()
                     .Cols = 5
                     ' One header row, five main-point rows, and one row per stake.
                     .Rows = Num1 + Num2 + Num3 + Num4 + 6
@@ -255,7 +259,7 @@ Err_0:
                     For CountIdx1 = 1 To Num1
                         .Row = CountIdx1 + 1
                         .Col = 0
-                        .Text = "+" & ((Zh_Y - (Zh_Y \ 1000) * 1000) \ 20 + (CountIdx1)) * 20
+                        .Text = "+" & (Int((Zh_Y - Int(Zh_Y / 1000) * 1000) / 20) + (CountIdx1)) * 20
                         .Col = 1
                         .Text = Format(LiI(CountIdx1), "0.00")
                         .Col = 2
@@ -271,7 +275,7 @@ Err_0:
                     For CountIdx2 = 1 To Num2
                         .Row = CountIdx2 + Num1 + 2
                         .Col = 0
-                        .Text = "+" & ((Hy_Z - (Hy_Z \ 1000) * 1000) \ 20 + (CountIdx2)) * 20
+                        .Text = "+" & (Int((Hy_Z - Int(Hy_Z / 1000) * 1000) / 20) + (CountIdx2)) * 20
                         .Col = 1
                         .Text = Format(LiII(CountIdx2), "0.00")
                         .Col = 2
@@ -287,7 +291,7 @@ Err_0:
                     For CountIdx3 = 1 To Num3
                         .Row = CountIdx3 + Num1 + Num2 + 3
                         .Col = 0
-                        .Text = "+" & ((Yh_Z - (Yh_Z \ 1000) * 1000) \ 20 + (CountIdx3)) * 20
+                        .Text = "+" & (Int((Yh_Z - Int(Yh_Z / 1000) * 1000) / 20) + (CountIdx3)) * 20
                         .Col = 1
                         .Text = Format(LiIII(CountIdx3), "0.00")
                         .Col = 2
@@ -303,7 +307,7 @@ Err_0:
                     For CountIdx4 = 1 To Num4
                         .Row = CountIdx4 + Num1 + Num2 + Num3 + 4
                         .Col = 0
-                        .Text = "+" & ((Yh_H - (Yh_H \ 1000) * 1000) \ 20 + (CountIdx4)) * 20
+                        .Text = "+" & (Int((Yh_H - Int(Yh_H / 1000) * 1000) / 20) + (CountIdx4)) * 20
                         .Col = 1
                         .Text = Format(LiIV(CountIdx4), "0.00")
                         .Col = 2
@@ -346,7 +350,7 @@ Err_0:
     ''' </summary>
     Function SToZ(ByVal dbl As Double) As String
         Dim L As Integer, j As Double
-        L = dbl \ 1000
+        L = Int(dbl / 1000)
         j = dbl - L * 1000
         SToZ = "K" + Trim(Str(L)) + "+" + Trim(Str(j))
     End Function

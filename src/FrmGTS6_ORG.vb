@@ -68,8 +68,12 @@ L0:
     End Sub
 
     Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click
-        ' 将编辑后的SSS文本写回打开的文件
-        My.Computer.FileSystem.WriteAllText(FileName, RichTextBoxSSS.Text, False, System.Text.Encoding.GetEncoding("gb2312"))
+        ' 将编辑后的SSS文本写回打开的文件; with no file opened, 保存 asks for one as 另存为 does.
+        If FileName = "" Then
+            SaveAsToolStripMenuItem_Click(sender, e)
+        Else
+            My.Computer.FileSystem.WriteAllText(FileName, RichTextBoxSSS.Text, False, System.Text.Encoding.GetEncoding("gb2312"))
+        End If
     End Sub
 
     Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles ToolStripButton2.Click

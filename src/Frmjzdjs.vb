@@ -147,7 +147,7 @@ Public Class FrmJZDJS
             Dim xm As String, jsz As String, am As String, bm As String
             Dim yh As Double
             Dim PtName() As String, qm() As String
-            Dim b() As Single, t() As Single, s() As Single, j() As Single
+            Dim b() As Double, t() As Double, s() As Single, j() As Single
             Dim lt() As Single, ZhaoAzimuth() As Single
             Dim ZhaoDistance() As Double, AngleCeZhan() As Double
             Dim PtX() As Double, PtY() As Double

@@ -32,4 +32,55 @@ Public Class FrmDLZZJSTests
         Assert.Equal("+240 84.46", stake(8))
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub 末桩取YZ之前的20米整倍数()
+        Dim f As New FrmDLZZJS
+        f.Show()
+        Dim g = f.AxMSFlexGrid1
+        f.TxtBoxA.Text = "12.3456"
+        f.TxtBoxR.Text = "800"
+        f.TxtBoxJD.Text = "K3+132.214"
+        f.Btn_JiSuan.PerformClick()
+        Assert.StartsWith("YZ K3+219.69", g.TextMatrix(g.Rows - 1, 0))
+        Assert.Equal({"+200", "19.70", "19.70", "0.24"}, {g.TextMatrix(g.Rows - 2, 0), g.TextMatrix(g.Rows - 2, 1), g.TextMatrix(g.Rows - 2, 3), g.TextMatrix(g.Rows - 2, 4)})
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub 重新计算不留上次的数值()
+        Dim f As New FrmDLZZJS
+        f.Show()
+        Dim g = f.AxMSFlexGrid1
+        f.TxtBoxA.Text = "30.1530"
+        f.TxtBoxR.Text = "300"
+        f.TxtBoxJD.Text = "K1+234.56"
+        f.CheckBox1.Checked = True
+        f.TxtBoxV.Text = "60"
+        f.Btn_JiSuan.PerformClick()
+        ' The plain curve's QZ row (6) was a spiral run's stake row; only its 桩号 is written.
+        f.CheckBox1.Checked = False
+        f.Btn_JiSuan.PerformClick()
+        Assert.Equal({"QZ K1+232.666062218661", "", "", "", ""}, Enumerable.Range(0, 5).Select(Function(c) g.TextMatrix(6, c)).ToArray())
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub 缓和曲线的圆曲线桩()
+        Dim f As New FrmDLZZJS
+        f.Show()
+        Dim g = f.AxMSFlexGrid1
+        Dim row = Function(r As Integer) String.Join(" ", Enumerable.Range(0, 5).Where(Function(c) c <> 2).Select(Function(c) g.TextMatrix(r, c)))
+        f.TxtBoxA.Text = "45"
+        f.TxtBoxR.Text = "500"
+        f.TxtBoxJD.Text = "K2+500"
+        f.CheckBox1.Checked = True
+        f.TxtBoxV.Text = "80"
+        f.Btn_JiSuan.PerformClick()
+        Dim rows = Enumerable.Range(1, g.Rows - 1).Select(row).ToList()
+        ' Li from ZH before QZ, from HZ after it; X = R sin φ + t, Y = R(1 - cos φ) + Beta0.
+        Assert.Contains("+400 125.07 124.25 11.54", rows)
+        Assert.Contains("+600 103.47 103.05 7.41", rows)
+        f.Close()
+    End Sub
 End Class

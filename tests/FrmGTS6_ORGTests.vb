@@ -21,4 +21,17 @@ Public Class FrmGTS6_ORGTests
         End Using
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub 未打开文件时保存即另存为()
+        Dim target = Path.Combine(TestFiles.NewFolder(), "new.sss")
+        Dim f As New FrmGTS6_ORG
+        f.Show()
+        f.RichTextBoxSSS.Text = "STN    A1,1.500"
+        Using d As New Dialogs(target)
+            f.ToolStripButton2.PerformClick()
+        End Using
+        Assert.Equal("STN    A1,1.500", File.ReadAllText(target, TestFiles.Gb2312))
+        f.Close()
+    End Sub
 End Class

@@ -16,4 +16,22 @@ Public Class FrmJZDJSTests
         Assert.Contains("3     J3        3381277.868    501209.567       99.500", report)
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub 整分的角度按原值换算()
+        Dim file = TestFiles.Write("jzd.txt", "ZD207", "李四", "5", "T5,2545010.120,436120.450,52.318,1.450", "T6,2544890.330,436300.870",
+                                   "P1,10.1500,92.1500,60.250,1.300", "P2,200.0000,85.3000,45.100,2.000", "P3,300.3030,270.3000,30.000,1.450",
+                                   "P4,359.5959,-1.3000,25.000,1.450", "P5,300.3000,90.0000,40.000,1.450")
+        Dim f As New FrmJZDJS
+        f.Show()
+        Using d As New Dialogs(file)
+            f.ButtonOpen.PerformClick()
+            f.ButtonJiSuan.PerformClick()
+        End Using
+        Dim report = IO.File.ReadAllLines(Path.Combine(Path.GetDirectoryName(file), "ZD207.TXT"))
+        Assert.Contains("2     P2        2545046.301    436093.758       55.307", report)
+        Assert.Contains("3     P3        2545023.228    436147.434       52.580", report)
+        Assert.Contains("5     P5        2545027.603    436156.427       52.318", report)
+        f.Close()
+    End Sub
 End Class
