@@ -719,9 +719,6 @@ Public Class FrmFHSZJS
                 ' the closure is out of tolerance.
                 MsgBox("高程闭合差的超限,应引起注意. " & vbCrLf & vbCrLf & Format(Math.Abs(hw * 1000), "###0.0000") & " m > " & Format(fhyx, " ###0.0000") & " m" & vbCrLf, MsgBoxStyle.Exclamation, "警告信息")
             End If
-            ' After this rounding the allowance is in metres with two decimals, and the report
-            ' multiplies it back to mm.
-            fhyx = CDbl(Format(fhyx, " ###0.00"))
 
 80:         Va = -1 * hw / SD    '每公里的改正数
 

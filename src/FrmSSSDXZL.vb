@@ -318,9 +318,9 @@ Public Class FrmSSSDXZL
         For n = 1 To m - 1
             TextBoxDXORG.Text = TextBoxDXORG.Text & HZ1(n) & "," & Format(PackedDegMinToDegrees(SSHZJ(n)), "##0.0000") & "," _
                 & Format(JtPjJL(n), "##0.000") & "," & Format(SSTdj(n), "##0.0000") & "," _
-                & Format(HS1(n), "0.000") & "," & Format(HSJG(n), "0.000") & "," _
+                & Format(HS1(n), "0.000") & "," & Format(QSJG(n), "0.000") & "," _
                 & Format(DXDWJ(n), "##0.0000") & "," & Format(HS2(n), "0.000") & "," _
-                & Format(QSJG(n), "0.000") & vbNewLine
+                & Format(HSJG(n + 1), "0.000") & vbNewLine
         Next
 
         ' The last station gets only its name, horizontal angle and two zeros, with no trailing

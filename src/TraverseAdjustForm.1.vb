@@ -79,10 +79,8 @@ Partial Public Class TraverseAdjustForm
     End Sub
 
     ''' <summary>
-    ''' The reading rule for a vertical angle, shared by the three tabs. The range tests run on the
-    ''' raw signed reading, D on fndeg of its absolute value: (0,30) stays positive and (−30,0)
-    ''' turns negative, (240,300) gives D − 270, (60,120) gives 90 − D, exactly 0 or 90 gives 0.
-    ''' Anything else keeps fndeg of the absolute value, so its sign is lost.
+    ''' Tab 3's reading rule for a vertical angle (its labels 50 and 60): (0,30) and (−30,0) are
+    ''' elevation angles, (60,120) gives 90 − D, (240,300) gives D − 270, exactly 0 or 90 gives 0.
     ''' </summary>
     Private Function ElevationAngle(ByVal V As Double) As Double
         Dim D As Double = fndeg(Math.Abs(V))

@@ -16,6 +16,7 @@ Partial Public Class TraverseAdjustForm
     ''' </summary>
     Private Sub Button2JiSuan_Click(sender As Object, e As EventArgs) Handles Button2JiSuan.Click
         Dim sea, dW As Double
+        Dim JBH, JD, JD2 As Double
 
         Try
             ' These checks only reject empty text. Numeric fields are read with Val, which
@@ -297,13 +298,59 @@ Partial Public Class TraverseAdjustForm
 55:
 
             For _pointIndex = 1 To _pointCount
-                szxph(_pointIndex) = ElevationAngle(sh1(_pointIndex))
+                ' The range tests run on the raw signed input, while JD holds fndeg of its
+                ' absolute value. (0,30) stays positive and (−30,0) turns negative. (240,300)
+                ' has 270 removed, and (60,120) becomes 90−JD. Exactly 0 or 90 gives 0.
+                ' Anything else keeps fndeg of the absolute value, so its sign is lost.
+                JBH = Math.Abs(sh1(_pointIndex))
+                JD = fndeg(JBH)
+                If sh1(_pointIndex) > 0 And sh1(_pointIndex) < 30 Then
+                    JD = JD
+                Else
+                    If sh1(_pointIndex) < 0 And sh1(_pointIndex) > -30 Then
+                        JD = -JD
+                    Else
+                        If sh1(_pointIndex) > 240 And sh1(_pointIndex) < 300 Then
+                            JD = JD - 270
+                        Else
+                            If sh1(_pointIndex) > 60 And sh1(_pointIndex) < 120 Then
+                                JD = 90 - JD
+                            Else
+                                If sh1(_pointIndex) = 90 Or sh1(_pointIndex) = 0 Then
+                                    JD = 0
+                                End If
+                            End If
+                        End If
+                    End If
+                End If
+                szxph(_pointIndex) = JD
             Next
 
 60:
             ' Back-sight vertical angles follow the same range rules as the forward ones.
             For _pointIndex = 1 To _pointCount
-                sjzdf(_pointIndex) = ElevationAngle(vss2(_pointIndex))
+                JBH = Math.Abs(vss2(_pointIndex))
+                JD2 = fndeg(JBH)
+                If vss2(_pointIndex) > 0 And vss2(_pointIndex) < 30 Then
+                    JD2 = JD2
+                Else
+                    If vss2(_pointIndex) < 0 And vss2(_pointIndex) > -30 Then
+                        JD2 = -JD2
+                    Else
+                        If vss2(_pointIndex) > 240 And vss2(_pointIndex) < 300 Then
+                            JD2 = JD2 - 270
+                        Else
+                            If vss2(_pointIndex) > 60 And vss2(_pointIndex) < 120 Then
+                                JD2 = 90 - JD2
+                            Else
+                                If vss2(_pointIndex) = 90 Or vss2(_pointIndex) = 0 Then
+                                    JD2 = 0
+                                End If
+                            End If
+                        End If
+                    End If
+                End If
+                sjzdf(_pointIndex) = JD2
             Next
 
 70:

@@ -52,6 +52,7 @@ Partial Public Class TraverseAdjustForm
         Dim sNB As String
         Dim jym As String
         Dim SW As String
+        Dim O As Double
         Dim D As Double
         Dim JZ As Double
         Dim JY As Double
@@ -282,11 +283,41 @@ Partial Public Class TraverseAdjustForm
             SW = SW & Space(3) & RSet(CStr(JCS), 7) & Space(3) & RSet(CStr(CCS), 7) + vbNewLine
 
 50:         For _pointIndex = 1 To _pointCount
-                C1(_pointIndex) = ElevationAngle(L(_pointIndex))
+                O = Math.Abs(L(_pointIndex))
+                D = fndeg(O)
+
+                ' Vertical readings in (0,30) or (−30,0) are kept as elevation angles. Readings in
+                ' (60,120) become 90 − D, and readings in (240,300) become D − 270. Exactly 0 or
+                ' 90 gives 0, and any other value keeps fndeg's result unchanged.
+                If L(_pointIndex) > 0 And L(_pointIndex) < 30 Then
+                    D = D
+                ElseIf (L(_pointIndex) < 0) And L(_pointIndex) > -30 Then
+                    D = -D
+                ElseIf L(_pointIndex) > 240 And L(_pointIndex) < 300 Then
+                    D = D - 270
+                ElseIf L(_pointIndex) > 60 And L(_pointIndex) < 120 Then
+                    D = 90 - D
+                ElseIf (L(_pointIndex) = 90 Or L(_pointIndex) = 0) Then
+                    D = 0
+                End If
+                C1(_pointIndex) = D
             Next
 
 60:         For _pointIndex = 1 To _pointCount
-                H1(_pointIndex) = ElevationAngle(F0(_pointIndex))
+                O = Math.Abs(F0(_pointIndex))
+                D = fndeg(O)
+                If F0(_pointIndex) > 0 And F0(_pointIndex) < 30 Then
+                    D = D
+                ElseIf F0(_pointIndex) < 0 And F0(_pointIndex) > -30 Then
+                    D = -D
+                ElseIf F0(_pointIndex) > 240 And F0(_pointIndex) < 300 Then
+                    D = D - 270
+                ElseIf F0(_pointIndex) > 60 And F0(_pointIndex) < 120 Then
+                    D = 90 - D
+                ElseIf (F0(_pointIndex) = 90 Or F0(_pointIndex) = 0) Then
+                    D = 0
+                End If
+                H1(_pointIndex) = D
             Next
 
 70:         For _pointIndex = 1 To _pointCount

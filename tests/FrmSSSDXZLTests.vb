@@ -19,7 +19,7 @@ Public Class FrmSSSDXZLTests
             f.ToolStripMenuItem_SaveORG.PerformClick()
         End Using
         f.Close()
-        Assert.Equal({"GCX1,203.0749,250.087,1.2956,1.500,1.600,-1.2942,1.480,1.650", "TC02,220.0010,300.013,-0.2958,1.480,1.700,0.3208,1.530,1.750", "TC03,159.5958,0,0"},
+        Assert.Equal({"GCX1,203.0749,250.087,1.2956,1.500,1.650,-1.2942,1.480,1.700", "TC02,220.0010,300.013,-0.2958,1.480,1.750,0.3208,1.530,1.800", "TC03,159.5958,0,0"},
                      IO.File.ReadAllLines(org))
     End Sub
 End Class
