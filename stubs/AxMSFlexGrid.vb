@@ -101,7 +101,6 @@ Namespace AxMSFlexGridLib
                 .MultiSelect = False
                 .SelectionMode = DataGridViewSelectionMode.CellSelect
                 .BackgroundColor = SystemColors.AppWorkspace
-                .RowTemplate.Height = 18
             End With
             Controls.Add(View)
             AddHandler View.CellMouseEnter, AddressOf View_CellMouseEnter
