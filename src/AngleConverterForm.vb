@@ -39,7 +39,7 @@ Public Class AngleConverterForm
 		ElseIf RadioButton2.Checked = True Then
 			If Val(TextBoxINputBox1.Text) < 0 Then
 				b1 = -Val(TextBoxINputBox1.Text)
-				TextBoxoutputBox1.Text = "-" & Format(PackedDegMinToDegrees(b1), "##0.###########")
+				TextBoxoutputBox1.Text = "-" & FormatDmsString(PackedDegMinToDegrees(b1))
 				TextBoxoutputBox2.Text = Format(DegreesToRadians(-b1), "##0.###########")
 			Else
 				b1 = Val(TextBoxINputBox1.Text)
@@ -61,7 +61,7 @@ L0:
 		On Error GoTo L0
 		If Val(TextBoxINputBox2.Text) < 0 Then
 			a11 = -Val(TextBoxINputBox2.Text)
-			TextBoxoutputBox3.Text = "-" & Format(PackedDegMinToDegrees(RadiansToDegrees(a11)), "##0.###########")
+			TextBoxoutputBox3.Text = "-" & FormatDmsString(PackedDegMinToDegrees(RadiansToDegrees(a11)))
 			TextBoxoutputBox4.Text = "-" & Format(RadiansToDegrees(a11), "##0.###########")
 		Else
 			a11 = Val(TextBoxINputBox2.Text)
