@@ -46,11 +46,12 @@ err:    MsgBox(" 缺少控件文件 【Msflxgrd.ocx】！  ", 16, "错误信息"
             strPath = .RestoreDirectory()
             .FileName = ""
         End With
+        Dim re As System.IO.StreamReader = Nothing
         Try
             If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Dim sR As String = ""
                 ' The file is read as GB2312 so Chinese point names decode correctly.
-                Dim re As New System.IO.StreamReader(OpenFileDialog1.FileName, System.Text.Encoding.GetEncoding("gb2312"))
+                re = New System.IO.StreamReader(OpenFileDialog1.FileName, System.Text.Encoding.GetEncoding("gb2312"))
                 ' Counting starts at 1 because grid row 0 is the header, so n ends as the row
                 ' count including the header.
                 n = 1
@@ -87,6 +88,7 @@ err:    MsgBox(" 缺少控件文件 【Msflxgrd.ocx】！  ", 16, "错误信息"
                 SetRowColor(AxMSFlexGrid1)
             End If
         Catch ex As Exception
+            If re IsNot Nothing Then re.Close()
             Call ButtonClear_Click(sender, e)
             MessageBox.Show(Me, "打开的坐标文件格式错误，请仔细检查！  ", "错误文件信息", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
