@@ -76,6 +76,13 @@ Partial Public Class CalculationForm
             If apvv > 0 And bpvv < 0 Then
                 abv = 360 - abv
             End If
+            '方向在X/Y轴上的处理
+            If bPP = 0 And App < 0 Then ab = 180
+            If bpvv = 0 And apvv < 0 Then abv = 180
+            If App = 0 And bPP > 0 Then ab = 90
+            If apvv = 0 And bpvv > 0 Then abv = 90
+            If App = 0 And bPP < 0 Then ab = 270
+            If apvv = 0 And bpvv < 0 Then abv = 270
             a = PackedDegMinToDegrees(ab) : b = PackedDegMinToDegrees(abv)
             '计算距离
             sp = Math.Sqrt(apv * apv + bpv * bpv)
