@@ -33,6 +33,11 @@ Public Class CollimationForm
             ' input does not throw here.
             D1 = Val(TextBoxD1.Text)
             D2 = Val(TextBoxD2.Text)
+            If D2 = D1 Then
+                MsgBox("远标尺距离不能等于近标尺距离！", MsgBoxStyle.Exclamation, "警告信息")
+                TextBoxD2.Focus()
+                Exit Sub
+            End If
             H1 = Val(TextBoxa1.Text) - Val(TextBoxb1.Text)
             H2 = Val(TextBoxa2.Text) - Val(TextBoxb2.Text)
 
@@ -42,8 +47,8 @@ Public Class CollimationForm
             ' Example: H1=100 and H2=104 give h=2.
             h = (H2 - H1) / 2
             ' The 0.001 scales mm of h over metres of D. With D1=10, D2=40 and h=2: 2*206265/30 =
-            ' 13751, minus 0.00000161*50, times 0.001 gives about 13.8 seconds. If D2 equals D1,
-            ' Double division gives Infinity or NaN and throws nothing, so Catch does not see it.
+            ' 13751, minus 0.00000161*50, times 0.001 gives about 13.8 seconds. D2 equal to D1 is
+            ' stopped above, since Double division would give Infinity or NaN and throw nothing.
             i = (h * ROH / (D2 - D1) - 0.00000161 * (D1 + D2)) * 0.001
             LabelDH.Text = Format((h), "##0.0") & " 毫米"
             Labeli.Text = Format((i), "##0.0") & " 秒"
