@@ -25,6 +25,7 @@ Public Class CoordinateCompatibilityForm
         '打开文件
         Dim i, N As Integer
         Dim a, b As String
+        Dim FileReader As System.IO.StreamReader = Nothing
         Try
             OpenFileDialog1.Title = "请选择要转换的坐标文件"
             OpenFileDialog1.Filter = "文本文件(*.txt)|*.txt|数据文件(*.dat)|*.dat|所有文件(*.*)|*.*"
@@ -38,7 +39,7 @@ Public Class CoordinateCompatibilityForm
                 FileName = OpenFileDialog1.FileName
                 ' File layout: title, calculator, point count, "system,meridian", then one line
                 ' per point. It is read as GB2312.
-                Dim FileReader As New System.IO.StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
+                FileReader = New System.IO.StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
                 Dim data As String
                 'First line is title
                 data = FileReader.ReadLine()
@@ -70,6 +71,7 @@ Public Class CoordinateCompatibilityForm
                 ComboBox1.Text = jingdulo
 
                 ' 读点成果
+                TextBoxPN.Text = ""
                 For i = 1 To N
                     data = FileReader.ReadLine()
                     b = data
@@ -82,6 +84,7 @@ Public Class CoordinateCompatibilityForm
             ButtonClear_Click(sender, e)
             MessageBox.Show(Me, "打开的坐标文件格式错误，请检查文件是否正确！", "错误文件信息", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            If FileReader IsNot Nothing Then FileReader.Close()
             FileClose()
         End Try
 
@@ -106,7 +109,8 @@ Public Class CoordinateCompatibilityForm
             If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, Amacro, False)
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "错误提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -342,6 +346,8 @@ Public Class CoordinateCompatibilityForm
                 dv = Math.Round(Math.Abs(dv * 1000)) / 1000
                 In1(i) = Math.Round(lpn(i) * 1000) / 1000 / dv    ' 相对精度
                 ufvu(i) = bpn(i) - ufv(i)                          ' 推算边与已知边的方位角差
+                If ufvu(i) > 180.0# Then ufvu(i) = ufvu(i) - 360.0#
+                If ufvu(i) < -180.0# Then ufvu(i) = ufvu(i) + 360.0#
                 hms(i) = DegreesToPackedDms(ufvu(i))
                 ' Only the magnitude of the azimuth difference is split into degrees, minutes and
                 ' seconds, so the T column carries no sign.
@@ -366,7 +372,7 @@ Public Class CoordinateCompatibilityForm
 150:
             Next
             '
-            lcm = FilePath + "\" + TestAreaBox.Text + ".TXT"
+            lcm = If(FilePath, My.Computer.FileSystem.SpecialDirectories.MyDocuments) + "\" + TestAreaBox.Text + ".TXT"
             Dim zbxt As String
             Dim AS1 As Double
             ' 输出处理：
