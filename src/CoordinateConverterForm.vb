@@ -382,6 +382,7 @@ ErrorHandle:
                 Call Shell("notepad.exe """ & SaveFileDialog1.FileName & """", AppWinStyle.NormalFocus)
             End If
         Catch
+            MsgBox("输入数据格式有错误，请认真检查！", MsgBoxStyle.Exclamation, "警告信息")
         End Try
     End Sub
 
