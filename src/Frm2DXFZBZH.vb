@@ -62,13 +62,14 @@ Public Class Frm2DXFZBZH
 
                 '获取数据数量
                 n = 0
-                ' The first pass counts lines up to and including the first blank line. The blank
-                ' line itself is counted in n.
+                ' The first pass counts lines up to the first blank line. The blank
+                ' line itself is not counted in n.
                 While Not (ODir.EndOfStream)
                     n = n + 1
                     temp = ODir.ReadLine
 
                     If Trim(temp) = "" Then
+                        n = n - 1
                         Exit While
                     End If
                 End While
@@ -225,10 +226,10 @@ Public Class Frm2DXFZBZH
                 ReDim Sgrp1(N_RowCount), Rx1(N_RowCount), Ry1(N_RowCount), Rx2(N_RowCount), Ry2(N_RowCount)
                 '从DataGridView1中读取数据
                 For i = 1 To N_RowCount
-                    ' A row with an empty point name ends the read. The count is reduced by only
-                    ' one, so rows after it are also left out of the sums.
+                    ' A row with an empty point name ends the read. The count is cut to the rows
+                    ' before it, so rows after it are also left out of the sums.
                     If .Item(1, i - 1).Value = "" Then
-                        N_RowCount = N_RowCount - 1
+                        N_RowCount = i - 1
                         GoTo 30
                     End If
                     Sgrp1(i) = CType(.Item(1, i - 1).Value, String)
@@ -286,10 +287,10 @@ Public Class Frm2DXFZBZH
 
             k = Math.Sqrt(Ax11 ^ 2 + By11 ^ 2) / Kcdt
 
-            ' Atan returns −90..90 degrees. Negative results are shifted by 360 so that TextBoxA
+            ' Atan2 returns −180..180 degrees. Negative results are shifted by 360 so that TextBoxA
             ' shows 0..360.
-            Kaa = Math.Atan(Ax11 / By11) * 57.29577951308238
-            If Kaa > 0 Then
+            Kaa = Math.Atan2(Ax11, By11) * 57.29577951308238
+            If Kaa >= 0 Then
                 Kq = Kaa
             ElseIf Kaa < 0 Then
                 Kq = Kaa + 360
@@ -380,6 +381,7 @@ Public Class Frm2DXFZBZH
         On Error GoTo L0
         Dim inFileName, strT As String
         Dim strOutCsFile() As String
+        Dim PointN As System.IO.StreamReader = Nothing
         ' 设置打开文件对话框。
         With OpenFileDialog1
             .Title = "请选择转换参数文件"
@@ -393,7 +395,7 @@ Public Class Frm2DXFZBZH
         If OpenFileDialog1.ShowDialog = DialogResult.OK Then
             '  给打开文件赋值
             inFileName = OpenFileDialog1.FileName
-            Dim PointN As New System.IO.StreamReader(inFileName)
+            PointN = New System.IO.StreamReader(inFileName)
             strT = PointN.ReadLine()
             strOutCsFile = Split(strT, ",")
             ' Missing lines or commas raise an error, and L0 clears all four parameter boxes.
@@ -415,6 +417,7 @@ Public Class Frm2DXFZBZH
         End If
         Exit Sub
 L0:
+        If PointN IsNot Nothing Then PointN.Close()
         TextBoxDx.Text = ""
         TextBoxDy.Text = ""
         TextBoxK.Text = ""

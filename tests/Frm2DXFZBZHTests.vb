@@ -21,6 +21,15 @@ Public Class Frm2DXFZBZHTests
         End Using
         Dim lines = File.ReadAllLines(Path.ChangeExtension(dxf, Nothing) & "_New.dxf")
         Assert.Equal({" 10", " 498799.065774979", " 20", " 3520501.29842932", "  0"}, lines.Skip(8).Take(5))
+        ' Two points turned by 180 degrees, the file ending in a blank line.
+        Using d As New Dialogs(TestFiles.Write("k2.txt", "K1,1000,1000,5000,5000", "K2,1100,1000,4900,5000", ""))
+            f.ButtonOpen.PerformClick()
+        End Using
+        f.ButtonJS4CS.PerformClick()
+        f.TextBoxX1.Text = "1050"
+        f.TextBoxY1.Text = "1020"
+        f.Button2ZBZH.PerformClick()
+        Assert.Equal({"180.000000000000", "4950.0000", "4980.0000"}, {f.TextBoxA.Text, f.TextBoxX2.Text, f.TextBoxY2.Text})
         f.Close()
     End Sub
 End Class
