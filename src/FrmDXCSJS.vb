@@ -35,8 +35,8 @@ Public Class FrmDXCSJS
         ' Lx1 and Ly1 hold the last Button2 input, or 0 if Button2 was never clicked.
         tx = Lx1 - ex
         ty = Ly1 - ey
-        ShiftXBox.Text = Format(tx, "***0.000")
-        TxtBoxTzy.Text = Format(ty, "***0.000")
+        ShiftXBox.Text = Format(tx, "###0.000")
+        TxtBoxTzy.Text = Format(ty, "###0.000")
     End Sub
 
     ''计算比例参数
@@ -55,8 +55,8 @@ Public Class FrmDXCSJS
             ' For example, 500.000 / 499.800 gives about 1.00040016.
             ex = ldx / Sdx
             ey = ldy / Sdy
-            TxtBoxTex.Text = Format(ex, "***0.00000000000000")
-            TxtBoxTey.Text = Format(ey, "***0.00000000000000")
+            TxtBoxTex.Text = Format(ex, "###0.00000000000000")
+            TxtBoxTey.Text = Format(ey, "###0.00000000000000")
         End If
     End Sub
 

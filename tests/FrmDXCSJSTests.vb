@@ -12,10 +12,10 @@ Public Class FrmDXCSJSTests
         f.Button2.PerformClick()
         Assert.Equal({"500.000", "500.000"}, {f.TxtBoxTLdx.Text, f.TxtBoxTLdy.Text})
         f.Button3.PerformClick()
-        Assert.Equal({"***1.00040016006403", "***0.99960015993603"}, {f.TxtBoxTex.Text, f.TxtBoxTey.Text})
+        Assert.Equal({"1.00040016006403", "0.99960015993603"}, {f.TxtBoxTex.Text, f.TxtBoxTey.Text})
         f.ShiftInputXBox.Text = "12.345" : f.TxtBoxTzy1.Text = "8.765"
         f.Button4.PerformClick()
-        Assert.Equal({"***3377987.655", "***511991.235"}, {f.ShiftXBox.Text, f.TxtBoxTzy.Text})
+        Assert.Equal({"3377987.655", "511991.235"}, {f.ShiftXBox.Text, f.TxtBoxTzy.Text})
         f.Close()
     End Sub
 End Class
