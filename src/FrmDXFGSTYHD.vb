@@ -226,8 +226,10 @@ hed:
         Me.LabelInfo.Text = ""
         Exit Sub
 hed:
-        ' The error path restores the controls so the form remains usable, but it shows no
-        ' message.
+        ' The error path closes the files, restores the controls so the form remains usable,
+        ' and shows the error message.
+        If sr IsNot Nothing Then sr.Close()
+        If swWrite IsNot Nothing Then swWrite.Close()
         Me.GroupBox1.Enabled = True
         Me.GroupBox2.Enabled = True
         Me.GroupBox3.Enabled = True
@@ -237,6 +239,7 @@ hed:
         Me.ButtonClose.Enabled = True
         Me.PictureBox1.Visible = False
         Me.PictureBox2.Visible = False
+        MsgBox(Err.Description, MsgBoxStyle.Critical, "错误信息")
         Exit Sub
     End Sub
 
