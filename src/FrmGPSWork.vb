@@ -17,13 +17,13 @@ Public Class FrmGPSWork
             MsgBox("每点的设站次数！", MsgBoxStyle.Exclamation, "警告信息")
             TxtStatN.Focus()
             Return
-        ElseIf TxtGPSN.Text = "" Then
+        ElseIf TxtGPSN.Text = "" OrElse Val(TxtGPSN.Text) = 0 Then
             MsgBox("GPS接收机台数！", MsgBoxStyle.Exclamation, "警告信息")
             TxtGPSN.Focus()
             Return
         End If
         '时段数
-        TxtC.Text = Math.Round(Val(TxtGPSPoints.Text) * Val(TxtStatN.Text) / Val(TxtGPSN.Text))
+        TxtC.Text = Math.Ceiling(Val(TxtGPSPoints.Text) * Val(TxtStatN.Text) / Val(TxtGPSN.Text))
         '总基线数
         TxtJzong.Text = Math.Round(Val(TxtC.Text) * Val(TxtGPSN.Text) * (Val(TxtGPSN.Text) - 1) / 2)
         '独立基线数
