@@ -51,12 +51,12 @@ Public Class FrmGSTYHD
                 '--------------------------------------------------
                 '先打开文件检测点数
                 n = 0
-                ' n counts every line read, stopping after the first blank one; subtracting one
+                ' n counts the lines read before the first blank one; subtracting one
                 ' below removes the header.
                 Do While Not File.EndOfStream
-                    n = n + 1
                     Str1 = File.ReadLine()
                     If Trim(Str1) = "" Then Exit Do
+                    n = n + 1
                 Loop
                 File.Close()
                 n = n - 1
@@ -260,7 +260,8 @@ l0:
                 r8 = Shell("notepad.exe " & SaveFileDialog1.FileName, AppWinStyle.NormalFocus) '启动记事本
             End If
         Catch
-            ' Any error abandons the report silently and nothing is written.
+            ' Any error abandons the report with a warning and nothing is written.
+            MsgBox("成果数据有错误或文件无法保存，请认真检查！", MsgBoxStyle.Exclamation, "警告信息")
             Exit Sub
         End Try
     End Sub
