@@ -48,6 +48,7 @@ Public Class FrmPinnacleFZCL
         ' Any runtime error in the branches below jumps to Ehd and shows one generic message, such
         ' as a missing file, a short line or a non-numeric field. Each successful branch ends with
         ' Exit Sub so it never reaches that message.
+        Dim openReader As System.IO.StreamReader = Nothing
         On Error GoTo Ehd
         If RadioButton1.Checked = True Then
             If RadioButton5.Checked = True Then
@@ -72,6 +73,7 @@ Public Class FrmPinnacleFZCL
             ' path shorter than four characters makes Strings.Left throw, which lands in Ehd.
             FileDes = Strings.Left(FileStr, Len(FileStr) - 4) & "_基线高差.TXT"
             Dim inifile As New System.IO.StreamReader(FileStr, System.Text.Encoding.GetEncoding("gb2312"))
+            openReader = inifile
             ' The first line holds the record count and a mean elevation. Each following line
             ' holds two names, the heights of A and B, a distance and a value.
             ec = Strings.Split(inifile.ReadLine, ",")
@@ -123,6 +125,7 @@ Public Class FrmPinnacleFZCL
             FileStr = TextBoxJXFile.Text
             FileDes = Strings.Left(FileStr, Len(FileStr) - 4) & "_平均高程面基线.TXT"
             Dim inifile As New System.IO.StreamReader(FileStr, System.Text.Encoding.GetEncoding("gb2312"))
+            openReader = inifile
             ec = Strings.Split(inifile.ReadLine, ",")
             rid = ec(0)
             xj = ec(1)
@@ -202,6 +205,7 @@ Public Class FrmPinnacleFZCL
 
             FileDes = Strings.Left(FileStr, Len(FileStr) - 4) & "_环线坐标平差成果.TXT"
             Dim inifile As New System.IO.StreamReader(FileStr, System.Text.Encoding.GetEncoding("gb2312"))
+            openReader = inifile
 
             ' The first line is a header and is skipped.
             L1 = inifile.ReadLine
@@ -339,6 +343,7 @@ Public Class FrmPinnacleFZCL
             Exit Sub
         End If
 Ehd:
+        If openReader IsNot Nothing Then openReader.Close()
         MsgBox("打开文件错误，请选择正确的观测文件！  ", MsgBoxStyle.Critical, "错误信息")
 
     End Sub
