@@ -185,10 +185,11 @@ Public Class FrmSBDZBJS
         OpenFileDialog1.FilterIndex = 1
         OpenFileDialog1.ReadOnlyChecked = False
         OpenFileDialog1.RestoreDirectory = True
-        OpenFileDialog1.FileName = ""
+        OpenFileDialog1.FileName = FilePath + "\KZD.txt"
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Try
                 sr = New IO.StreamReader(OpenFileDialog1.FileName)   '开始读取文件
+                sr.Close()
                 ' This also moves FilePath, so GCWJ.GC is then written beside the control file.
                 FilePath = System.IO.Path.GetDirectoryName(OpenFileDialog1.FileName)
                 sName = OpenFileDialog1.FileName
@@ -230,6 +231,7 @@ Public Class FrmSBDZBJS
         Dim HH As Integer, gcjg() As Integer, gcsd() As Integer, gcsb() As Integer, gczh() As Integer
 
         '控制坐标文件程序
+        On Error GoTo LR_Err
         ToolStrip1.Enabled = False
         GroupBox1.Enabled = False
         RichTextBoxZBSJ.Text = ""     '清空上次的计算结果
@@ -250,13 +252,15 @@ Public Class FrmSBDZBJS
         p = 0
         '读取控制点文件
         Do While Not FDJ.EndOfStream     '一直循环到文本末尾
+            Stxt = FDJ.ReadLine
+            If Trim(Stxt) = "" Then Exit Do
             p = p + 1
-            strArr = Split(FDJ.ReadLine, ",")
+            strArr = Split(Stxt, ",")
             KZD(p) = Trim(strArr(0))
             Xkzd(p) = Trim(strArr(1))
             Ykzd(p) = Trim(strArr(2))
             Hkzd(p) = Trim(strArr(3))
-            flag1(p) = Trim(strArr(4))
+            If UBound(strArr) >= 4 Then flag1(p) = Trim(strArr(4)) Else flag1(p) = ""
             If FDJ.EndOfStream Then Exit Do
         Loop
         FDJ.Close()
@@ -269,9 +273,9 @@ Public Class FrmSBDZBJS
         SBDWJ = New IO.StreamReader(GCWj)
         jg = 0    '统计观测数据行数
         Do While SBDWJ.EndOfStream = False
-            If Stxt = "" Then Exit Do
             jg = jg + 1
             Stxt = SBDWJ.ReadLine
+            If Stxt = "" Then Exit Do
         Loop
         SBDWJ.Close()
         ' Together with the k > 10 exit below, no more than ten observation lines are ever
@@ -380,7 +384,7 @@ Public Class FrmSBDZBJS
                 Ag6 = Trim(strArr(3))
                 Xieju = Trim(strArr(4))
                 dh = Trim(strArr(5))
-                db = Trim(strArr(6))
+                If UBound(strArr) >= 6 Then db = Trim(strArr(6)) Else db = ""
                 If Not tID = "3" Then
                     MsgBox("观测数据格式有错误，请仔细检查。", MsgBoxStyle.Critical, "错误信息")
                     GoTo LR_Err
@@ -508,7 +512,12 @@ Public Class FrmSBDZBJS
         pID = Shell("notepad.exe """ + bp + """", AppWinStyle.NormalFocus)
         Exit Sub
 LR_Err:
-        SJhz.Close()
+        If Err.Number <> 0 Then MsgBox(Err.Description, vbExclamation, "错误提示")
+        If Not SJhz Is Nothing Then SJhz.Close()
+        If Not FrmSBDZBJS Is Nothing Then FrmSBDZBJS.Close()
+        If Not FDJ Is Nothing Then FDJ.Close()
+        If Not SBDWJ Is Nothing Then SBDWJ.Close()
+        If Not MM Is Nothing Then MM.Close()
         ToolStrip1.Enabled = True
         GroupBox1.Enabled = True
         ToolStripProgressBar1.Value = 0
