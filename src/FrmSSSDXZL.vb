@@ -174,7 +174,7 @@ Public Class FrmSSSDXZL
             BufferArray = Split(FileReader.ReadLine, ",")    ' STN     GCX1,1.500
             SSHzJ1(m) = BufferArray(0)
             HS1(m) = Val(BufferArray(1))                      ' 仪器高
-            SSMbg(m) = Val(BufferArray(2))
+            If UBound(BufferArray) >= 2 Then SSMbg(m) = Val(BufferArray(2))
             Dim SSHn1 As String = Strings.Left(SSHzJ1(m), 3)      ' 站点名
             ' The first 8 characters are the record tag padded with spaces; e.g. "STN     GCX1"
             ' (12 chars) keeps the last 4, "GCX1".
@@ -182,7 +182,7 @@ Public Class FrmSSSDXZL
             BufferArray = Split(FileReader.ReadLine, ",")    '  BS      GCX2,1.600
             SJC1(m) = BufferArray(0)
             HSJG(m) = Val(BufferArray(1))
-            SSMbg(m) = Val(BufferArray(2))
+            If UBound(BufferArray) >= 2 Then SSMbg(m) = Val(BufferArray(2))
             Dim SSHn2 As String = Strings.Left(SJC1(m), 2)      ' 站点名
             SJC2(m) = Strings.Right(SJC1(m), Len(SJC1(m)) - 8)     ' 后视点名称  GCX2
             BufferArray = Split(FileReader.ReadLine, ",")    ' SD      0.002, 90.0254, 98.89
@@ -203,7 +203,7 @@ Public Class FrmSSSDXZL
             SSZhj2(m) = BufferArray(0)
             Jt1szj2(m) = Val(BufferArray(1))
             Jt1jl2(m) = Val(BufferArray(2))
-            Dim SSHn5 As String = Strings.Left(SSZhj2(n), 2)      ' 站点名
+            Dim SSHn5 As String = Strings.Left(SSZhj2(m), 2)      ' 站点名
             Jt1hzj2(m) = Val(Strings.Right(SSZhj2(m), Len(SSZhj2(m)) - 8))     ' 水平方向  253.4954
             BufferArray = Split(FileReader.ReadLine, ",")    ' SS      TC02, 1.600,
             SSTdj2(m) = BufferArray(0)
@@ -231,8 +231,8 @@ Public Class FrmSSSDXZL
             Jt2jl1(m) = Val(BufferArray(2))
             Dim SSHn9 As String = Strings.Left(SSTdj1(m), 2)      ' 站点名
             Jt2hzj1(m) = Val(Strings.Right(SSTdj1(m), Len(SSTdj1(m)) - 8))    ' 水平方向  180.0033
-            ' The block is rejected only when all nine tags differ from the expected ones.
-            If SSHn1 <> "STN" And SSHn2 <> "BS" And SSHn3 <> "SD" And SSHn4 <> "SS" And SSHn5 <> "SD" And SSHn6 <> "SS" And SSHn7 <> "SD" And SSHn8 <> "SS" And SSHn9 <> "SD" Then
+            ' The block is rejected when any of the nine tags differs from the expected one.
+            If SSHn1 <> "STN" Or SSHn2 <> "BS" Or SSHn3 <> "SD" Or SSHn4 <> "SS" Or SSHn5 <> "SD" Or SSHn6 <> "SS" Or SSHn7 <> "SD" Or SSHn8 <> "SS" Or SSHn9 <> "SD" Then
                 GoTo ffff
             End If
         Next
@@ -344,6 +344,10 @@ eeee:
         Exit Sub
 
 ffff:
+        If FileReader IsNot Nothing Then
+            FileReader.Close()
+            Kill(TextFile)
+        End If
         MsgBox("观测数据格式有错误！" & vbNewLine & vbNewLine &
                                 "请对文件数据格式进行仔细检查  ", MsgBoxStyle.Exclamation, "错误信息")
 
