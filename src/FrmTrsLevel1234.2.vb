@@ -294,13 +294,13 @@ errhandler:
             ToolStripStatusLabelINS.Enabled = False
         End If
 
-        If e.KeyChar = "CapsLock" Then
+        If Control.IsKeyLocked(Keys.CapsLock) Then
             ToolStripStatusLabelCAPS.Enabled = True
         Else
             ToolStripStatusLabelCAPS.Enabled = False
         End If
 
-        If e.KeyChar = "NumLock" Then
+        If Control.IsKeyLocked(Keys.NumLock) Then
             ToolStripStatusLabelNUM.Enabled = True
         Else
             ToolStripStatusLabelNUM.Enabled = False
@@ -471,6 +471,7 @@ errhandler:
             MyMsFlexGridArray(RowIndex).Clear()
             MyMsFlexGridArray(RowIndex).Visible = False
         Next RowIndex
+        ListBox1.Items.Clear()
         GroupBox1.Enabled = True
         GroupBox2.Enabled = True
         GroupBox4.Enabled = True
@@ -495,6 +496,7 @@ errhandler:
         MyMSFlexGrid.Visible = True
         MyMSFlexGrid.Height = 800
         ToolStripStatusLabelFile.Text = "打开文件路径"
+        MsgBox("打开文件错误！", MsgBoxStyle.Critical, "错误信息")
 
     End Sub
 End Class
