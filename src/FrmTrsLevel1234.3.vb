@@ -37,7 +37,7 @@ Partial Public Class FrmTrsLevel1234
         '************************
         '******导入文件整理******
         '************************
-        Dim read1 As New System.IO.StreamReader(Wenjianming, System.Text.Encoding.GetEncoding("gb2312"))
+        Dim read1 As New System.IO.StreamReader(Wenjianming, System.Text.Encoding.UTF8)
         LineCount = 0
         Do While Not read1.EndOfStream()
             LineCount = LineCount + 1
@@ -460,6 +460,10 @@ Partial Public Class FrmTrsLevel1234
         ToolStripStatusLabelINS.Text = "INS"
         Exit Sub
 L1:
+        If write IsNot Nothing Then write.Close()
+        If read1 IsNot Nothing Then read1.Close()
+        If read3 IsNot Nothing Then read3.Close()
+        If System.IO.File.Exists(Wenjianming) Then System.IO.File.Delete(Wenjianming)
         MsgBox("观测文件格式有错误！", MsgBoxStyle.Critical, "错误文件")
     End Sub
 
