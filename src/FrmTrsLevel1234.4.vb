@@ -8,8 +8,8 @@ Partial Public Class FrmTrsLevel1234
     ''' arrays and fills one grid per section.
     ''' </summary>
     Private Sub OpenLeicaDNA_GSI()
-        ' Any runtime error jumps to EndGet and ends the import silently, leaving whatever the
-        ' grids and fields already hold.
+        ' Any runtime error jumps to EndGet, which reports the error and ends the import, leaving
+        ' whatever the grids and fields already hold.
         On Error GoTo EndGet
         Dim MySR As New StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
         LineCount = 0
@@ -264,6 +264,11 @@ Partial Public Class FrmTrsLevel1234
         ToolStripStatusLabelINS.Text = "INS"
         ' This is reached only when the whole import finishes, because any error jumps past it.
         InstrumentType = 2
+        Exit Sub
 EndGet:
+        ToolStripStatusProgressBarBFB.Value = 0
+        ToolStripStatusLabelINS.Text = "INS"
+        ToolStripStatusLabelFile.Text = Err.Description
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation)
     End Sub
 End Class
