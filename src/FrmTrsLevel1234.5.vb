@@ -6,9 +6,9 @@ Partial Public Class FrmTrsLevel1234
     ''' parses each record and fills one grid per section with its totals.
     ''' </summary>
     Private Sub OpenLeicaDNA_MDT()
-        ' Any runtime error jumps to L0 and leaves silently. This includes a short line, too few
+        ' Any runtime error jumps to L0, which shows the error and leaves. This includes a short line, too few
         ' fields, an index past the array bounds, or a file with no sections. Grids and list
-        ' entries added so far stay, and the progress bar is not reset.
+        ' entries added so far stay, and the progress bar is reset.
         On Error GoTo L0
         Dim FS As New System.IO.StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
         LineCount = 0
@@ -236,12 +236,15 @@ Partial Public Class FrmTrsLevel1234
         TxtDate.Text = GuanCeRiqi(1)
         TxtStarTime.Text = StarTime(1)
         ListBox1.Focus()
-        ' Throws on an empty list. The handler then exits before the progress bar is reset.
+        ' Throws on an empty list. The handler then shows the error and resets the progress bar.
         ListBox1.SelectedIndex = 0
         ToolStripStatusProgressBarBFB.Value = 0
         ToolStripStatusLabelINS.Text = "INS"
         Exit Sub
 L0:
+        MsgBox("导入水准观测数据出错：" & Err.Description, MsgBoxStyle.Exclamation)
+        ToolStripStatusProgressBarBFB.Value = 0
+        ToolStripStatusLabelINS.Text = "INS"
         Exit Sub
     End Sub
 End Class
