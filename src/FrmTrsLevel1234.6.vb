@@ -9,7 +9,7 @@ Partial Public Class FrmTrsLevel1234
     ''' <summary>
     ''' Reads a file where each station is one B03 row, fills the per-section arrays, builds one
     ''' grid per section, then writes totals and first-section details. Any runtime error jumps to
-    ''' rrrr and leaves silently, so a bad row stops the import partway with no message.
+    ''' rrrr and shows its description, so a bad row stops the import partway with a message.
     ''' </summary>
     Private Sub OpenSJ_CSV1()
         On Error GoTo rrrr
@@ -245,7 +245,7 @@ Partial Public Class FrmTrsLevel1234
             End With
         Next
         ' Only section 1 is shown here. If the file has no section, LineType(1) raises an error
-        ' and the import ends silently.
+        ' and the import ends with a message.
         TxtYQType.Text = YQName
         TxtInstrumentGrade.Text = InstrumentGrade
         TxtInstrumentNumber.Text = InstrumentSerial
@@ -269,13 +269,14 @@ Partial Public Class FrmTrsLevel1234
 
         InstrumentType = 3
         ListBox1.Focus()
-        ' If ListBox1 is empty, this raises an error that the handler swallows.
+        ' If ListBox1 is empty, this raises an error that the handler reports.
         ListBox1.SelectedIndex = 0
         ToolStripStatusProgressBarBFB.Value = 0
         ToolStripStatusLabelINS.Text = "INS"
         Exit Sub
 ' When reached through an error, the progress bar and status labels keep their last values.
 rrrr:
+        MsgBox(Err.Description)
     End Sub
 
     ''' <summary>
@@ -305,9 +306,9 @@ rrrr:
                 PointCount = PointCount + 1
             End If
         Next
-        ' Two B21 rows make one station. CInt rounds halves to even, so 10 rows give 5, 7 rows
-        ' give 4, and 5 rows give 2.
-        PointCount = CInt(PointCount / 2)
+        ' Two B21 rows make one station, rounded up, so 10 rows give 5, 7 rows give 4, and 5
+        ' rows give 3.
+        PointCount = (PointCount + 1) \ 2
         ReDim CezhanSum(SectionCount)
         ReDim CLDengji(SectionCount)
         ReDim LineName(SectionCount)
@@ -508,8 +509,9 @@ rrrr:
         ToolStripStatusProgressBarBFB.Value = 0
         ToolStripStatusLabelINS.Text = "INS"
         Exit Sub
-' Any error lands here and the import stops with no message.
+' Any error lands here and the import stops with a message.
 rrrr:
+        MsgBox(Err.Description)
 
 
     End Sub
