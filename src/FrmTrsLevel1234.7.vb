@@ -7,7 +7,7 @@ Partial Public Class FrmTrsLevel1234
 
     Private Sub OpenTopconDL1()
         Dim backCount, foreCount As Int32
-        ' Any runtime error jumps to Errhandle and leaves the sub without a message, keeping
+        ' Any runtime error jumps to Errhandle and leaves the sub after showing the error, keeping
         ' whatever was filled in up to that point.
         On Error GoTo Errhandle
 
@@ -348,6 +348,7 @@ Partial Public Class FrmTrsLevel1234
 
         Exit Sub
 Errhandle:
+        MsgBox(Err.Description, MsgBoxStyle.Critical)
 
     End Sub
 
