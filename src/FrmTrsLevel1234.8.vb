@@ -9,8 +9,8 @@ Partial Public Class FrmTrsLevel1234
     ''' </summary>
     Private Sub OpenTopconTXT()
         Dim dtST() As String
-        ' Any run-time error jumps to tt and the routine ends without a message. Whatever was
-        ' filled stays, and TPL.TMP remains if the error came before Kill.
+        ' Any run-time error jumps to tt, which shows the message, closes the reader and tries to
+        ' remove TPL.TMP. Whatever was filled stays.
         On Error GoTo tt
 
         SectionCount = 0 '测段和测站计数器归零
@@ -29,7 +29,7 @@ Partial Public Class FrmTrsLevel1234
         ' Working file sits beside the chosen file and is deleted after parsing.
         Dim COMPASXSTR = System.IO.Path.GetDirectoryName(OpenFileDialog1.FileName) & "\TPL.TMP"
 
-        Dim readTextM As New StreamWriter(COMPASXSTR, True)
+        Dim readTextM As New StreamWriter(COMPASXSTR, False)
         For RowIndex = 1 To LineCount
             ' Keeps only section markers and lines over 75 characters, which are the observation
             ' lines. Lines are written trimmed, so a marker matched here at column 4 or 2 starts
@@ -369,12 +369,12 @@ Partial Public Class FrmTrsLevel1234
                 ' Totals already include this station when AddData runs.
                 Call AddData()
             Next PointCount
-            ' Direction always comes from the third kept line, so every section gets the same
-            ' value. A blank fore distance gives "1" and a blank back distance gives "2".
-            If Trim(Mid(dtST(3), 26, 7)) = "" Then
+            ' Direction comes from the section's first reading line. A blank fore distance
+            ' gives "1" and a blank back distance gives "2".
+            If Trim(Mid(SectionFirstReading(dtST2, SectionCount), 26, 7)) = "" Then
                 LineType(SectionCount) = "1"
             End If
-            If Trim(Mid(dtST(3), 16, 7)) = "" Then
+            If Trim(Mid(SectionFirstReading(dtST2, SectionCount), 16, 7)) = "" Then
                 LineType(SectionCount) = "2"
             End If
         Next SectionCount
@@ -448,12 +448,34 @@ Partial Public Class FrmTrsLevel1234
         TxtEndTime.Text = EndTime(1)
         InstrumentType = 4
         ListBox1.Focus()
-        ' With no sections this raises an error, and On Error ends the routine.
+        ' With no sections this raises an error, and On Error jumps to tt.
         ListBox1.SelectedIndex = 0
 
         ToolStripStatusProgressBarBFB.Value = 0
         ToolStripStatusLabelINS.Text = "INS"
+        Exit Sub
 tt:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+        ReleaseTempFile(readText, COMPASXSTR)
     End Sub
+
+    Private Sub ReleaseTempFile(ByVal reader As StreamReader, ByVal tempFile As String)
+        Try
+            If reader IsNot Nothing Then reader.Close()
+            If tempFile <> "" AndAlso File.Exists(tempFile) Then File.Delete(tempFile)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Function SectionFirstReading(ByVal lines() As String, ByVal section As Integer) As String
+        Dim found As Integer = 0
+        For i As Integer = 1 To lines.Length - 3
+            If Microsoft.VisualBasic.Strings.Left(lines(i), 8) = "Leveling" Then
+                found += 1
+                If found = section Then Return lines(i + 2)
+            End If
+        Next
+        Return ""
+    End Function
 
 End Class
