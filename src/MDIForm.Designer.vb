@@ -127,7 +127,7 @@ Partial Class MDIForm
         '
         Me.退出EToolStripMenuItem.Image = CType(resources.GetObject("退出EToolStripMenuItem.Image"), System.Drawing.Image)
         Me.退出EToolStripMenuItem.Name = "退出EToolStripMenuItem"
-        Me.退出EToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
+        Me.退出EToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.F4), System.Windows.Forms.Keys)
         Me.退出EToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
         Me.退出EToolStripMenuItem.Text = "退出[&E]"
         '
