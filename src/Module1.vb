@@ -146,8 +146,8 @@ Module Module1
         azimuth = azimuth * pi / 180
         Dim heightDifference As Double
         Dim horizontalDistance As Double
-        Dim stationX As Double = x + horizontalDistance * Math.Cos(alph)
-        Dim stationY As Double = y + horizontalDistance * Math.Sin(alph)
+        Dim stationX As Double = x + horizontalDistance * Math.Cos(azimuth)
+        Dim stationY As Double = y + horizontalDistance * Math.Sin(azimuth)
         heightDifference = sd * Math.Sin(beta) + StH - RrH
     End Sub
     '//////////////////////////////////////////////////////////////////////////
