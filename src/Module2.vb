@@ -13,8 +13,10 @@ Module Module2
     Public Sub CenterForm(ByVal TheForm As Form)
         Dim er As System.Drawing.Rectangle
         er = System.Windows.Forms.Screen.GetBounds(TheForm)
-        TheForm.Left = (er.Width - TheForm.Width) / 2
-        TheForm.Top = (er.Height - TheForm.Height) / 2
+        ' An MDI child is placed in its parent's client area, whose origin is not the screen's.
+        If TheForm.IsMdiChild Then er.Location = Point.Empty
+        TheForm.Left = er.Left + (er.Width - TheForm.Width) / 2
+        TheForm.Top = er.Top + (er.Height - TheForm.Height) / 2
     End Sub
 
 
@@ -23,8 +25,8 @@ Module Module2
         Dim ScreenHeigh As Long
         Dim StandardWidth As Long
         Dim StandardHeigh As Long
-        Dim ScaleWidth As Long
-        Dim ScaleHeigh As Long
+        Dim ScaleWidth As Double
+        Dim ScaleHeigh As Double
 
         ScreenWidth = My.Computer.Screen.WorkingArea.Size.Width
         ScreenHeigh = My.Computer.Screen.WorkingArea.Size.Height
