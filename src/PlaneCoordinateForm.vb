@@ -66,11 +66,11 @@ Public Class PlaneCoordinateForm
                 ' arrays and the grid. The file is then reopened so parsing starts from the top.
                 n = 0
                 While F1.Peek > -1
-                    n = n + 1
                     J1 = F1.ReadLine
                     If Trim(J1) = "" Then
                         Exit While
                     End If
+                    n = n + 1
                 End While
                 F1.Close()
                 DataGridView1.RowCount = 0
@@ -132,12 +132,13 @@ Public Class PlaneCoordinateForm
         Dim NamePH() As String
         Dim X2(), Y2() As Double
         Dim Arr00() As String
+        Dim F1 As System.IO.StreamReader = Nothing
 
         Try
             If OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                 FileName = OpenFileDialog1.FileName
                 J1 = ""
-                Dim F1 As New System.IO.StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
+                F1 = New System.IO.StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
                 n = 0
                 While Not F1.EndOfStream
                     n = n + 1
@@ -175,6 +176,7 @@ Public Class PlaneCoordinateForm
             End If
             Exit Sub
         Catch ex As Exception
+            If F1 IsNot Nothing Then F1.Close()
             MessageBox.Show(Me, "打开的坐标文件格式错误，请检查文件是否正确！", "错误文件信息", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             FileClose()
@@ -205,7 +207,7 @@ Public Class PlaneCoordinateForm
                 i = 1
                 Do While i <= m
                     If .Item(1, i - 1).Value = "" Then
-                        m = m - 1
+                        m = i - 1
                         Exit Do
                     End If
                     NamePH(i) = .Item(1, i - 1).Value
@@ -262,10 +264,10 @@ Public Class PlaneCoordinateForm
             Ks = VxVy / (FgdY)
             Kc = (Vxx) / FgdY
             k = Sqrt(VxVy ^ 2 + Vxx ^ 2) / FgdY
-            ' This is the principal arctangent, between −90 and 90 degrees. Negative values get
-            ' 360 added, so Kq is shown as a positive angle.
-            Kaa = Atan((VxVy) / (Vxx)) * (180 / PI)
-            If Kaa > 0 Then
+            ' This is the full-circle arctangent, between −180 and 180 degrees. Negative values get
+            ' 360 added, so Kq is shown as a non-negative angle.
+            Kaa = Atan2(VxVy, Vxx) * (180 / PI)
+            If Kaa >= 0 Then
                 Kq = Kaa
             ElseIf Kaa < 0 Then
                 Kq = Kaa + 360
@@ -346,6 +348,7 @@ Public Class PlaneCoordinateForm
         Dim FileName As String
         Dim JP As String
         Dim arr2() As String
+        Dim f As System.IO.StreamReader = Nothing
         ' A missing line or a line without a comma makes arr2(1) fail. L0 then clears all four
         ' boxes, so old and new parameters are never mixed.
         On Error GoTo L0
@@ -357,7 +360,7 @@ Public Class PlaneCoordinateForm
         OpenFileDialog1.FileName = ""
         If OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             FileName = OpenFileDialog1.FileName
-            Dim f As New System.IO.StreamReader(FileName)
+            f = New System.IO.StreamReader(FileName)
             JP = ""
             JP = f.ReadLine
             arr2 = Split(JP, ",")
@@ -375,6 +378,7 @@ Public Class PlaneCoordinateForm
         End If
         Exit Sub
 L0:
+        If f IsNot Nothing Then f.Close()
         TextBoxP.Text = ""
         TextBoxQ.Text = ""
         TextBoxK.Text = ""
@@ -396,7 +400,7 @@ L0:
             Exit Sub
         End If
         ' This is an implicit String-to-Double conversion. Non-numeric text jumps to L0, which
-        ' ends without a message and keeps the rows already converted.
+        ' shows a message and keeps the rows already converted.
         p = TextBoxP.Text '坐标转换参数
         Q = TextBoxQ.Text
         k = TextBoxK.Text
@@ -420,12 +424,14 @@ L0:
                 .Item(5, i - 1).Value = Format(Y1, "#0.0000")
             Next i
         End With
+        Exit Sub
 L0:
+        MsgBox("转换参数格式错误，请认真检查！", MsgBoxStyle.Exclamation, "错误信息")
     End Sub
 
     ''' <summary>
     ''' Builds a fixed-width report from both grids, saves it, and opens it in Notepad. Any error
-    ''' ends the handler silently.
+    ''' ends the handler with a message.
     ''' </summary>
     Private Sub ButtonSaveZHCG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSaveZHCG.Click
         Dim FilePathName As String
@@ -495,6 +501,7 @@ L0:
                 aa = Shell("notepad.exe """ & SaveFileDialog1.FileName & """", AppWinStyle.NormalFocus)
             End If
         Catch ex As Exception
+            MsgBox("保存坐标转换成果文件错误！", MsgBoxStyle.Exclamation, "错误信息")
         End Try
     End Sub
 

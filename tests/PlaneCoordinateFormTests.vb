@@ -27,6 +27,13 @@ Public Class PlaneCoordinateFormTests
         End Using
         Assert.Equal("3382017.2499 505019.4676 3384516.7714 510270.6577", result())
         Assert.Contains("  T2         3384500.2500   510250.7500   3384516.7714    510270.6577", File.ReadAllText(cg))
+        ' Two common points turned by 180 degrees, the file ending in a blank line.
+        Using d As New Dialogs(TestFiles.Write("g2.txt", "A1,1000,1000,5000,5000", "A2,1100,1000,4900,5000", ""))
+            f.ButtonOpen1.PerformClick()
+        End Using
+        f.ButtonJs4CS.PerformClick()
+        f.ButtonZBZH.PerformClick()
+        Assert.Equal("-3376000.0000 -499000.0000 -3378500.2500 -504250.7500", result())
         f.Close()
     End Sub
 End Class
