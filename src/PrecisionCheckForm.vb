@@ -136,7 +136,7 @@ Public Class PrecisionCheckForm
         OpenFileDialog1.ReadOnlyChecked = False
         OpenFileDialog1.RestoreDirectory = True
         OpenFileDialog1.FileName = ""
-        Dim objReader As System.IO.StreamReader
+        Dim objReader As System.IO.StreamReader = Nothing
         Try
             If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 FileName = OpenFileDialog1.FileName
@@ -201,6 +201,7 @@ Public Class PrecisionCheckForm
             MessageBox.Show(Me, "打开的坐标文件格式错误，请仔细检查！  ", "错误文件信息", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         Finally
+            If objReader IsNot Nothing Then objReader.Close()
             FileClose()
         End Try
         Me.TextBoxBaoGao.Text = ""
@@ -265,6 +266,8 @@ Public Class PrecisionCheckForm
                 End With
                 objReader.Close()
                 Me.ButtonJSVxy.Enabled = True
+                Me.ButtonOutBG.Enabled = False
+                Me.ButtonOutEXCELPMZB.Enabled = False
             End If
             MsgBox("试用版最多计算3个点，如果正常使用本软件，请与作者联系。", MsgBoxStyle.Exclamation, "温馨提示")
         Catch ex As Exception
@@ -497,8 +500,10 @@ errhd:  MsgBox("原坐标数据或检查坐标数据有错误！", MsgBoxStyle.E
 ' Any failure after this point closes the workbook and quits Excel, so no hidden Excel instance is
 ' left from this run.
 Errhd:
-        myBook.Close()
+        If Not myBook Is Nothing Then myBook.Close()
         myExcel.Quit()
+        MsgBox("导出EXCEL时发生错误！", MsgBoxStyle.Exclamation, "错误提示")
+        Me.LabelDaoChuEXCEL.Text = ""
         Me.ButtonOpen1.Enabled = True
         Me.ButtonOpen2.Enabled = True
         Me.ButtonJSVxy.Enabled = True
@@ -517,13 +522,13 @@ Errhd:
         OpenFileDialog1.ReadOnlyChecked = False
         OpenFileDialog1.RestoreDirectory = True
         OpenFileDialog1.FileName = ""
+        Dim objReader As System.IO.StreamReader = Nothing
 
         Try
             If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 FileName = OpenFileDialog1.FileName
                 FilePath = System.IO.Path.GetDirectoryName(OpenFileDialog1.FileName)
                 Me.strLine = ""
-                Dim objReader As System.IO.StreamReader
                 objReader = New System.IO.StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
                 Me.i = 1
                 Do While objReader.EndOfStream <> True
@@ -584,6 +589,7 @@ Errhd:
             MessageBox.Show(Me, "打开的坐标文件格式错误，请仔细检查！  ", "错误文件信息", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         Finally
+            If objReader IsNot Nothing Then objReader.Close()
             FileClose()
         End Try
 
@@ -697,6 +703,8 @@ Errhd:
             '///////////////////////////////////////////
             Me.ButtonOutDistBG.Enabled = True
             Me.ButtonOutEXCELDist.Enabled = True
+            Me.ButtonOutHeightBG.Enabled = False
+            Me.ButtonOutEXCELHeight.Enabled = False
         End With
         Exit Sub
 errhd:  MsgBox("边长检查数据有错误！", MsgBoxStyle.Exclamation, "错误信息")
@@ -826,13 +834,16 @@ errhd:  MsgBox("边长检查数据有错误！", MsgBoxStyle.Exclamation, "错�
         Exit Sub
 
 Errhd:
-        myBook.Close()
+        If Not myBook Is Nothing Then myBook.Close()
         myExcel.Quit()
+        MsgBox("导出EXCEL时发生错误！", MsgBoxStyle.Exclamation, "错误提示")
+        Me.LabelDaoChuEXCEL.Text = ""
         Me.ButtonDistOpen.Enabled = True
         Me.ButtonJSDist.Enabled = True
         Me.ButtonOutEXCELDist.Enabled = True
         Me.ButtonOutDistBG.Enabled = True
         Me.ButtonClose.Enabled = True
+        Me.ProgressBar1.Visible = False
         Exit Sub
     End Sub
 
@@ -871,13 +882,13 @@ Errhd:
         OpenFileDialog1.ReadOnlyChecked = False
         OpenFileDialog1.RestoreDirectory = True
         OpenFileDialog1.FileName = ""
+        Dim objReader As System.IO.StreamReader = Nothing
 
         Try
             If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 FileName = OpenFileDialog1.FileName
                 FilePath = System.IO.Path.GetDirectoryName(OpenFileDialog1.FileName)
                 Me.strLine = ""
-                Dim objReader As System.IO.StreamReader
                 objReader = New System.IO.StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
                 Me.i = 1
                 Do While objReader.EndOfStream <> True
@@ -932,14 +943,15 @@ Errhd:
             MessageBox.Show(Me, "打开的坐标文件格式错误，请仔细检查！  ", "错误文件信息", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         Finally
+            If objReader IsNot Nothing Then objReader.Close()
             FileClose()
         End Try
     End Sub
 
 
     ''' <summary>
-    ''' This shares md, mmd, pd, maxd2, mind2 and d1 to d4 with the distance tab. Whichever of the
-    ''' two was computed last feeds both tabs' reports and Excel sheets.
+    ''' This shares md, mmd, pd, maxd2, mind2 and d1 to d4 with the distance tab. Computing either
+    ''' one disables the other tab's report and export until that tab is computed again.
     ''' </summary>
     Private Sub ButtonJSHeight_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonJSHeight.Click
         On Error GoTo errhd
@@ -1033,6 +1045,8 @@ Errhd:
             '///////////////////////////////////////////
             Me.ButtonOutHeightBG.Enabled = True
             Me.ButtonOutEXCELHeight.Enabled = True
+            Me.ButtonOutDistBG.Enabled = False
+            Me.ButtonOutEXCELDist.Enabled = False
         End With
         Exit Sub
 errhd:  MsgBox("高程检查数据有错误！", MsgBoxStyle.Exclamation, "错误信息")
@@ -1149,14 +1163,16 @@ errhd:  MsgBox("高程检查数据有错误！", MsgBoxStyle.Exclamation, "错�
         Exit Sub
 
 Errhd:
-        myBook.Close()
+        If Not myBook Is Nothing Then myBook.Close()
         myExcel.Quit()
         MsgBox("导出EXCEL时发生错误！", MsgBoxStyle.Exclamation, "错误提示")
+        Me.LabelDaoChuEXCEL.Text = ""
         Me.ButtonHeightOpen.Enabled = True
         Me.ButtonJSHeight.Enabled = True
         Me.ButtonOutEXCELHeight.Enabled = True
         Me.ButtonOutHeightBG.Enabled = True
         Me.ButtonClose.Enabled = True
+        Me.ProgressBar1.Visible = False
 
         Exit Sub
     End Sub
