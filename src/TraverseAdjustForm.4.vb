@@ -32,10 +32,10 @@ Partial Public Class TraverseAdjustForm
         strtmp = strtmp & "（无定向导线）"
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, strtmp, False)
+            ' The file name is wrapped in quotes so a path with spaces reaches Notepad as one
+            ' argument. Style 1 opens the window normally with focus.
+            ex = Shell("notepad.exe """ & SaveFileDialog1.FileName & """", 1)
         End If
-        ' The file name is wrapped in quotes so a path with spaces reaches Notepad as one
-        ' argument. Style 1 opens the window normally with focus.
-        ex = Shell("notepad.exe """ & SaveFileDialog1.FileName & """", 1)
 
     End Sub
 
@@ -54,7 +54,7 @@ Partial Public Class TraverseAdjustForm
             FilePath = System.IO.Path.GetDirectoryName(OpenFileDialog1.FileName)
             FileName = OpenFileDialog1.FileName
 
-            Dim ff As System.IO.StreamReader                      '声明一个读入流变量ff。
+            Dim ff As System.IO.StreamReader = Nothing            '声明一个读入流变量ff。
             Dim tmp As String
 
             Try
@@ -112,6 +112,7 @@ Partial Public Class TraverseAdjustForm
 
                 ff.Close()
             Catch eX As Exception
+                If ff IsNot Nothing Then ff.Close()
                 MessageBox.Show(eX.Message, "错误提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
@@ -159,8 +160,8 @@ Partial Public Class TraverseAdjustForm
         strtmp = strtmp & "（附合导线）"
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, strtmp, False)
+            ex = Shell("notepad.exe """ & SaveFileDialog1.FileName & """", 1)
         End If
-        ex = Shell("notepad.exe """ & SaveFileDialog1.FileName & """", 1)
     End Sub
 
 End Class
