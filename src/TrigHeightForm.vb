@@ -40,9 +40,9 @@ Public Class TrigHeightForm
             FilePath = System.IO.Path.GetDirectoryName(OpenFileDialog1.FileName) '获取打开文件的路径
             FileName = OpenFileDialog1.FileName '获取打开文件的文件名+路径
             '''''''利用Try语句检测文件是否能正常打开、如果有错误的话，这里检测到错误，跳转到Catch语句。
+            Dim fs As System.IO.StreamReader = Nothing
             Try
                 Dim Line As String
-                Dim fs As System.IO.StreamReader
                 fs = New System.IO.StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
                 TextBox1XLName.Text = fs.ReadLine()
                 TextBox1JSZ.Text = fs.ReadLine()
@@ -75,6 +75,7 @@ Public Class TrigHeightForm
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "错误提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
+                If fs IsNot Nothing Then fs.Close()
                 FileClose() '文件关闭
             End Try
         Else
@@ -120,9 +121,9 @@ Public Class TrigHeightForm
             FilePath = System.IO.Path.GetDirectoryName(OpenFileDialog1.FileName) '获取打开文件的路径
             FileName = OpenFileDialog1.FileName '获取打开文件的文件名+路径
             '''''''利用Try语句检测文件是否能正常打开、如果有错误的话，这里检测到错误，跳转到Catch语句。
+            Dim fs As System.IO.StreamReader = Nothing
             Try
                 Dim Line As String
-                Dim fs As System.IO.StreamReader
                 fs = New System.IO.StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
                 TextBox2XLName.Text = fs.ReadLine()
                 TextBox2JSZ.Text = fs.ReadLine()
@@ -155,6 +156,7 @@ Public Class TrigHeightForm
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "错误提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
+                If fs IsNot Nothing Then fs.Close()
                 FileClose() '文件关闭
             End Try
         Else
@@ -273,7 +275,8 @@ Public Class TrigHeightForm
             ReDim DR(n), dh(n), sjgc1(n), Dhm2(n), Dhsum(n), Dk1(n), fangxiangjiao2(n), Dhm1(n), DRxg1(n), DRxg2(n), fangxiangjiao1(n)
             Dim i As Integer
             ' The report goes to FilePath, which is set only by the Open handlers. It therefore
-            ' lands beside the last opened observation file and is named after the line name.
+            ' lands beside the last opened observation file, or in My Documents when none was
+            ' opened, and is named after the line name.
             Dim reportFile As String
             '
             For i = 1 To n
@@ -295,7 +298,7 @@ Public Class TrigHeightForm
             xzb = sLine(1)
             yzb = sLine(2)
             '
-            reportFile = FilePath & "\" & TextBox1XLName.Text & ".TXT" '获得文件名
+            reportFile = If(FilePath, My.Computer.FileSystem.SpecialDirectories.MyDocuments) & "\" & TextBox1XLName.Text & ".TXT" '获得文件名
             '计算使用的变量
             Dim B, P, DRMGc As Double
             B = Val(ComboBox11.Text)
@@ -468,12 +471,12 @@ Public Class TrigHeightForm
                 ' The return height difference has the opposite sign, so the mean is (forward -
                 ' return) / 2. With one direction missing, that direction's value alone is used,
                 ' with the return value negated.
-                If fangxiangjiao1(i) = 0 Then
+                If fangxiangjiao1(i) = 0 And fangxiangjiao2(i) = 0 Then
+                    dh(i) = 0
+                ElseIf fangxiangjiao1(i) = 0 Then
                     dh(i) = -Dhm2(i)
                 ElseIf fangxiangjiao2(i) = 0 Then
                     dh(i) = Dhm1(i)
-                ElseIf fangxiangjiao1(i) = 0 And fangxiangjiao2(i) = 0 Then
-                    dh(i) = 0
                 Else : dh(i) = (Dhm1(i) - Dhm2(i)) / 2.0
                 End If
                 '
@@ -654,7 +657,7 @@ Public Class TrigHeightForm
             xzb = sLine(1)
             yzb = sLine(2)
             '
-            reportFile = FilePath & "\" & TextBox2XLName.Text & ".TXT" '获得文件名
+            reportFile = If(FilePath, My.Computer.FileSystem.SpecialDirectories.MyDocuments) & "\" & TextBox2XLName.Text & ".TXT" '获得文件名
             '计算使用的变量
             Dim B, P, DRMGc As Double
             B = Val(ComboBox21.Text)
@@ -800,12 +803,12 @@ Public Class TrigHeightForm
                 End If
                 Dhm1(i) = Dxj(i) * Math.Sin(DegreesToRadiansObject(fangxiangjiao1(i))) + Da1(i) - Da2(i) + DR(i) * DR(i) * DtaysinB
                 Dhm2(i) = Dxj(i) * Math.Sin(DegreesToRadiansObject(fangxiangjiao2(i))) + Dc1(i) - Dc2(i) + DR(i) * DR(i) * DtaysinB
-                If fangxiangjiao1(i) = 0 Then
+                If fangxiangjiao1(i) = 0 And fangxiangjiao2(i) = 0 Then
+                    dh(i) = 0
+                ElseIf fangxiangjiao1(i) = 0 Then
                     dh(i) = -Dhm2(i)
                 ElseIf fangxiangjiao2(i) = 0 Then
                     dh(i) = Dhm1(i)
-                ElseIf fangxiangjiao1(i) = 0 And fangxiangjiao2(i) = 0 Then
-                    dh(i) = 0
                 Else : dh(i) = (Dhm1(i) - Dhm2(i)) / 2.0
                 End If
                 '
