@@ -6,7 +6,7 @@ Public Class FrmTIP
         On Error GoTo L0
         CenterForm(Me)
         TipFile = Application.StartupPath + "\TIPOFDAY.txt"
-        If Not CBool(TipFile) Then
+        If Not File.Exists(TipFile) Then
             TextBoxTIP.Text = "欢迎使用" & Chr(13) & Chr(10) & Chr(13) & Chr(10) & "【常用测量计算系统】"
         End If
 L0:
@@ -18,6 +18,7 @@ L0:
 
     Private Sub ButtonNextTip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNextTip.Click
         Dim LineStr As String
+        If Not File.Exists(TipFile) Then Exit Sub
         TextBoxTIP.Text = ""
         ' The change log must be saved as GB2312, or its Chinese text shows garbled.
         Dim Sr As New IO.StreamReader(TipFile, System.Text.Encoding.GetEncoding("gb2312"))
