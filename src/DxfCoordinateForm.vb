@@ -239,9 +239,9 @@ Public Class DxfCoordinateForm
         Kc = L33 / M22
         k = Math.Sqrt((L44 ^ 2 + L33 ^ 2)) / M22
         ' 57.29577951308238 is 180/π; L44/L33 equals Ks/Kc, so this is the rotation in degrees.
-        Kaa = Math.Atan(L44 / L33) * 57.29577951308238
+        Kaa = Math.Atan2(L44, L33) * 57.29577951308238
         ''计算K角度，以°为单位
-        If Kaa > 0 Then
+        If Kaa >= 0 Then
             Kq = Kaa
         ElseIf Kaa < 0 Then
             ' A negative angle is brought into 0 to 360, e.g. −0.5 becomes 359.5.

@@ -502,12 +502,11 @@ l0:
                 Ks = gdyc1 / hhfc1
                 Kc = gdyc2 / hhfc1
                 k = Math.Sqrt((gdyc1) ^ 2 + (gdyc2) ^ 2) / hhfc1
-                ' Kaa is atan(Ks/Kc) in degrees and always lies within −90..90. In the example
-                ' gdyc2 = 0, the Double division gives +Infinity and Atan returns 90, so α = 90°.
-                Kaa = Math.Atan(gdyc1 / gdyc2) * 57.29577951308238#
-                ' Negative angles are moved into 270..360 so TextBoxA shows a positive angle. A
-                ' Kaa of exactly 0 leaves Kq holding its previous value.
-                If Kaa > 0 Then
+                ' Kaa is the angle of (Kc, Ks) in degrees and lies within −180..180. In the example
+                ' Kc = 0 and Ks = 1, so α = 90°.
+                Kaa = Math.Atan2(gdyc1, gdyc2) * 57.29577951308238#
+                ' Negative angles are moved into 180..360 so TextBoxA shows a non-negative angle.
+                If Kaa >= 0 Then
                     Kq = Kaa
                 ElseIf Kaa < 0 Then
                     Kq = Kaa + 360
@@ -603,8 +602,8 @@ l0:
                 Ks = gdyc1 / hhfc1
                 Kc = gdyc2 / hhfc1
                 k = Math.Sqrt((gdyc1) ^ 2 + (gdyc2) ^ 2) / hhfc1
-                Kaa = Math.Atan(gdyc1 / gdyc2) * 57.29577951308238#
-                If Kaa > 0 Then
+                Kaa = Math.Atan2(gdyc1, gdyc2) * 57.29577951308238#
+                If Kaa >= 0 Then
                     Kq = Kaa
                 ElseIf Kaa < 0 Then
                     Kq = Kaa + 360
@@ -691,8 +690,8 @@ l0:
                 Ks = gdyc1 / hhfc1
                 Kc = gdyc2 / hhfc1
                 k = Math.Sqrt((gdyc1) ^ 2 + (gdyc2) ^ 2) / hhfc1
-                Kaa = Math.Atan(gdyc1 / gdyc2) * 57.29577951308238#
-                If Kaa > 0 Then
+                Kaa = Math.Atan2(gdyc1, gdyc2) * 57.29577951308238#
+                If Kaa >= 0 Then
                     Kq = Kaa
                 ElseIf Kaa < 0 Then
                     Kq = Kaa + 360
@@ -795,8 +794,8 @@ l0:
                 Ks = gdyc1 / hhfc1
                 Kc = gdyc2 / hhfc1
                 k = Math.Sqrt((gdyc1) ^ 2 + (gdyc2) ^ 2) / hhfc1
-                Kaa = Math.Atan(gdyc1 / gdyc2) * 57.29577951308238#
-                If Kaa > 0 Then
+                Kaa = Math.Atan2(gdyc1, gdyc2) * 57.29577951308238#
+                If Kaa >= 0 Then
                     Kq = Kaa
                 ElseIf Kaa < 0 Then
                     Kq = Kaa + 360
