@@ -52,9 +52,9 @@ Public Class DxfCoordinateForm
                 ' below can be sized; the file is then reopened to read from the start.
                 n = 0
                 Do While Sread.EndOfStream = False
-                    n = n + 1
                     RT = Sread.ReadLine()
                     If Trim(RT) = "" Then Exit Do
+                    n = n + 1
                 Loop
                 Sread.Close()
                 DataGridView1.RowCount = 0

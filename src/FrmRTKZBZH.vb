@@ -299,12 +299,12 @@ l0:
                 Dim objReader As StreamReader
                 objReader = New StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
                 n = 0
-                ' The first pass only counts lines. It stops at the first blank line and counts
-                ' that line too. Example: two data lines followed by a blank line give n = 3.
+                ' The first pass only counts lines. It stops at the first blank line, which is
+                ' not counted. Example: two data lines followed by a blank line give n = 2.
                 While Not (objReader.EndOfStream)
-                    n = n + 1
                     curLine = objReader.ReadLine
                     If Trim(curLine) = "" Then Exit While
+                    n = n + 1
                 End While
                 objReader.Close()
                 '----------------------------------
@@ -959,9 +959,9 @@ l0:
                 objReader = New StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
                 n = 0
                 While Not (objReader.EndOfStream)
-                    n = n + 1
                     curLine = objReader.ReadLine
                     If Trim(curLine) = "" Then Exit While
+                    n = n + 1
                 End While
                 objReader.Close()
 
