@@ -182,8 +182,8 @@ Public Class DxfCoordinateForm
             n = .RowCount
             ReDim str(n), x1(n), y1(n), h1(n), x2(n), y2(n), h2(n), dhs(n)
             For i = 1 To n
-                ' An empty name stops the read and lowers the point count by one.
-                If .Item(1, i - 1).Value = "" Then n = n - 1 : GoTo 30
+                ' An empty name stops the read and cuts the point count to the rows before it.
+                If .Item(1, i - 1).Value = "" Then n = i - 1 : GoTo 30
                 str(i) = .Item(1, i - 1).Value
                 x1(i) = Val(.Item(2, i - 1).Value)
                 y1(i) = Val(.Item(3, i - 1).Value)
