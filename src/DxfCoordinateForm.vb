@@ -306,6 +306,7 @@ Public Class DxfCoordinateForm
     End Sub
 
     Private Sub ButtonInCS_Click(sender As Object, e As EventArgs) Handles ButtonInCS.Click
+        Dim sr As IO.StreamReader = Nothing
         On Error GoTo 10
         OpenFileDialog1.Title = "请选择转换参数文件"
         OpenFileDialog1.Filter = "文本文件(*.txt)|*.txt|数据文件(*.dat)|*.dat|所有文件(*.*)|*.*" 'FilterIndex属性用于选择初始的过滤器
@@ -316,7 +317,7 @@ Public Class DxfCoordinateForm
         '文件对话框
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim Reid = OpenFileDialog1.FileName
-            Dim sr As IO.StreamReader = New IO.StreamReader(Reid)
+            sr = New IO.StreamReader(Reid)
             ' The file must hold the five lines written by ButtonSVCS in the same order; only the
             ' field after the first comma on each line is used.
             Dim text As String = sr.ReadLine '读入第一行到字符串
@@ -341,6 +342,7 @@ Public Class DxfCoordinateForm
         End If
         Exit Sub
 10:
+        If sr IsNot Nothing Then sr.Close()
         ' Only the four plane parameter boxes are cleared here.
         TextBoxDx.Text = "" : TextBoxDy.Text = "" : TextBoxK.Text = "" : TextBoxA.Text = ""
         MsgBox("导入的转换参数文件错误！", MsgBoxStyle.Exclamation, "错误信息")
@@ -555,7 +557,11 @@ Public Class DxfCoordinateForm
         GroupBox1.Enabled = True : GroupBox2.Enabled = True : GroupBox3.Enabled = True : GroupBox4.Enabled = True : GroupBox5.Enabled = True
         Exit Sub
 1:      '出现错误时恢复界面
-        ' On error the form is closed before the controls are re-enabled.
+        ' On error the files are closed, the error is shown and the form is closed before the
+        ' controls are re-enabled.
+        If Sread IsNot Nothing Then Sread.Close()
+        If Write IsNot Nothing Then Write.Close()
+        MsgBox(Err.Description, MsgBoxStyle.Critical, "错误信息")
         Close()
         ButtonOpen.Enabled = True : ButtonJS4CS.Enabled = True : ButtonSVCS.Enabled = True : ButtonInCS.Enabled = True
         Button3ZBZH.Enabled = True : Button3DXFZH.Enabled = True : ButtonClose.Enabled = True

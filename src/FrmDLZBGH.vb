@@ -26,6 +26,7 @@ Public Class FrmDLZBGH
     ''' elevation, control parameter"; then one "name,X,Y" line per point.
     ''' </summary>
     Private Sub ButtonOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOpen.Click
+        Dim Sr As System.IO.StreamReader = Nothing
         Try
 
             '设置文件筛选器  
@@ -39,7 +40,7 @@ Public Class FrmDLZBGH
                 FilePath = Path.GetDirectoryName(OpenFileDialog1.FileName)
                 FileName = OpenFileDialog1.FileName
                 ' The file is read as GB2312.
-                Dim Sr As New System.IO.StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
+                Sr = New System.IO.StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
                 Dim cqbh As String
                 Dim JSZ As String
                 Dim Str2() As String
@@ -85,6 +86,7 @@ Public Class FrmDLZBGH
                 Sr.Close()
             End If
         Catch ex As Exception
+            If Sr IsNot Nothing Then Sr.Close()
             FileClose()
             ' On any read failure the input fields are cleared.
             ButtonClear_Click(sender, e)

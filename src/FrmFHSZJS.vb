@@ -14,7 +14,7 @@ Public Class FrmFHSZJS
 
     ' 单程附合水准平差 - - 打开
     Private Sub Button1Open_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1Open.Click
-        Dim fr As System.IO.StreamReader
+        Dim fr As System.IO.StreamReader = Nothing
         ' Split replaces this array, so its declared size does not matter. Every later index into
         ' it needs the split line to have enough comma-separated fields, otherwise it throws and
         ' the Catch below shows the message.
@@ -75,6 +75,7 @@ Public Class FrmFHSZJS
 
                 fr.Close()
             Catch err As Exception
+                If fr IsNot Nothing Then fr.Close()
                 MessageBox.Show(err.Message, "错误提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Else
@@ -127,7 +128,7 @@ Public Class FrmFHSZJS
 
     ' 往返附合水准平差 - -打开
     Private Sub Button2Open_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2Open.Click
-        Dim fr As System.IO.StreamReader
+        Dim fr As System.IO.StreamReader = Nothing
         Dim Lines(2) As String
         Dim str As String = ""
         Dim i, gs As Integer
@@ -174,6 +175,7 @@ Public Class FrmFHSZJS
 
                 fr.Close()
             Catch err As Exception
+                If fr IsNot Nothing Then fr.Close()
                 MessageBox.Show(err.Message, "错误提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Else

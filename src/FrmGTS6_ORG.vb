@@ -348,9 +348,11 @@ L0:
         SFileNmae = Shell("notepad.exe """ + ORGWj + """", AppWinStyle.NormalFocus)   '打开.ORG文件
 
         Exit Sub
-' Every runtime error in the conversion ends here: the temporary copy is deleted, the message is
-' shown and the form closes.
+' Every runtime error in the conversion ends here: the .ORG writers are closed, the temporary copy
+' is deleted, the message is shown and the form closes.
 L7:
+        If SW1 IsNot Nothing Then SW1.Close()
+        If SW2 IsNot Nothing Then SW2.Close()
         Kill(SSSWj)
         MsgBox("数据格式错误！ 提示如下: " + vbCrLf + vbCrLf + "定向时没有测量距离，请在第 " + CStr(F) + " 行定向点的行尾追加一个逗号！ ", vbExclamation, "提示信息")
         Close()

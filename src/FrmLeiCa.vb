@@ -13,7 +13,7 @@ Public Class FrmLeiCa
         OpenFileDialog1.FileName = ""
 
         Dim TxtLine As String, ttstr() As String
-        Dim STream As System.IO.StreamReader
+        Dim STream As System.IO.StreamReader = Nothing
         Try
             If OpenFileDialog1.ShowDialog = DialogResult.OK Then
                 TxtFn = OpenFileDialog1.FileName
@@ -47,6 +47,7 @@ Public Class FrmLeiCa
 
             STream.Close()
         Catch ex As Exception
+            If STream IsNot Nothing Then STream.Close()
             MessageBox.Show(Me, "打开的徕卡观测文件错误，请检查文件是否正确！", "错误文件信息", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

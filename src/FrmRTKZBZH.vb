@@ -282,6 +282,7 @@ l0:
         OpenFileDialog1.ReadOnlyChecked = False
         OpenFileDialog1.RestoreDirectory = True
         OpenFileDialog1.FileName = ""
+        Dim objReader As StreamReader = Nothing
         Try
             If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Dim FileName As String = OpenFileDialog1.FileName
@@ -296,7 +297,6 @@ l0:
                 '----------------
                 Dim curLine As String = ""
                 '---------获取文件行数---------
-                Dim objReader As StreamReader
                 objReader = New StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
                 n = 0
                 ' The first pass only counts lines. It stops at the first blank line, which is
@@ -417,6 +417,7 @@ l0:
 
             MsgBox("试用版最多计算3个点，如果正常使用本软件，请与作者联系。", vbExclamation, "温馨提示")
         Catch ex As Exception
+            If objReader IsNot Nothing Then objReader.Close()
             ' Two rows is the smallest grid with a header and one data row.
             AxMSFlexGrid1.Rows = 2
             MessageBox.Show(Me, "打开转换公共点文件错误，请检查文件是否正确！", "错误文件信息", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -889,6 +890,7 @@ L0:
     ''' comma by ButtonSaveCS stays in the text.
     ''' </summary>
     Private Sub ButtonInCS_Click(sender As Object, e As EventArgs) Handles ButtonInCS.Click
+        Dim MyReader As System.IO.StreamReader = Nothing
         On Error GoTo l0
         OpenFileDialog1.Title = "请选择转换四参数文件"
         OpenFileDialog1.Filter = "文本文件(*.txt)|*.txt|数据文件(*.dat)|*.dat|所有文件(*.*)|*.*"
@@ -900,7 +902,7 @@ L0:
         Dim Conditions() As String
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim FileName As String = OpenFileDialog1.FileName
-            Dim MyReader As New System.IO.StreamReader(FileName)
+            MyReader = New System.IO.StreamReader(FileName)
             str1 = MyReader.ReadLine
             Conditions = Split(str1, ",")
             TextBoxP.Text = Conditions(1)
@@ -920,6 +922,7 @@ L0:
         End If
         Exit Sub
 l0:
+        If MyReader IsNot Nothing Then MyReader.Close()
         TextBoxP.Text = ""
         TextBoxQ.Text = ""
         TextBoxK.Text = ""
@@ -939,6 +942,7 @@ l0:
         OpenFileDialog1.ReadOnlyChecked = False
         OpenFileDialog1.RestoreDirectory = True
         OpenFileDialog1.FileName = ""
+        Dim objReader As StreamReader = Nothing
 
         Try
             If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -955,7 +959,6 @@ l0:
                 '-----------------------------------
                 Dim curLine As String = ""
                 '------------读取文件行数---------------
-                Dim objReader As StreamReader
                 objReader = New StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
                 n = 0
                 While Not (objReader.EndOfStream)
@@ -1011,6 +1014,7 @@ l0:
             End If
             MsgBox("试用版最多计算3个点，如果正常使用本软件，请与作者联系。", vbExclamation, "温馨提示")
         Catch ex As Exception
+            If objReader IsNot Nothing Then objReader.Close()
             MessageBox.Show(Me, "打开转换公共点文件错误，请检查文件是否正确！", "错误文件信息", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try

@@ -18,10 +18,11 @@ Public Class FrmJZDJS
         OpenFileDialog1.FileName = ""
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             FilePath = Path.GetDirectoryName(OpenFileDialog1.FileName)
+            Dim ss As System.IO.StreamReader = Nothing
             Try
                 ' The observation file is read as GB2312, so Chinese point and parcel names in it
                 ' decode correctly.
-                Dim ss As New System.IO.StreamReader(OpenFileDialog1.FileName, System.Text.Encoding.GetEncoding("gb2312"))
+                ss = New System.IO.StreamReader(OpenFileDialog1.FileName, System.Text.Encoding.GetEncoding("gb2312"))
                 ' This local ha hides the form's field, so opening a file only fills TextBoxAH.
                 ' The calculation reads ha back from that box.
                 Dim ha As Double
@@ -66,6 +67,7 @@ Public Class FrmJZDJS
                 ss.Close()
                 FileClose()
             Catch ex As Exception
+                If ss IsNot Nothing Then ss.Close()
                 MessageBox.Show(Me, "打开的坐标文件格式错误，请仔细检查！  ", "错误文件信息", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 TextBoxPN.Text = ""
                 Exit Sub

@@ -15,7 +15,7 @@ Partial Public Class TraverseAdjustForm
             FilePath = System.IO.Path.GetDirectoryName(OpenFileDialog1.FileName)
             FileName = OpenFileDialog1.FileName
 
-            Dim ff As System.IO.StreamReader
+            Dim ff As System.IO.StreamReader = Nothing
             Dim tmp As String
 
             Try
@@ -51,6 +51,7 @@ Partial Public Class TraverseAdjustForm
 
                 ff.Close()
             Catch eX As Exception
+                If ff IsNot Nothing Then ff.Close()
                 MessageBox.Show(eX.Message, "错误提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 

@@ -86,11 +86,12 @@ Partial Public Class TraverseAdjustForm
             If .ShowDialog = DialogResult.OK Then
                 FilePath = Path.GetDirectoryName(.FileName)   '获得文件的路径
                 FileName = .FileName       '获得文件的名字 
+                Dim sR As StreamReader = Nothing
                 Try
                     ' The file is read as gb2312. Its layout is: traverse name, calculator,
                     ' "count,P,angle error", then two known points as "name,X,Y,H", then the
                     ' observation rows.
-                    Dim sR As New StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
+                    sR = New StreamReader(FileName, System.Text.Encoding.GetEncoding("gb2312"))
                     TextBox2DXName.Text = sR.ReadLine '读取导线名称
                     TextBox2JSZ.Text = sR.ReadLine  '读取计算者
                     ' A line with too few comma fields throws here and is reported by the
@@ -127,6 +128,7 @@ Partial Public Class TraverseAdjustForm
                     TextBox2PN.Text += str
                     sR.Close()
                 Catch ex As Exception
+                    If sR IsNot Nothing Then sR.Close()
                     MessageBox.Show(ex.Message, "错误提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
             Else
