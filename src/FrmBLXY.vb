@@ -389,6 +389,7 @@ ERRORcuowu:
                 Dim result As Double = Shell("notepad.exe """ & SaveFileDialog1.FileName & """", 1)
             End If
         Catch
+            MsgBox("输入数据格式有错误，请认真检查！", MsgBoxStyle.Exclamation, "警告信息")
         End Try
     End Sub
 

@@ -129,7 +129,8 @@ Public Class FrmDLZBGH
                 ' Replaces any existing file. If the dialog is cancelled, nothing is written.
                 My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, wandai, False)
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "错误提示", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
