@@ -94,8 +94,8 @@ Public Class FrmJZDJS
         Mystr = Mystr & TextBoxPN.Text
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, Mystr, False)
+            iRetVal = Shell("notepad.exe " & SaveFileDialog1.FileName, vbNormalFocus)
         End If
-        iRetVal = Shell("notepad.exe " & SaveFileDialog1.FileName, vbNormalFocus)
     End Sub
 
     Private Sub ButtonClear_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonClear.Click

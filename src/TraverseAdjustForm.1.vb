@@ -75,8 +75,8 @@ Partial Public Class TraverseAdjustForm
         strtmp = strtmp & "（支导线）"
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, strtmp, False)
+            ex = Shell("notepad.exe """ & SaveFileDialog1.FileName & """", 1)
         End If
-        ex = Shell("notepad.exe """ & SaveFileDialog1.FileName & """", 1)
     End Sub
 
     ''' <summary>
