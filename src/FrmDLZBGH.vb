@@ -631,7 +631,7 @@ Public Class FrmDLZBGH
             End Select
         Next ii
         '---------------输出计算报告
-        FileName2 = FilePath & "\" & TextBoxCQName.Text & ".TXT"
+        FileName2 = If(FilePath, My.Computer.FileSystem.SpecialDirectories.MyDocuments) & "\" & TextBoxCQName.Text & ".TXT"
         str2 = ""
         str2 = str2 & Space(18) & "■ ■ 平均高程面独立坐标改化计算报告 ■ ■" & Chr(13) & Chr(10)
         str2 = str2 & Space(18) & StrDup(42, "=") & Chr(13) & Chr(10) & Chr(13) & Chr(10)

@@ -8,7 +8,7 @@ Public Class FrmFHSZJS
     ''' <summary>
     ''' Only the two Open handlers set these. Each compute handler writes its report into FilePath
     ''' under the route name, so the report lands beside the last observation file opened from
-    ''' either tab.
+    ''' either tab, or in My Documents when none was opened.
     ''' </summary>
     Dim FileName, FilePath As String
 
@@ -398,7 +398,7 @@ Public Class FrmFHSZJS
 
             ' The report is named after the route and any existing file of that name is
             ' overwritten.
-            objFname = (FilePath & "\" & TextBox2XLName.Text & ".TXT")
+            objFname = (If(FilePath, My.Computer.FileSystem.SpecialDirectories.MyDocuments) & "\" & TextBox2XLName.Text & ".TXT")
 
             tfcText = ""
             tfcText = tfcText + Space(18) + "■ ■ 往 返 附 合 水 准 高 程 平 差 报 告 ■ ■" & vbCrLf
@@ -742,7 +742,7 @@ Public Class FrmFHSZJS
                 H(i) = H(i - 1) + C(i - 1)
             Next
 
-            objFname = (FilePath & "\" & TextBox1XLName.Text & ".TXT")
+            objFname = (If(FilePath, My.Computer.FileSystem.SpecialDirectories.MyDocuments) & "\" & TextBox1XLName.Text & ".TXT")
 
             tfcText = ""
             tfcText = tfcText + Space(18) + "■ ■ 单程附合水准高程平差报告 ■ ■" & vbCrLf

@@ -254,9 +254,8 @@ Public Class FrmJZDJS
 
             Dim myFileStream As StreamWriter
             ' The report goes to the folder of the last opened file and is named after the parcel
-            ' number. If no file was opened, FilePath is empty and the path starts at the drive
-            ' root.
-            SaveFileName = FilePath & "\" & TextBoxZDName.Text & ".TXT"
+            ' number. If no file was opened, it goes to My Documents.
+            SaveFileName = If(FilePath, My.Computer.FileSystem.SpecialDirectories.MyDocuments) & "\" & TextBoxZDName.Text & ".TXT"
             Dim Mystr As String = ""
 
             Mystr = Mystr & Space(15) & "■ ■ 界址点坐标计算 ■ ■" & vbCrLf

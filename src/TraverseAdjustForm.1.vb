@@ -166,7 +166,7 @@ Partial Public Class TraverseAdjustForm
             JCS = sLine(2)
             CCS = sLine(3)
 
-            jym = FilePath & "\" & TextBox1DXName.Text & ".TXT"
+            jym = If(FilePath, My.Computer.FileSystem.SpecialDirectories.MyDocuments) & "\" & TextBox1DXName.Text & ".TXT"
 
             SW = Space(22) & "■ ■ 支 导 线 平 差 计 算 ■ ■" + vbNewLine
             SW = SW & Space(22) & StrDup(35, "=") + vbNewLine + vbNewLine

@@ -256,7 +256,7 @@ Partial Public Class TraverseAdjustForm
             ImgDX = sLine(2)
             ImgDY = sLine(3)
 
-            Dim FN As String = FilePath & "\" & TextBox2DXName.Text & ".TXT"
+            Dim FN As String = If(FilePath, My.Computer.FileSystem.SpecialDirectories.MyDocuments) & "\" & TextBox2DXName.Text & ".TXT"
 
 800:
             sProgCShk = ""

@@ -243,7 +243,7 @@ Partial Public Class TraverseAdjustForm
             JCS = sLine(2)
             CCS = sLine(3)
 
-            jym = FilePath & "\" & TextBox3DXName.Text & ".TXT"
+            jym = If(FilePath, My.Computer.FileSystem.SpecialDirectories.MyDocuments) & "\" & TextBox3DXName.Text & ".TXT"
 
 800:        SW = ""
             SW = SW & Space(22) & "■ ■ 附 合 导 线 平 差 计 算 ■ ■" + vbNewLine
