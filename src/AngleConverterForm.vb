@@ -39,11 +39,11 @@ Public Class AngleConverterForm
 		ElseIf RadioButton2.Checked = True Then
 			If Val(TextBoxINputBox1.Text) < 0 Then
 				b1 = -Val(TextBoxINputBox1.Text)
-				TextBoxoutputBox1.Text = "-" & FormatDmsString(PackedDegMinToDegrees(b1))
+				TextBoxoutputBox1.Text = "-" & FormatDmsString(DegreesToPackedDmsTruncated(b1))
 				TextBoxoutputBox2.Text = Format(DegreesToRadians(-b1), "##0.###########")
 			Else
 				b1 = Val(TextBoxINputBox1.Text)
-				TextBoxoutputBox1.Text = FormatDmsString(PackedDegMinToDegrees(b1))
+				TextBoxoutputBox1.Text = FormatDmsString(DegreesToPackedDmsTruncated(b1))
 				TextBoxoutputBox2.Text = Format(DegreesToRadians(b1), "##0.###########")
 			End If
 		End If
@@ -61,11 +61,11 @@ L0:
 		On Error GoTo L0
 		If Val(TextBoxINputBox2.Text) < 0 Then
 			a11 = -Val(TextBoxINputBox2.Text)
-			TextBoxoutputBox3.Text = "-" & FormatDmsString(PackedDegMinToDegrees(RadiansToDegrees(a11)))
+			TextBoxoutputBox3.Text = "-" & FormatDmsString(DegreesToPackedDmsTruncated(RadiansToDegrees(a11)))
 			TextBoxoutputBox4.Text = "-" & Format(RadiansToDegrees(a11), "##0.###########")
 		Else
 			a11 = Val(TextBoxINputBox2.Text)
-			TextBoxoutputBox3.Text = FormatDmsString(PackedDegMinToDegrees(RadiansToDegrees(a11)))
+			TextBoxoutputBox3.Text = FormatDmsString(DegreesToPackedDmsTruncated(RadiansToDegrees(a11)))
 			TextBoxoutputBox4.Text = Format(RadiansToDegrees(a11), "##0.###########")
 		End If
 		If TextBoxINputBox2.Text = "" Then

@@ -194,7 +194,7 @@ err:
                     fY = y(i + 1) - y(i)
                     Ds(i) = Math.Sqrt(fX ^ 2 + fY ^ 2)
                     CalculateAzimuth(fX, fY)
-                    iAngdms(i) = PackedDegMinToDegrees(CalculateAzimuth(fX, fY))
+                    iAngdms(i) = DegreesToPackedDmsTruncated(CalculateAzimuth(fX, fY))
                 Next
                 fX = x(1) - x(n)
                 fY = y(1) - y(n)
@@ -202,7 +202,7 @@ err:
                 ' point back to point 1.
                 Ds(i) = Math.Sqrt(fX ^ 2 + fY ^ 2)
                 CalculateAzimuth(fX, fY)
-                iAngdms(i) = PackedDegMinToDegrees(CalculateAzimuth(fX, fY))
+                iAngdms(i) = DegreesToPackedDmsTruncated(CalculateAzimuth(fX, fY))
             End With
             TxtBoxMJJG.Text = Space(25) & "■ ■ 宗 地 面 积 计 算 ■ ■" & vbCrLf
             TxtBoxMJJG.Text = TxtBoxMJJG.Text & Space(25) & StrDup(29, "=") & vbCrLf & vbCrLf

@@ -83,7 +83,7 @@ Partial Public Class CalculationForm
             If apvv = 0 And bpvv > 0 Then abv = 90
             If App = 0 And bPP < 0 Then ab = 270
             If apvv = 0 And bpvv < 0 Then abv = 270
-            a = PackedDegMinToDegrees(ab) : b = PackedDegMinToDegrees(abv)
+            a = DegreesToPackedDmsTruncated(ab) : b = DegreesToPackedDmsTruncated(abv)
             '计算距离
             sp = Math.Sqrt(apv * apv + bpv * bpv)
             ' Pa and Pb are the straight-line distances from A and from B to P, in the units
@@ -183,7 +183,7 @@ Partial Public Class CalculationForm
             If apvv = 0 And bpvv > 0 Then abv = 90
             If App = 0 And bPP < 0 Then a = 270
             If apvv = 0 And bpvv < 0 Then abv = 270
-            a = PackedDegMinToDegrees(a) : b = PackedDegMinToDegrees(abv)
+            a = DegreesToPackedDmsTruncated(a) : b = DegreesToPackedDmsTruncated(abv)
             '计算距离
             sp = Math.Sqrt(apv * apv + bpv * bpv)
             Pa = Math.Sqrt(App * App + bPP * bPP)
@@ -283,7 +283,7 @@ Partial Public Class CalculationForm
             If apvv = 0 And bpvv > 0 Then abv = 90
             If App = 0 And bPP < 0 Then a = 270
             If apvv = 0 And bpvv < 0 Then abv = 270
-            a = PackedDegMinToDegrees(a) : b = PackedDegMinToDegrees(abv)
+            a = DegreesToPackedDmsTruncated(a) : b = DegreesToPackedDmsTruncated(abv)
             '计算距离
             sp = Math.Sqrt(apv * apv + bpv * bpv)
             Pa = Math.Sqrt(App * App + bPP * bPP)
@@ -414,7 +414,7 @@ Partial Public Class CalculationForm
             If App = 0 And bPP < 0 Then ab = 270
             If apvv = 0 And bpvv < 0 Then abv = 270
             If cpv = 0 And cPP < 0 Then acv = 270
-            a = PackedDegMinToDegrees(ab) : b = PackedDegMinToDegrees(abv) : c = PackedDegMinToDegrees(acv)
+            a = DegreesToPackedDmsTruncated(ab) : b = DegreesToPackedDmsTruncated(abv) : c = DegreesToPackedDmsTruncated(acv)
             '计算距离
             sp = Math.Sqrt(apv * apv + bpv * bpv)
             Pa = Math.Sqrt(App * App + bPP * bPP)

@@ -273,9 +273,9 @@ Public Class CoordinateConverterForm
                     If KY = 0 Then KL = 0
                     If KZ = 0 Then KH = 0
                     ' Reverse results are in decimal degrees and pass through
-                    ' PackedDegMinToDegrees only for display.
-                    .Item(5, i - 1).Value = Format(CDbl(PackedDegMinToDegrees(KB)), "#0.000000000")
-                    .Item(6, i - 1).Value = Format(CDbl(PackedDegMinToDegrees(KL)), "#0.000000000")
+                    ' DegreesToPackedDmsTruncated only for display.
+                    .Item(5, i - 1).Value = Format(CDbl(DegreesToPackedDmsTruncated(KB)), "#0.000000000")
+                    .Item(6, i - 1).Value = Format(CDbl(DegreesToPackedDmsTruncated(KL)), "#0.000000000")
                     .Item(7, i - 1).Value = Format(CDbl(KH), "#0.0000")
                 Next
             End If

@@ -436,7 +436,7 @@ ERRORcuowu:
         L0 = PackedDmsToDegrees(KL)
         ' DL is the longitude offset from the central meridian. The series below expects it in
         ' radians.
-        DL = DegreesToRadiansObject(L0 - PackedDegMinToDegrees(jingdulo))
+        DL = DegreesToRadiansObject(L0 - DegreesToPackedDmsTruncated(jingdulo))
         SinB = Math.Sin(DegreesToRadiansObject(B0))
         CosB = Math.Cos(DegreesToRadiansObject(B0))
         Tanb = Math.Tan(DegreesToRadiansObject(B0))
@@ -509,7 +509,7 @@ ERRORcuowu:
         DL = a21 * y0 - a23 * y0 ^ 3 + a25 * y0 ^ 5    'L计算
         ' The existing comment says the 0.00000001 added before conversion covers rounding.
         ' Removing it can shift the last digit of KB and KL.
-        KB = PackedDegMinToDegrees(RadiansToDegreesObject(huL) + 0.00000001)    '弧度换度,,按四舍五入一般无差
-        KL = PackedDegMinToDegrees(RadiansToDegreesObject(DL) + fndeg(jingdulo) + 0.00000001)
+        KB = DegreesToPackedDmsTruncated(RadiansToDegreesObject(huL) + 0.00000001)    '弧度换度,,按四舍五入一般无差
+        KL = DegreesToPackedDmsTruncated(RadiansToDegreesObject(DL) + fndeg(jingdulo) + 0.00000001)
     End Function
 End Class

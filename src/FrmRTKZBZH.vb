@@ -1236,7 +1236,7 @@ l0:
         Bz = PackedDmsToDegrees(KB)
         Lz = PackedDmsToDegrees(KL)
         '---度换算为弧度-----
-        dl = DegreesToRadiansObject(Lz - PackedDegMinToDegrees(jingdulo))
+        dl = DegreesToRadiansObject(Lz - DegreesToPackedDmsTruncated(jingdulo))
         '---计算sinb.cosb,tanb-----------------
         u = Math.Sin(DegreesToRadiansObject(Bz))
         v = Math.Cos(DegreesToRadiansObject(Bz))
@@ -1260,7 +1260,7 @@ l0:
     End Function
     ''' <summary>
     ''' Inverse projection. It reads Px, Py and the shared ellipsoid and meridian, and writes KB and
-    ''' KL through PackedDegMinToDegrees.
+    ''' KL through DegreesToPackedDmsTruncated.
     ''' </summary>
     Public Function GaussToGeodetic()
         '------系数计算-----------------------
@@ -1321,8 +1321,8 @@ l0:
         Lrad = Nfh1 * Dy - Nfh3 * Dy ^ 3 + Nfh5 * Dy ^ 5
         ' 0.00000001 degree is added before packing. That is about 0.000036″, roughly 1 mm on the
         ' ground.
-        KB = PackedDegMinToDegrees(RadiansToDegreesObject(Brad) + 0.00000001)
-        KL = PackedDegMinToDegrees(RadiansToDegreesObject(Lrad) + fndeg(jingdulo) + 0.00000001)
+        KB = DegreesToPackedDmsTruncated(RadiansToDegreesObject(Brad) + 0.00000001)
+        KL = DegreesToPackedDmsTruncated(RadiansToDegreesObject(Lrad) + fndeg(jingdulo) + 0.00000001)
     End Function
 
     ''' <summary>

@@ -270,9 +270,9 @@ Public Class FrmSSSDXZL
             ' Converted on the magnitude with the sign put back afterwards, so negative angles are
             ' not passed to the converter.
             If SSzjc(n) < 0 Then
-                SSTdj(n) = -PackedDegMinToDegrees(-SSzjc(n))
+                SSTdj(n) = -DegreesToPackedDmsTruncated(-SSzjc(n))
             Else
-                SSTdj(n) = PackedDegMinToDegrees(SSzjc(n))
+                SSTdj(n) = DegreesToPackedDmsTruncated(SSzjc(n))
             End If
             ' Only the front-sight distances are averaged; the back-sight distances are read but
             ' not used here.
@@ -293,9 +293,9 @@ Public Class FrmSSSDXZL
         SSzjc(m) = (SJC1x1(m) + SJC1x2(m)) / 2
         SZJC(m) = (SJC2x1(m) + SJC2x2(m)) / 2
         If SSzjc(m) < 0 Then
-            SSTdj(m) = -PackedDegMinToDegrees(-SSzjc(m))
+            SSTdj(m) = -DegreesToPackedDmsTruncated(-SSzjc(m))
         Else
-            SSTdj(m) = PackedDegMinToDegrees(SSzjc(m))
+            SSTdj(m) = DegreesToPackedDmsTruncated(SSzjc(m))
         End If
         JtPjJL(m) = (Jt1jl2(m) + Jt2jl2(m)) / 2
 
@@ -306,9 +306,9 @@ Public Class FrmSSSDXZL
             HS2(i) = HS1(i + 1)
             SSZzfzhj(i) = SZJC(i + 1)
             If SSZzfzhj(i) < 0 Then
-                DXDWJ(i) = -PackedDegMinToDegrees(-SSZzfzhj(i))
+                DXDWJ(i) = -DegreesToPackedDmsTruncated(-SSZzfzhj(i))
             Else
-                DXDWJ(i) = PackedDegMinToDegrees(SSZzfzhj(i))
+                DXDWJ(i) = DegreesToPackedDmsTruncated(SSZzfzhj(i))
             End If
         Next
 
@@ -316,7 +316,7 @@ Public Class FrmSSSDXZL
 
         ' 输出导线数据
         For n = 1 To m - 1
-            TextBoxDXORG.Text = TextBoxDXORG.Text & HZ1(n) & "," & Format(PackedDegMinToDegrees(SSHZJ(n)), "##0.0000") & "," _
+            TextBoxDXORG.Text = TextBoxDXORG.Text & HZ1(n) & "," & Format(DegreesToPackedDmsTruncated(SSHZJ(n)), "##0.0000") & "," _
                 & Format(JtPjJL(n), "##0.000") & "," & Format(SSTdj(n), "##0.0000") & "," _
                 & Format(HS1(n), "0.000") & "," & Format(QSJG(n), "0.000") & "," _
                 & Format(DXDWJ(n), "##0.0000") & "," & Format(HS2(n), "0.000") & "," _
@@ -325,7 +325,7 @@ Public Class FrmSSSDXZL
 
         ' The last station gets only its name, horizontal angle and two zeros, with no trailing
         ' newline.
-        TextBoxDXORG.Text = TextBoxDXORG.Text & HZ1(m) & "," & Format(PackedDegMinToDegrees(SSHZJ(m)), "##0.0000") & "," _
+        TextBoxDXORG.Text = TextBoxDXORG.Text & HZ1(m) & "," & Format(DegreesToPackedDmsTruncated(SSHZJ(m)), "##0.0000") & "," _
             & 0 & "," & 0
 
         ToolStripMenuItem_VSSS.Enabled = True

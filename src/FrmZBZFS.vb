@@ -116,7 +116,7 @@ Public Class FrmZBZFS
             If dx = 0 And dy < 0 Then zh = 270
 
             S = Math.Sqrt(dx * dx + dy * dy)
-            TxtBoxFalph.Text = FormatDmsString(PackedDegMinToDegrees(zh))
+            TxtBoxFalph.Text = FormatDmsString(DegreesToPackedDmsTruncated(zh))
             TxtBoxFs.Text = Format(S, "#####.000")
         Catch exc As Exception
             MessageBox.Show(exc.Message, "错误提示", MessageBoxButtons.OK, MessageBoxIcon.Error)

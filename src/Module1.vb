@@ -44,9 +44,9 @@ Module Module1
     ''' <summary>
     ''' Decimal degrees go in and packed ddd.mmss comes out, e.g. 30.5 gives 30 + 30/100 = 30.30.
     ''' </summary>
-    Function PackedDegMinToDegrees(ByVal p As Double) As Double
+    Function DegreesToPackedDmsTruncated(ByVal p As Double) As Double
         '度分秒格式转换'[ddd.mmmm]  to   [ddd.mmss4559]
-        PackedDegMinToDegrees = Fix(p) + Fix((p - Fix(p)) * 60) / 100 + ((p - Fix(p)) * 60 - Fix((p - Fix(p)) * 60)) * 60 / 10000
+        DegreesToPackedDmsTruncated = Fix(p) + Fix((p - Fix(p)) * 60) / 100 + ((p - Fix(p)) * 60 - Fix((p - Fix(p)) * 60)) * 60 / 10000
     End Function
     Function DegreesToRadians(ByVal aa As Double) As Double
         '度 到 弧度的转换

@@ -134,7 +134,7 @@ Partial Public Class TraverseAdjustForm
 
             B = Val(ComboBox12.Text)
             XYS = Val(ComboBox13.Text)
-            K = Math.Sin(DegreesToRadiansObject(PackedDegMinToDegrees(Val(ComboBox11.Text))))
+            K = Math.Sin(DegreesToRadiansObject(DegreesToPackedDmsTruncated(Val(ComboBox11.Text))))
             Rn = Int(6378245 * Math.Sqrt(0.993306578377034) / (1 - 0.006693421622966 * K * K))
             F = (1 - B) / (2 * Rn)
             _pointCount = Val(TextBox1N.Text)

@@ -71,7 +71,7 @@ Partial Public Class TraverseAdjustForm
             beta = Val(ComboBox23.Text)
             sea = Val(ComboBox24.Text)
 
-            Dim dpxhu As Double = PackedDegMinToDegrees(kk)
+            Dim dpxhu As Double = DegreesToPackedDmsTruncated(kk)
 
             Dim hqx As Double
             Dim hqz As Double
@@ -82,7 +82,7 @@ Partial Public Class TraverseAdjustForm
             Dim hqx2 As Double = hqx * hqx
             Dim hqz2 As Double = hqz * hqz
 
-            Dim bars As Double = PackedDegMinToDegrees(dW)
+            Dim bars As Double = DegreesToPackedDmsTruncated(dW)
 
             Dim cps As Double = Math.Cos(DegreesToRadiansObject(2 * bars))
 
@@ -577,7 +577,7 @@ Partial Public Class TraverseAdjustForm
 
                     ' This splits Fai into its integer part, the next two digits and the two
                     ' after those. For example, 123.4517 gives 123, 45 and 17.
-                    Fai = PackedDegMinToDegrees(sh1(_pointIndex))
+                    Fai = DegreesToPackedDmsTruncated(sh1(_pointIndex))
                     fw1 = Fix(Fai)
                     fw2 = Fix((Fai - fw1) * 100)
                     FBFJ = Fix((Fai * 100 - Fix(Fai * 100)) * 100)

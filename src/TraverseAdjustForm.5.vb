@@ -177,9 +177,9 @@ Partial Public Class TraverseAdjustForm
             XYS = Val(ComboBox33.Text)
             ga = Val(ComboBox34.Text)
 
-            N1 = PackedDegMinToDegrees(PN)
+            N1 = DegreesToPackedDmsTruncated(PN)
             K = Math.Sin(DegreesToRadiansObject(N1)) : K1 = Math.Cos(DegreesToRadiansObject(N1)) : SinSq = K * K : CosSq = K1 * K1
-            cc = PackedDegMinToDegrees(bw) : Q = Math.Cos(DegreesToRadiansObject(2 * cc))
+            cc = DegreesToPackedDmsTruncated(bw) : Q = Math.Cos(DegreesToRadiansObject(2 * cc))
             ' Radius of curvature at latitude N1, about 6.357e6 m at latitude 0. It feeds F, the
             ' combined curvature and refraction factor with refraction coefficient B.
             Rn = Int(6378245 * Math.Sqrt(0.993306578377034) / (1 - 0.006693421622966 * SinSq))
@@ -522,7 +522,7 @@ Partial Public Class TraverseAdjustForm
                 Next
 
                 O1 = Math.Abs(fa)
-                D = PackedDegMinToDegrees(O1)
+                D = DegreesToPackedDmsTruncated(O1)
                 Du = Fix(D)
                 Fen = Fix((D - Du) * 100)
                 Miao = Fix(((D * 100) - Fix(D * 100)) * 100)

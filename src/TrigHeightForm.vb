@@ -306,12 +306,12 @@ Public Class TrigHeightForm
             DRMGc = Val(ComboBox13.Text)
             '
             Dim jiaodu, SinB, CosB, Sin2B, Cos2B, Bm, BmDeg, Cos2Bm, Vticsec, MmiaC, DtaysinB As Double
-            jiaodu = PackedDegMinToDegrees(B)
+            jiaodu = DegreesToPackedDmsTruncated(B)
             SinB = Math.Sin(DegreesToRadiansObject(jiaodu))
             CosB = Math.Cos(DegreesToRadiansObject(jiaodu))
             Sin2B = SinB * SinB
             Cos2B = CosB * CosB
-            BmDeg = PackedDegMinToDegrees(Bm)
+            BmDeg = DegreesToPackedDmsTruncated(Bm)
             Cos2Bm = Math.Cos(DegreesToRadiansObject(2 * BmDeg))
             ' Int truncates the radius term to whole metres before it is used in DtaysinB.
             Vticsec = Int(6378245.0 * Math.Sqrt(0.993306578377034) / (1 - 0.006693421622966 * Sin2B))
@@ -665,12 +665,12 @@ Public Class TrigHeightForm
             DRMGc = Val(ComboBox23.Text)
             '
             Dim jiaodu, SinB, CosB, Sin2B, Cos2B, Bm, BmDeg, Cos2Bm, Vticsec, MmiaC, DtaysinB As Double
-            jiaodu = PackedDegMinToDegrees(B)
+            jiaodu = DegreesToPackedDmsTruncated(B)
             SinB = Math.Sin(DegreesToRadiansObject(jiaodu))
             CosB = Math.Cos(DegreesToRadiansObject(jiaodu))
             Sin2B = SinB * SinB
             Cos2B = CosB * CosB
-            BmDeg = PackedDegMinToDegrees(Bm)
+            BmDeg = DegreesToPackedDmsTruncated(Bm)
             Cos2Bm = Math.Cos(DegreesToRadiansObject(2 * BmDeg))
             Vticsec = Int(6378245.0 * Math.Sqrt(0.993306578377034) / (1 - 0.006693421622966 * Sin2B))
             MmiaC = Int(Vticsec * (1 - 0.003346710811483 * Cos2B * Cos2Bm))
