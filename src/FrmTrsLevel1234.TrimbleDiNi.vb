@@ -461,9 +461,8 @@ Partial Public Class FrmTrsLevel1234
         Exit Sub
 L1:
         If write IsNot Nothing Then write.Close()
-        If read1 IsNot Nothing Then read1.Close()
         If read3 IsNot Nothing Then read3.Close()
-        If System.IO.File.Exists(Wenjianming) Then System.IO.File.Delete(Wenjianming)
+        ReleaseTempFile(read1, Wenjianming)
         MsgBox("观测文件格式有错误！", MsgBoxStyle.Critical, "错误文件")
     End Sub
 
