@@ -61,7 +61,7 @@ Public Class FrmBLXY
         Dim fnjw As String
         Dim tmp() As String         '定义临时数据
         Dim datas As String      '定义数据变量
-        Dim sr0 As IO.StreamReader
+        Dim sr0 As IO.StreamReader = Nothing
         Dim nub, n As Integer
         Dim xh() As String        '定义数组为测站点数保存
         Dim x0() As Double
@@ -158,7 +158,7 @@ Public Class FrmBLXY
             End If
             MsgBox("试用版最多计算3个点，如果正常使用本软件，请与作者联系。", MsgBoxStyle.Exclamation, "温馨提示")
         Catch ex As Exception
-            sr0.Close()
+            If sr0 IsNot Nothing Then sr0.Close()
             MessageBox.Show(Me, "打开的坐标文件格式错误，请检查文件是否正确！", "错误文件信息", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try

@@ -20,6 +20,12 @@ Public Class FrmBLXYTests
             f.ButtonZBHS.PerformClick()
         End Using
         Assert.Equal("34.301512344 117.453050004", result(0))
+        ' A file that another program holds open is reported, and the table stays as it was.
+        Using lock = File.Open(fs, FileMode.Open, FileAccess.Read, FileShare.None), d As New Dialogs(fs)
+            f.ButtonOpen.PerformClick()
+            Assert.Equal({"打开的坐标文件格式错误，请检查文件是否正确！"}, d.Messages)
+        End Using
+        Assert.Equal("34.301512344 117.453050004", result(0))
         f.Close()
     End Sub
 
