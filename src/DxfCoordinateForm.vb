@@ -99,7 +99,7 @@ Public Class DxfCoordinateForm
                 Exit Sub
             End If
         Catch ex As Exception
-            Sread.Close()
+            If Sread IsNot Nothing Then Sread.Close()
             MessageBox.Show(Me, "打开转换公共点文件错误，请检查文件是否正确！", "错误文件信息", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

@@ -6,6 +6,11 @@ Public Class DxfCoordinateFormTests
         Dim dxf = TestFiles.Write("a.dxf", "  0", "SECTION", "  2", "ENTITIES", "  0", "POINT", " 10", "3800.0", " 20", "2500.0", " 30", "30.0", "  0", "ENDSEC", "  0", "EOF")
         Dim f As New DxfCoordinateForm
         f.Show()
+        ' A file that another program holds open is reported.
+        Using lock = File.Open(pts, FileMode.Open, FileAccess.Read, FileShare.None), d As New Dialogs(pts)
+            f.ButtonOpen.PerformClick()
+            Assert.Equal({"打开转换公共点文件错误，请检查文件是否正确！"}, d.Messages)
+        End Using
         Using d As New Dialogs(pts)
             f.ButtonOpen.PerformClick()
         End Using
