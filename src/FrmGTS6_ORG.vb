@@ -349,18 +349,19 @@ L0:
 
         Exit Sub
 ' Every runtime error in the conversion ends here: the .ORG writers are closed, the temporary copy
-' is deleted, the message is shown and the form closes.
+' is deleted if it was written, the message is shown and the form closes.
 L7:
         If SW1 IsNot Nothing Then SW1.Close()
         If SW2 IsNot Nothing Then SW2.Close()
-        Kill(SSSWj)
+        If File.Exists(SSSWj) Then Kill(SSSWj)
         MsgBox("数据格式错误！ 提示如下: " + vbCrLf + vbCrLf + "定向时没有测量距离，请在第 " + CStr(F) + " 行定向点的行尾追加一个逗号！ ", vbExclamation, "提示信息")
         Close()
     End Sub
 
     Private Sub RichTextBoxSSS_TextChanged(sender As Object, e As EventArgs) Handles RichTextBoxSSS.TextChanged
-        ' Only the Save item and the two toolbar buttons follow the text. The conversion menu item
-        ' stays enabled once a file has been opened.
+        ' Only the Save item and the two toolbar buttons follow the text; the convert button only
+        ' once a file has been opened, as the conversion builds its paths from that file. The
+        ' conversion menu item stays enabled once a file has been opened.
         If RichTextBoxSSS.Text = "" Then
             SaveToolStripMenuItem.Enabled = False
             ToolStripButton2.Enabled = False
@@ -368,7 +369,7 @@ L7:
         Else
             SaveToolStripMenuItem.Enabled = True
             ToolStripButton2.Enabled = True
-            ToolStripButton3.Enabled = True
+            ToolStripButton3.Enabled = FileName <> ""
         End If
     End Sub
 

@@ -19,7 +19,14 @@ Public Class FrmGTS6_ORGTests
             f.SaveAsToolStripMenuItem.PerformClick()
             Assert.Equal("STN    A2,1.450", File.ReadAllText(other, TestFiles.Gb2312))
         End Using
-        f.Close()
+        ' The opened file's folder is gone, so the temporary copy cannot be written: the error is
+        ' shown and the form closes.
+        Directory.Delete(Path.GetDirectoryName(sss), True)
+        Using d As New Dialogs()
+            f.ToolStripButton3.PerformClick()
+            Assert.Single(d.Messages)
+        End Using
+        Assert.False(f.Visible)
     End Sub
 
     <Fact>
@@ -28,6 +35,8 @@ Public Class FrmGTS6_ORGTests
         Dim f As New FrmGTS6_ORG
         f.Show()
         f.RichTextBoxSSS.Text = "STN    A1,1.500"
+        ' Conversion needs an opened file: its paths are built from it.
+        Assert.False(f.ToolStripButton3.Enabled)
         Using d As New Dialogs(target)
             f.ToolStripButton2.PerformClick()
         End Using
