@@ -267,8 +267,8 @@ Public Class FrmSBDZBJS
 
         '观测文件处理
         GCWj = FilePath + "\GCWJ.GC"        '创建临时文件保存修改了的观测文件
-        ' The editor text, possibly changed since opening, is written to GCWJ.GC in FilePath only
-        ' to count its lines.
+        ' The editor text, possibly changed since opening, is written to GCWJ.GC in FilePath to
+        ' count its lines and to read their types.
         RichTextBoxGCSJ.SaveFile(GCWj, RichTextBoxStreamType.PlainText)
         SBDWJ = New IO.StreamReader(GCWj)
         jg = 0    '统计观测数据行数
@@ -284,10 +284,9 @@ Public Class FrmSBDZBJS
         ReDim gcjg(jg + 1), gcsd(jg + 1), gcsb(jg + 1), gczh(jg + 1)
         ToolStripProgressBar1.Minimum = 0
         ToolStripProgressBar1.Maximum = jg
-        ' Line types come from the file on disk, but the field values below come from
-        ' RichTextBoxGCSJ.Lines. The editor text must keep the same line order and types as the
-        ' saved file, or the wrong branch parses a line.
-        MM = New IO.StreamReader(FileName)
+        ' Line types come from the saved copy of the editor text, so they match the field values
+        ' that the loop below reads from RichTextBoxGCSJ.Lines.
+        MM = New IO.StreamReader(GCWj)
         k = 0
         Do While Not MM.EndOfStream
             k = k + 1

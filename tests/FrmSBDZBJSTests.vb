@@ -22,6 +22,13 @@ Public Class FrmSBDZBJSTests
         Dim cas = File.ReadAllLines(Path.ChangeExtension(obs, Nothing) & "_CAS.DAT")
         Assert.Equal(6, cas.Length)
         Assert.Equal("101, JD, 38501330.871, 3381207.859, 103.491", cas(0))
+        ' A detail line added in the editor is computed as one.
+        f.ToolStripButton4.PerformClick()
+        f.RichTextBoxGCSJ.Text = f.RichTextBoxGCSJ.Text.TrimEnd() & vbLf & "3,104,90.0000,90.0000,40.000,1.500,"
+        Using d As New Dialogs()
+            f.ToolStripButton6.PerformClick()
+        End Using
+        Assert.StartsWith("104, 3381184.759, 38501182.444, 101.521, ", f.RichTextBoxZBSJ.Lines(3))
         f.Close()
     End Sub
 End Class
