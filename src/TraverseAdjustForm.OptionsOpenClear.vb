@@ -9,29 +9,29 @@ Partial Public Class TraverseAdjustForm
 #Region "控件事件"
 
     Private Sub ComboBox2CS_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2CS.TextChanged
-        ' The text is converted to a number before comparing, so "5" and "5.0" both pick the
-        ' same grade. Each angle error in seconds maps to a grade and a required relative
-        ' precision of 1/_precisionDenominator (for example 5 gives 1/14000). Any other value
-        ' falls to 等外导线 at 1/1000.
-        If ComboBox2CS.Text = 1.5 Then
+        ' The text is converted to a number with Val before comparing, so "5" and "5.0" both pick
+        ' the same grade, and empty or non-numeric text reads as 0. Each angle error in seconds
+        ' maps to a grade and a required relative precision of 1/_precisionDenominator (for
+        ' example 5 gives 1/14000). Any other value falls to 等外导线 at 1/1000.
+        If Val(ComboBox2CS.Text) = 1.5 Then
             _gradeName = "三等导线"
             _precisionDenominator = 60000
-        ElseIf ComboBox2CS.Text = 2.5 Then
+        ElseIf Val(ComboBox2CS.Text) = 2.5 Then
             _gradeName = "四等导线"
             _precisionDenominator = 40000
-        ElseIf ComboBox2CS.Text = 5 Then
+        ElseIf Val(ComboBox2CS.Text) = 5 Then
             _gradeName = "一级导线"
             _precisionDenominator = 14000
-        ElseIf ComboBox2CS.Text = 8 Then
+        ElseIf Val(ComboBox2CS.Text) = 8 Then
             _gradeName = "二级导线"
             _precisionDenominator = 10000
-        ElseIf ComboBox2CS.Text = 12 Then
+        ElseIf Val(ComboBox2CS.Text) = 12 Then
             _gradeName = "三级导线"
             _precisionDenominator = 6000
-        ElseIf ComboBox2CS.Text = 20 Then
+        ElseIf Val(ComboBox2CS.Text) = 20 Then
             _gradeName = "一级图根导线"
             _precisionDenominator = 4000
-        ElseIf ComboBox2CS.Text = 30 Then
+        ElseIf Val(ComboBox2CS.Text) = 30 Then
             _gradeName = "二级图根导线"
             _precisionDenominator = 2000
         Else
@@ -45,25 +45,25 @@ Partial Public Class TraverseAdjustForm
     ''' the same _gradeName and _precisionDenominator fields, so whichever box changed last decides them.
     ''' </summary>
     Private Sub ComboBox3CS_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox3CS.TextChanged, ComboBox1CS.TextChanged
-        If sender.Text = 1.5 Then
+        If Val(sender.Text) = 1.5 Then
             _gradeName = "三等导线"
             _precisionDenominator = 60000
-        ElseIf sender.Text = 2.5 Then
+        ElseIf Val(sender.Text) = 2.5 Then
             _gradeName = "四等导线"
             _precisionDenominator = 40000
-        ElseIf sender.Text = 5 Then
+        ElseIf Val(sender.Text) = 5 Then
             _gradeName = "一级导线"
             _precisionDenominator = 14000
-        ElseIf sender.Text = 8 Then
+        ElseIf Val(sender.Text) = 8 Then
             _gradeName = "二级导线"
             _precisionDenominator = 10000
-        ElseIf sender.Text = 12 Then
+        ElseIf Val(sender.Text) = 12 Then
             _gradeName = "三级导线"
             _precisionDenominator = 6000
-        ElseIf sender.Text = 20 Then
+        ElseIf Val(sender.Text) = 20 Then
             _gradeName = "一级图根导线"
             _precisionDenominator = 4000
-        ElseIf sender.Text = 30 Then
+        ElseIf Val(sender.Text) = 30 Then
             _gradeName = "二级图根导线"
             _precisionDenominator = 2000
         Else

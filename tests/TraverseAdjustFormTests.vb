@@ -55,4 +55,14 @@ Public Class TraverseAdjustFormTests
         Assert.Equal("", Run(2, {"B,3512121.543,456787.743,53.553"}, "2.5", msgs))
         Assert.Contains("A┅┅┅┅┅┅┅201°13′47 ″" & vbCrLf & "P1┅┅┅┅┅┅┅161°13′43 ″" & vbCrLf & "P2┅┅┅┅┅┅┅181°13′45 ″", msgs(0))
     End Sub
+
+    <Fact>
+    Public Sub 测角中误差为空或非数字时为等外导线()
+        Dim f As New TraverseAdjustForm
+        f.Show()
+        f.ComboBox2CS.Text = ""
+        f.ComboBox3CS.Text = "五"
+        Assert.Equal({"等外导线", "等外导线"}, {f.Label2DJ.Text, f.Label3DJ.Text})
+        f.Close()
+    End Sub
 End Class
