@@ -161,6 +161,8 @@ err:
             Dim vVal(), vsum(), vDiff() As Double
             With AxMSFlexGrid1
                 n = .Rows - 1
+                ' The empty row that Enter after the last cell appends is not a point.
+                If n > 1 AndAlso .TextMatrix(n, 1) & .TextMatrix(n, 2) & .TextMatrix(n, 3) = "" Then n = n - 1
                 ReDim PtName(n), x(n), y(n), Ds(n), iAngdms(n), DirAng(n), vsum(n), vDiff(n), vVal(n)
                 For i = 1 To n
                     My.Application.DoEvents()

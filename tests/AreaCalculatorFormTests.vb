@@ -41,13 +41,14 @@ Public Class AreaCalculatorFormTests
         Raise(v, "OnMouseDown", m)
         Raise(v, "OnDoubleClick", m)
         Assert.True(f.MHTxtBox.Visible)
-        ' Type each cell and press Enter; Enter after a row's last cell adds the next row.
+        ' Type each cell and press Enter; Enter after a row's last cell adds the next row, which
+        ' stays empty after the last point.
         Dim cells = {"J1", "3381000", "501000", "J2", "3381000", "501100", "J3", "3380900", "501100"}
         For i = 0 To 8
             f.MHTxtBox.Text = cells(i)
-            If i < 8 Then Raise(f.MHTxtBox, "OnKeyUp", New KeyEventArgs(Keys.Enter))
+            Raise(f.MHTxtBox, "OnKeyUp", New KeyEventArgs(Keys.Enter))
         Next
-        Assert.Equal(4, f.AxMSFlexGrid1.Rows)
+        Assert.Equal(5, f.AxMSFlexGrid1.Rows)
         f.ButtonJS.PerformClick()
         Assert.Contains("5000.000 平方米" & Space(10) & "（0.500 公顷" & Space(6) & "7.500 亩）", f.TxtBoxMJJG.Text)
         Dim sides = f.TxtBoxMJJG.Lines.Where(Function(l) l.StartsWith(Space(44))).Select(Function(l) l.Substring(44, 9).Trim())
