@@ -77,8 +77,8 @@ Public Class FrmDLZBGH
                 ComboBox3.Text = Trim(Str2(2))
                 Dim i2 As Integer
                 Dim sjx As String
-                ' Only n point lines are read, and they are appended to whatever TextBoxPn already
-                ' holds.
+                ' Only n point lines are read, and they replace what TextBoxPn held.
+                TextBoxPn.Text = ""
                 For i2 = 1 To n
                     sjx = Sr.ReadLine()
                     TextBoxPn.Text = TextBoxPn.Text & sjx & Chr(13) & Chr(10)
@@ -715,10 +715,10 @@ Public Class FrmDLZBGH
         str2 = str2 & Space(17) & StrDup(19, "─") & Chr(13) & Chr(10)
         For i = 1 To n
             If cgWz = i Then
-                ' The origin row always prints the origin's new-zone Gauss coordinates, whatever
-                ' the mode or the shift and rotation settings.
-                DLX(i) = ZBYDgx
-                DLY(i) = ZBYDgy
+                ' The origin row prints the origin coordinates X0, Y0 that every other point is
+                ' placed from.
+                DLX(i) = X0
+                DLY(i) = Y0
             End If
             str2 = str2 & Space(17) & LSet(Pn(i), 10) & Format(DLX(i), "##0.000") & Space(5) & Format(DLY(i), "##0.000") & Chr(13) & Chr(10)
         Next i

@@ -4,9 +4,12 @@ Public Class FrmDLZBGHTests
             "G01, 3819919.8375, 569656.4842, 34.30151234, 117.45305000",
             "G02, 3829385.3522, 576714.9366, 34.35204567, 117.50102345",
             "G03, 3811547.0251, 579810.5100, 34.25407890, 117.52056789")
+        ' A file opened before it must leave no points behind.
+        Dim earlier = TestFiles.Write("old.txt", "OLD", "张三", "1", "54, 117, 117.45", "G09, 500, 1", "G09, 3800000.0000, 570000.0000")
         Dim f As New FrmDLZBGH
         f.Show()
-        Using d As New Dialogs(input)
+        Using d As New Dialogs(earlier, input)
+            f.ButtonOpen.PerformClick()
             f.ButtonOpen.PerformClick()
             f.ButtonJiSuan.PerformClick()
         End Using
@@ -29,5 +32,10 @@ Public Class FrmDLZBGHTests
         Dim text = Report("2")
         Assert.Contains(" G02       1.0000783341        11807.677", text)
         Assert.Contains(" G03       1.0000783341        13160.990", text)
+    End Sub
+
+    <Fact>
+    Public Sub 模式4原点行为原坐标()
+        Assert.Contains(Space(17) & "G01       3819919.838     569656.484", Report("4"))
     End Sub
 End Class
