@@ -310,11 +310,22 @@ firstcol:
                                                 f5 = 0.0000311311
                                                 rb = bdms / bRho
                                                 d1 = Sin(rb)
+                                            ElseIf coordSys = 2000 Then
+                                                '2000国家大地坐标系
+                                                ellA = 6378137
+                                                e1 = 0.0066943800229008
+                                                e4 = 0.00673949677548
+                                                f0 = 63674
+                                                f1 = 49.14571
+                                                f2 = -16038.50869
+                                                f3 = 16.83259982
+                                                f4 = -0.021981
+                                                f5 = 0.0000305787
+                                                rb = bdms / bRho
+                                                d1 = Sin(rb)
                                             Else
                                                 '西安坐标系
                                                 ellA = 6378140
-                                                ' Every choice other than 54 takes this branch, so
-                                                ' 2000 uses the same ellipsoid values as 1980.
                                                 e1 = 0.0066943849995
                                                 e4 = 0.00673950181947
                                                 f0 = 63674
@@ -444,10 +455,10 @@ firstcol:
                                     If hc + 1 > 99 Then
                                         as54 = Strings.Right(as54, 3)
                                     End If
-                                    ' The box is cleared for every sheet, so after the loops
-                                    ' only the last sheet's block remains.
-                                    TxtBoxOut.Text = ""
-                                    TxtBoxOut.Text = Space(15) + as51 + vbTab + as52 + vbTab + js + vbTab + as53 + vbTab + as54
+                                    ' The box is cleared at the first sheet, and each sheet's
+                                    ' block follows the one before.
+                                    If sheetCount = 1 Then TxtBoxOut.Text = ""
+                                    TxtBoxOut.Text = TxtBoxOut.Text + Space(15) + as51 + vbTab + as52 + vbTab + js + vbTab + as53 + vbTab + as54
 
                                     Select Case scaleNo
                                         ' Str of a negated number yields "-n" with no space,
@@ -524,7 +535,7 @@ firstcol:
                                     TxtBoxOut.Text = TxtBoxOut.Text + vbTab + "子午线收敛角r=" + vbTab & FormatDmsString(DegreesToPackedDmsSigned(r0))
 
                                     ' These are the area series coefficients for each
-                                    ' ellipsoid; 2000 reuses the 1980 values.
+                                    ' ellipsoid.
                                     If Me.RadioButton1.Checked = True Then '54坐标系
                                         dghtj = 23509.41481
                                         dgha11 = 1.0033636058
@@ -540,12 +551,12 @@ firstcol:
                                         dgha41 = 0.000000002717863936
                                         dgha51 = 4.35592E-12
                                     ElseIf Me.RadioButton3.Checked = True Then   '2000坐标系
-                                        dghtj = 23508.61799
-                                        dgha11 = 1.0033640923
-                                        dgha21 = 0.001124190224
-                                        dgha31 = 0.000001699462014
-                                        dgha41 = 0.000000002717863936
-                                        dgha51 = 4.35592E-12
+                                        dghtj = 23508.59599
+                                        dgha11 = 1.0033640898
+                                        dgha21 = 0.001124189382
+                                        dgha31 = 0.000001699459474
+                                        dgha41 = 0.000000002717857846
+                                        dgha51 = 4.358419E-12
                                     End If
                                     '-------------
                                     t = (zuobiao(0, 0) + zuobiao(1, 0)) / 2

@@ -1,9 +1,9 @@
 Public Class MapFrameCalculatorTests
-    ' 1954 datum, scale, the four boxes, 计算; returns TxtBoxOut.
-    Private Function 计算(scale As String, s As String, n As String, w As String, e As String) As String
+    ' Datum (RadioButton1 1954, 2 1980, 3 2000), scale, the four boxes, 计算; returns TxtBoxOut.
+    Private Function 计算(scale As String, s As String, n As String, w As String, e As String, Optional datum As Integer = 1) As String
         Dim f As New MapFrameCalculator
         f.Show()
-        f.RadioButton1.Checked = True
+        CType(f.Controls.Find("RadioButton" & datum, True)(0), RadioButton).Checked = True
         f.ComboBox1.Text = scale
         f.SouthLatitudeBox.Text = s
         f.NorthLatitudeBox.Text = n
@@ -25,11 +25,17 @@ Public Class MapFrameCalculatorTests
         Assert.Contains("x=   " & vbTab & "3763728.210", o)
         ' The second sheet's east edge is the central meridian 117°: the sheets after it must not repeat.
         o = 计算("250000", "34", "35", "114", "120")
+        ' Every sheet of the range is listed, the first one too.
+        Assert.Contains(Space(15) & "I" & vbTab & "50" & vbTab & "C" & vbTab & "002" & vbTab & "001" & vbCrLf & Space(15) & "I-50-5" & vbCrLf, o)
         Assert.Contains(Space(15) & "I" & vbTab & "50" & vbTab & "C" & vbTab & "002" & vbTab & "004" & vbCrLf & Space(15) & "I-50-8" & vbCrLf, o)
         Assert.Contains("x=   " & vbTab & "3875689.901", o)
         Assert.Contains(vbTab & "636939.948", o)
         Assert.Contains("x=   " & vbTab & "3767788.641", o)
         Assert.Contains(vbTab & "777206.828", o)
+        ' The 2000 datum projects on its own ellipsoid: 35°, 115°30′ gives x 3875621.182, y 363062.349.
+        o = 计算("250000", "34", "35", "115.3", "117", 3)
+        Assert.Contains("x=   " & vbTab & "3875621.182", o)
+        Assert.Contains(vbTab & "363062.349", o)
     End Sub
 
     <Fact>
