@@ -1178,9 +1178,9 @@ l0:
                 f1 = 0.0033528106647474805
             Case "自定义坐标系        (自定义椭球)"
                 ' Val of an empty box gives 0, so a custom ellipsoid with no semi-major axis
-                ' entered projects with aa = 0.
+                ' entered projects with aa = 0. e1 = 2f − f² comes from the entered 1/f.
                 aa = Val(TextBoxa1.Text)
-                e1 = 0.0066943799901413
+                e1 = 2 / Val(TextBoxf1.Text) - 1 / Val(TextBoxf1.Text) ^ 2
                 f1 = 1.0! / Val(TextBoxf1.Text)
         End Select
     End Sub
@@ -1204,7 +1204,7 @@ l0:
                 f1 = 0.0033528106647474805
             Case "自定义坐标系        (自定义椭球)"
                 aa = Val(TextBoxa2.Text)
-                e1 = 0.0066943799901413
+                e1 = 2 / Val(TextBoxf2.Text) - 1 / Val(TextBoxf2.Text) ^ 2
                 f1 = 1.0! / Val(TextBoxf2.Text)
         End Select
     End Sub

@@ -45,6 +45,11 @@ Public Class FrmRTKZBZHTests
         f.ButtonRTKZBZH.PerformClick()
         Dim g = f.AxMSFlexGrid2
         Assert.Equal({"31.512142403", "117.153454653", "31.512142403", "117.153454653"}, {g.TextMatrix(1, 5), g.TextMatrix(1, 6), g.TextMatrix(2, 5), g.TextMatrix(2, 6)})
+        ' A custom ellipsoid with the target's a and 1/f goes there and back unchanged.
+        f.ComboBox1.SelectedIndex = 4
+        f.TextBoxa1.Text = "6378245" : f.TextBoxf1.Text = "298.3"
+        f.ButtonRTKZBZH.PerformClick()
+        Assert.Equal({"31.512345682", "117.153456793"}, {g.TextMatrix(1, 5), g.TextMatrix(1, 6)})
         f.Close()
     End Sub
 
