@@ -1,13 +1,14 @@
 Imports Microsoft.Win32
 Module Module2
     ''' <summary>
-    ''' This is read once at module load from the current user's display settings.
+    ''' This is read once at module load from the current user's display settings, and is 96,
+    ''' the standard setting, where the value is missing.
     ''' </summary>
-    Public DPIValue As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop\WindowMetrics", "AppliedDPI", Nothing)
+    Public DPIValue As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop\WindowMetrics", "AppliedDPI", 96)
     ''' <summary>
-    ''' Example: 96 DPI gives 1440/96/15 = 1.
+    ''' Example: 96 DPI gives 1440/96/15 = 1, and 120 DPI gives 0.8.
     ''' </summary>
-    Public DPIRatio As Integer = 1440 / DPIValue / (15) '20160923-1440为标准屏幕分辨率
+    Public DPIRatio As Double = 1440 / DPIValue / (15) '20160923-1440为标准屏幕分辨率
 
 
     Public Sub CenterForm(ByVal TheForm As Form)
