@@ -326,11 +326,11 @@ L0:
                 StrJ(I) = StrTMP(5)
                 StrGCF1(I) = StrTMP(6)
                 ' Two consecutive "3" lines with the same point name are merged into one "1" line
-                ' that holds both value sets. The earlier "3" line has already been written, so it
-                ' stays in the output as well. Like treats ?, *, # and [ in the point name as
-                ' pattern characters.
+                ' that holds both value sets, so the earlier one is not written on its own. Like
+                ' treats ?, *, # and [ in the point name as pattern characters.
                 If StrGCF2(I - 1) Like StrGCF2(I) Then
                     SW2.WriteLine("1, " + StrGCF2(I - 1) + "," + Str3(I - 1) + "," + StrHD(I - 1) + "," + Str7(I - 1) + "," + Str3(I) + "," + StrHD(I) + "," + Str7(I) + "," + StrJ(I) + "," + StrGCF1(I))
+                ElseIf Strings.Left(StrSSSywj(I + 1), 1) = "3" AndAlso StrGCF2(I) Like Split(StrSSSywj(I + 1), ",")(1) Then
                 Else
                     SW2.WriteLine("3, " + StrGCF2(I) + "," + Str3(I) + "," + StrHD(I) + "," + Str7(I) + "," + StrJ(I) + "," + StrGCF1(I))
                 End If

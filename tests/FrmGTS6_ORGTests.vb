@@ -2,14 +2,15 @@ Public Class FrmGTS6_ORGTests
     <Fact>
     Public Sub 拓普康SSS坐标数据转换()
         Dim sss = TestFiles.Write("job.sss", "STN    A1,1.500", "BS     K1,1.600", "HV       0.0000,90.0000", "SS    101,1.500,JD",
-                                  "SD     45.3000,88.0000,100.000", "SS    102,1.500,", "SD    120.1530,91.3000,85.432")
+                                  "SD     45.3000,88.0000,100.000", "SS    102,1.500,", "SD    120.1530,91.3000,85.432",
+                                  "SS    102,1.500,", "SD    300.1530,268.3000,85.433")
         Dim other = Path.Combine(TestFiles.NewFolder(), "copy.sss")
         Dim f As New FrmGTS6_ORG
         f.Show()
         Using d As New Dialogs(sss, other)
             f.ToolStripButton1.PerformClick()
             f.ToolStripButton3.PerformClick()
-            Assert.Equal({"2,  A1, 1.500", "5,  K1, 0.0000", "3,  101, 45.3000, 88.0000, 100.000, 1.500, JD", "3,  102, 120.1530, 91.3000, 85.432, 1.500,"},
+            Assert.Equal({"2,  A1, 1.500", "5,  K1, 0.0000", "3,  101, 45.3000, 88.0000, 100.000, 1.500, JD", "1,  102, 120.1530, 91.3000, 85.432, 300.1530, 268.3000, 85.433, 1.500,"},
                          File.ReadAllLines(Path.ChangeExtension(sss, "ORG")))
             ' 保 存 writes the edited text back to the opened file, 另存为 to the chosen one.
             f.RichTextBoxSSS.Text = "STN    测1,1.500"
