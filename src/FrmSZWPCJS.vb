@@ -305,10 +305,15 @@ Public Class FrmSZWPCJS
                         Exit For
                     End If
                 Next
-                ' A height of 0.0 counts as not yet set. The run stops here, and the compute
-                ' button stays disabled until a file is opened again.
-                If Hknown(BE(i)) = 0.0 Or Hknown(en(i)) = 0.0 Then
-                    MsgBox(" 高差数据顺序,应从已知点起按推算路线先后顺序编辑，请检查！ " & vbCrLf & vbCrLf & " 线路观测值的第 " & CInt(BE(i) + 2) & " 行 " & Pname(BE(i)) & "--" & Pname(en(i)) & " 没有与上行顺序连接。 ", _
+                ' A height of 0.0 counts as not yet set. The run stops here, naming the first
+                ' observation of that point, and the compute button stays disabled until a file
+                ' is opened again.
+                If Hknown(kn + i) = 0.0 Then
+                    j = 1
+                    Do Until BE(j) = kn + i Or en(j) = kn + i
+                        j = j + 1
+                    Loop
+                    MsgBox(" 高差数据顺序,应从已知点起按推算路线先后顺序编辑，请检查！ " & vbCrLf & vbCrLf & " 线路观测值的第 " & j & " 行 " & Pname(BE(j)) & "--" & Pname(en(j)) & " 没有与上行顺序连接。 ", _
                            vbExclamation, "观测路线错误")
                     ToolStripButtonPCJS.Enabled = False
                     Exit Sub
