@@ -387,12 +387,15 @@ Public Class FrmDLZBGH
                 ZBYDgx = GX1(ii)
                 ZBYDgy = GY1(ii)
                 ZBYDym = GY1(ii) - 500000
-                ' If no name matches, cgWz stays 0, the origin coordinates stay 0, and BCv(0),
-                ' which is 0, later serves as the origin latitude.
                 cgWz = ii
                 Exit For
             End If
         Next ii
+        If cgWz = 0 Then
+            MsgBox("【坐标原点】" & ZBYDz & " 不在点名中，请检查！ ", MsgBoxStyle.Exclamation, "提示信息")
+            TextBoxZBYD.Focus()
+            Exit Sub
+        End If
         For ii = 1 To n
             ' Ym is the distance from the new central meridian.
             Ym(ii) = GY1(ii) - 500000

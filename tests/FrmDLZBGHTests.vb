@@ -38,4 +38,19 @@ Public Class FrmDLZBGHTests
     Public Sub 模式4原点行为原坐标()
         Assert.Contains(Space(17) & "G01       3819919.838     569656.484", Report("4"))
     End Sub
+
+    <Fact>
+    Public Sub 坐标原点不在点名中时不出报表()
+        Dim input = TestFiles.Write("dl.txt", "DL2", "李四", "1", "54, 117, 117.45", "G01, 500, 1", "G01, 3819919.8375, 569656.4842, 34.30151234, 117.45305000")
+        Dim f As New FrmDLZBGH
+        f.Show()
+        Using d As New Dialogs(input)
+            f.ButtonOpen.PerformClick()
+            f.TextBoxZBYD.Text = "G1"
+            f.ButtonJiSuan.PerformClick()
+            Assert.Contains("G1", Assert.Single(d.Messages))
+        End Using
+        Assert.False(File.Exists(Path.Combine(Path.GetDirectoryName(input), "DL2.TXT")))
+        f.Close()
+    End Sub
 End Class
