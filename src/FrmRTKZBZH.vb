@@ -1361,7 +1361,11 @@ l0:
             n = .Rows - 1
             ReDim pname(n), x(n), y(n), H(n), ptCodes(n)
             ' Header and decimals follow the target radio group. Columns 5–7 convert to Double
-            ' without Val, so they must already hold conversion results.
+            ' without Val, so nothing is saved while the last row has no conversion result.
+            If .TextMatrix(n, 7) = "" Then
+                MsgBox("请先进行坐标转换！ ", vbExclamation, "提示信息")
+                Exit Sub
+            End If
             If RadioButton3.Checked = True Then
                 ResultStr = "点名" & vbTab & vbTab & "坐标 x" & vbTab & vbTab & "坐标 y" & vbTab & vbTab & "正常高h" & vbTab & vbTab & "编码/备注" & vbNewLine
                 ResultStr = ResultStr & StrDup(74, "-") & vbNewLine

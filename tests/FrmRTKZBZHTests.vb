@@ -40,6 +40,9 @@ Public Class FrmRTKZBZHTests
         f.ComboBox4.Text = "117"
         Using d As New Dialogs(obs)
             f.ButtonOpen2.PerformClick()
+            ' Before the conversion there is nothing to save (the first message is the trial notice).
+            f.ButtonSaveRTKJG.PerformClick()
+            Assert.Equal("请先进行坐标转换！ ", d.Messages.Last())
         End Using
         f.TextBoxP.Text = "0" : f.TextBoxQ.Text = "0" : f.TextBoxK.Text = "1" : f.TextBoxA.Text = "0" : f.TextBoxDh.Text = "0"
         f.ButtonRTKZBZH.PerformClick()
